@@ -1,0 +1,6 @@
+''' <summary>
+''' Declares no members; LinkNode holds a reference to one as its HotKey.
+''' </summary>
+Public Class KeyCombination
+
+End Class

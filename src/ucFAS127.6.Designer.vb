@@ -1,0 +1,4 @@
+Partial Class ucFAS127
+    Inherits System.Windows.Forms.UserControl
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class ucFAS127
+    Inherits UserControl
+
+End Class

@@ -1,0 +1,253 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ucFAS130
+    Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE:  The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.grpGroupBox = New System.Windows.Forms.GroupBox()
+        Me.cmbEndLocation = New TELTANORSystem.GUI.Controls.TELTANORComboBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.cmbBegLocation = New TELTANORSystem.GUI.Controls.TELTANORComboBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.qtxtEndBuilding = New TELTANORSystem.GUI.Controls.TELTANORTextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.qtxtBegBuilding = New TELTANORSystem.GUI.Controls.TELTANORTextBox()
+        Me.lblReptName = New System.Windows.Forms.Label()
+        Me.qtxtReportName = New TELTANORSystem.GUI.Controls.TELTANORTextBox()
+        Me.grpGroupBox.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'grpGroupBox
+        '
+        Me.grpGroupBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.grpGroupBox.Controls.Add(Me.cmbEndLocation)
+        Me.grpGroupBox.Controls.Add(Me.Label6)
+        Me.grpGroupBox.Controls.Add(Me.cmbBegLocation)
+        Me.grpGroupBox.Controls.Add(Me.Label7)
+        Me.grpGroupBox.Controls.Add(Me.Label2)
+        Me.grpGroupBox.Controls.Add(Me.qtxtEndBuilding)
+        Me.grpGroupBox.Controls.Add(Me.Label1)
+        Me.grpGroupBox.Controls.Add(Me.qtxtBegBuilding)
+        Me.grpGroupBox.Controls.Add(Me.lblReptName)
+        Me.grpGroupBox.Controls.Add(Me.qtxtReportName)
+        Me.grpGroupBox.Location = New System.Drawing.Point(14, 14)
+        Me.grpGroupBox.Name = "grpGroupBox"
+        Me.grpGroupBox.Size = New System.Drawing.Size(575, 186)
+        Me.grpGroupBox.TabIndex = 2
+        Me.grpGroupBox.TabStop = False
+        '
+        'cmbEndLocation
+        '
+        Me.cmbEndLocation.AssociateLabel = Nothing
+        Me.cmbEndLocation.AssociateLabelAutoSize = False
+        Me.cmbEndLocation.AssociateLabelHighlightOnFocus = False
+        Me.cmbEndLocation.AssociateLabelPadding = 0
+        Me.cmbEndLocation.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.csl_LeftJustifyLeftBorderWithFixedPadding
+        Me.cmbEndLocation.AssociateLabelText = Nothing
+        Me.cmbEndLocation.BackColor = System.Drawing.Color.White
+        Me.cmbEndLocation.BackColorOnUnEditable = System.Drawing.Color.LemonChiffon
+        Me.cmbEndLocation.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbEndLocation.Editable = True
+        Me.cmbEndLocation.FormattingEnabled = True
+        Me.cmbEndLocation.GrowOnGotFocus = False
+        Me.cmbEndLocation.GrowToFit = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORControlGrowToFitSpecs.csn_GrowToFitNone
+        Me.cmbEndLocation.HasAssociateLabel = False
+        Me.cmbEndLocation.IsMasterFile = False
+        Me.cmbEndLocation.Location = New System.Drawing.Point(174, 84)
+        Me.cmbEndLocation.Name = "cmbEndLocation"
+        Me.cmbEndLocation.Size = New System.Drawing.Size(333, 21)
+        Me.cmbEndLocation.TabIndex = 229
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(81, 87)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(87, 13)
+        Me.Label6.TabIndex = 236
+        Me.Label6.Text = "Ending Location:"
+        '
+        'cmbBegLocation
+        '
+        Me.cmbBegLocation.AssociateLabel = Nothing
+        Me.cmbBegLocation.AssociateLabelAutoSize = False
+        Me.cmbBegLocation.AssociateLabelHighlightOnFocus = False
+        Me.cmbBegLocation.AssociateLabelPadding = 0
+        Me.cmbBegLocation.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.csl_LeftJustifyLeftBorderWithFixedPadding
+        Me.cmbBegLocation.AssociateLabelText = Nothing
+        Me.cmbBegLocation.BackColor = System.Drawing.Color.White
+        Me.cmbBegLocation.BackColorOnUnEditable = System.Drawing.Color.LemonChiffon
+        Me.cmbBegLocation.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbBegLocation.Editable = True
+        Me.cmbBegLocation.FormattingEnabled = True
+        Me.cmbBegLocation.GrowOnGotFocus = False
+        Me.cmbBegLocation.GrowToFit = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORControlGrowToFitSpecs.csn_GrowToFitNone
+        Me.cmbBegLocation.HasAssociateLabel = False
+        Me.cmbBegLocation.IsMasterFile = False
+        Me.cmbBegLocation.Location = New System.Drawing.Point(174, 57)
+        Me.cmbBegLocation.Name = "cmbBegLocation"
+        Me.cmbBegLocation.Size = New System.Drawing.Size(333, 21)
+        Me.cmbBegLocation.TabIndex = 228
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(67, 60)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(101, 13)
+        Me.Label7.TabIndex = 235
+        Me.Label7.Text = "Beginning Location:"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(85, 149)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(83, 13)
+        Me.Label2.TabIndex = 234
+        Me.Label2.Text = "Ending Building:"
+        '
+        'qtxtEndBuilding
+        '
+        Me.qtxtEndBuilding.AllowNegativeNumbers = False
+        Me.qtxtEndBuilding.AssociateLabel = Nothing
+        Me.qtxtEndBuilding.AssociateLabelAutoSize = False
+        Me.qtxtEndBuilding.AssociateLabelHighlightOnFocus = False
+        Me.qtxtEndBuilding.AssociateLabelPadding = 0
+        Me.qtxtEndBuilding.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.csl_LeftJustifyLeftBorderWithFixedPadding
+        Me.qtxtEndBuilding.AssociateLabelText = Nothing
+        Me.qtxtEndBuilding.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtEndBuilding.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtEndBuilding.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtEndBuilding.ChangeBackColorOnFocus = True
+        Me.qtxtEndBuilding.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.ts_Unspecified
+        Me.qtxtEndBuilding.Editable = True
+        Me.qtxtEndBuilding.EnforceLowerCase = False
+        Me.qtxtEndBuilding.EnforceNormalCase = False
+        Me.qtxtEndBuilding.EnforceUpperCase = False
+        Me.qtxtEndBuilding.HasAssociateLabel = False
+        Me.qtxtEndBuilding.Location = New System.Drawing.Point(174, 146)
+        Me.qtxtEndBuilding.MaxLength = 8
+        Me.qtxtEndBuilding.MoneyPrecision = 2
+        Me.qtxtEndBuilding.Name = "qtxtEndBuilding"
+        Me.qtxtEndBuilding.Size = New System.Drawing.Size(80, 20)
+        Me.qtxtEndBuilding.StripTabsAndNewlinesFromClipboardText = True
+        Me.qtxtEndBuilding.TabIndex = 231
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(71, 123)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(97, 13)
+        Me.Label1.TabIndex = 233
+        Me.Label1.Text = "Beginning Building:"
+        '
+        'qtxtBegBuilding
+        '
+        Me.qtxtBegBuilding.AllowNegativeNumbers = False
+        Me.qtxtBegBuilding.AssociateLabel = Nothing
+        Me.qtxtBegBuilding.AssociateLabelAutoSize = False
+        Me.qtxtBegBuilding.AssociateLabelHighlightOnFocus = False
+        Me.qtxtBegBuilding.AssociateLabelPadding = 0
+        Me.qtxtBegBuilding.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.csl_LeftJustifyLeftBorderWithFixedPadding
+        Me.qtxtBegBuilding.AssociateLabelText = Nothing
+        Me.qtxtBegBuilding.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtBegBuilding.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtBegBuilding.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtBegBuilding.ChangeBackColorOnFocus = True
+        Me.qtxtBegBuilding.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.ts_Unspecified
+        Me.qtxtBegBuilding.Editable = True
+        Me.qtxtBegBuilding.EnforceLowerCase = False
+        Me.qtxtBegBuilding.EnforceNormalCase = False
+        Me.qtxtBegBuilding.EnforceUpperCase = False
+        Me.qtxtBegBuilding.HasAssociateLabel = False
+        Me.qtxtBegBuilding.Location = New System.Drawing.Point(174, 120)
+        Me.qtxtBegBuilding.MaxLength = 8
+        Me.qtxtBegBuilding.MoneyPrecision = 2
+        Me.qtxtBegBuilding.Name = "qtxtBegBuilding"
+        Me.qtxtBegBuilding.Size = New System.Drawing.Size(80, 20)
+        Me.qtxtBegBuilding.StripTabsAndNewlinesFromClipboardText = True
+        Me.qtxtBegBuilding.TabIndex = 230
+        '
+        'lblReptName
+        '
+        Me.lblReptName.AutoSize = True
+        Me.lblReptName.Location = New System.Drawing.Point(103, 23)
+        Me.lblReptName.Name = "lblReptName"
+        Me.lblReptName.Size = New System.Drawing.Size(65, 13)
+        Me.lblReptName.TabIndex = 232
+        Me.lblReptName.Text = "Report Title:"
+        '
+        'qtxtReportName
+        '
+        Me.qtxtReportName.AllowNegativeNumbers = False
+        Me.qtxtReportName.AssociateLabel = Nothing
+        Me.qtxtReportName.AssociateLabelAutoSize = False
+        Me.qtxtReportName.AssociateLabelHighlightOnFocus = False
+        Me.qtxtReportName.AssociateLabelPadding = 0
+        Me.qtxtReportName.AssociateLabelPosition = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORCaptionlabelPosition.csl_LeftJustifyLeftBorderWithFixedPadding
+        Me.qtxtReportName.AssociateLabelText = Nothing
+        Me.qtxtReportName.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtReportName.BackColorOnFocus = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(248, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.qtxtReportName.BackColorOnUnEditable = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(250, Byte), Integer), CType(CType(205, Byte), Integer))
+        Me.qtxtReportName.ChangeBackColorOnFocus = True
+        Me.qtxtReportName.ContentSpec = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORTextSpec.ts_Unspecified
+        Me.qtxtReportName.Editable = True
+        Me.qtxtReportName.EnforceLowerCase = False
+        Me.qtxtReportName.EnforceNormalCase = False
+        Me.qtxtReportName.EnforceUpperCase = False
+        Me.qtxtReportName.HasAssociateLabel = False
+        Me.qtxtReportName.Location = New System.Drawing.Point(174, 20)
+        Me.qtxtReportName.MaxLength = 30
+        Me.qtxtReportName.MoneyPrecision = 2
+        Me.qtxtReportName.Name = "qtxtReportName"
+        Me.qtxtReportName.Size = New System.Drawing.Size(288, 20)
+        Me.qtxtReportName.StripTabsAndNewlinesFromClipboardText = True
+        Me.qtxtReportName.TabIndex = 227
+        '
+        'ucFAS130
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.grpGroupBox)
+        Me.Name = "ucFAS130"
+        Me.Size = New System.Drawing.Size(603, 214)
+        Me.grpGroupBox.ResumeLayout(False)
+        Me.grpGroupBox.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents grpGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbEndLocation As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents cmbBegLocation As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents qtxtEndBuilding As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents qtxtBegBuilding As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents lblReptName As System.Windows.Forms.Label
+    Friend WithEvents qtxtReportName As TELTANORSystem.GUI.Controls.TELTANORTextBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class ucFAS200
+    Inherits System.Windows.Forms.UserControl
+
+End Class
