@@ -10,6 +10,8 @@ Public NotInheritable Class SystemSecurityManager
     Private Shared __Node2EnabledMap As New Dictionary(Of String, Boolean)
     Private Shared __Node2WritableMap As New Dictionary(Of String, Boolean)
     Private Shared _isInitialized As Boolean = False
+    Private Shared __GlobalSecFlagResolved As Boolean = False
+    Private Shared __GlobalSecurityFlag As String = ""
 
     Private Sub New()
 

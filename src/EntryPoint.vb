@@ -1,0 +1,82 @@
+Imports TELTANORSystem.TELTANORNetBase
+Imports TELTANORSystem.Databases.FASSET
+Imports TELTANORSystem.Databases.GLDSYS
+
+''' <summary>
+''' The program's start: sign in, connect the callbacks and the proxy, load the master files, set
+''' up security, then run the main window.
+''' </summary>
+Public Module EntryPoint
+
+    Public _mainForm As frmMain
+    Public _MySocketProxy As TELTANORSocketProxy
+    Public _SocketProxyJobMenu As TELTANORSocketProxy
+    Public _SCB As MySocketCallBack
+    Public _SCBJobMenu As MySocketCallBack
+    Public _HRSCB As MySocketCallBack
+    Public _dtFassetSite As DataTable
+    Public _dtFassetCategory As DataTable
+    Public _SortDictionary As Dictionary(Of String, IMasterfileRetriever)
+    Public IsDevMode As Boolean = False
+    Public booServerResponse As Boolean
+
+    Public Sub Main()
+        Application.EnableVisualStyles()
+        If Not StartUp() Then
+            MsgBox("Sign-in failed: no session could be read.", MsgBoxStyle.Critical, TELTANORGlobal.ApplicationFriendlyName)
+            Return
+        End If
+        _mainForm = New frmMain()
+        Application.Run(_mainForm)
+    End Sub
+
+    ''' <summary>Everything before the main window; False when the sign-in fails.</summary>
+    Public Function StartUp() As Boolean
+        If Not SignIn.Run() Then Return False
+        IsDevMode = Environment.GetEnvironmentVariable("LANDERIO_DEVMODE") = "1"
+        _SCB = New MySocketCallBack()
+        _SCBJobMenu = New MySocketCallBack()
+        _HRSCB = New MySocketCallBack()
+        _MySocketProxy = New TELTANORSocketProxy(_SCB)
+        LoadMasterFiles()
+        SystemSecurityManager.InitSystemSecurity()
+        Return True
+    End Function
+
+    Public Sub LoadMasterFiles()
+        _FASSETSiteDictionary = RetrieveMasterFile(Of SITE)()
+        _FASSETCategoryDictionary = RetrieveMasterFile(Of CATEGORY)()
+        _FASSETBuildingDictionary = RetrieveMasterFile(Of M_BUILDING)()
+        _FASSETRoomDictionary = RetrieveMasterFile(Of M_ROOM)()
+        _FASSETInvSetDictionary = RetrieveMasterFile(Of M_INV_SET)()
+        _FASSETDispReasonDictionary = RetrieveMasterFile(Of DISP_REASON)()
+        _FieldMasterDictionary = RetrieveMasterFile(Of M_FIELD_MASTER)()
+        _SortDictionary = _FieldMasterDictionary
+        _GLDSYSDistrictDictionary = RetrieveMasterFile(Of DISTRICT)()
+        dctDistrict = _GLDSYSDistrictDictionary
+        Dim district As DISTRICT? = GetGLDSYSDistrictObject(TELTANORClass.UserDiNo, TELTANORClass.UserYear)
+        If district.HasValue Then CurrentDistRecord = district.Value
+
+        _dtM_Field_Master = New DataTable("M_FIELD_MASTER")
+        For Each col As String In {"FieldId", "FieldMnemonic", "FieldNameShort", "FieldName", "Description"}
+            _dtM_Field_Master.Columns.Add(col)
+        Next
+        For Each fm As M_FIELD_MASTER In _FieldMasterDictionary.Values
+            _dtM_Field_Master.Rows.Add(fm.FieldId, fm.FieldMnemonic, fm.FieldNameShort, fm.FieldName, fm.FieldMnemonic & " - " & fm.FieldName)
+        Next
+
+        _dtFassetSite = NoNameTable(_FASSETSiteDictionary.Values.Cast(Of SITE).Where(Function(s) s.DiNo = TELTANORClass.UserDiNo).Select(Function(s) {s.No, s.Name}))
+        _dtFassetCategory = NoNameTable(_FASSETCategoryDictionary.Values.Cast(Of CATEGORY).Where(Function(c) c.DiNo = TELTANORClass.UserDiNo).Select(Function(c) {c.No, c.Name}))
+    End Sub
+
+    Private Function NoNameTable(ByVal rows As IEnumerable(Of String())) As DataTable
+        Dim dt As New DataTable()
+        dt.Columns.Add("No")
+        dt.Columns.Add("Name")
+        For Each r As String() In rows
+            dt.Rows.Add(r(0), r(1))
+        Next
+        Return dt
+    End Function
+
+End Module

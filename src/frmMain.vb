@@ -1,0 +1,100 @@
+Imports TELTANORSystem.TELTANORNetBase
+
+''' <summary>
+''' The main window: the menu options as a tree, the program mode, and a status strip. Opening a
+''' node starts its screen.
+''' </summary>
+Public Class frmMain
+
+    Private _ProgMode As Program_Modes = Program_Modes.Inspect
+
+    Public Property ProgMode As Program_Modes
+        Get
+            Return _ProgMode
+        End Get
+        Set(ByVal value As Program_Modes)
+            _ProgMode = value
+            If cboMode.SelectedIndex <> CInt(value) Then cboMode.SelectedIndex = CInt(value)
+        End Set
+    End Property
+
+    Public Sub DisplayStatus(ByVal msg As String)
+        lblStatus.Text = If(msg, "")
+        stsMain.Refresh()
+    End Sub
+
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Text = TELTANORGlobal.ApplicationFriendlyName & " - " & TELTANORClass.UserDiNo & " " & TELTANORClass.UserDiName
+        cboMode.SelectedIndex = CInt(_ProgMode)
+        LoadOptions()
+    End Sub
+
+    ''' <summary>Fills the tree: headings (record type H) hold the options that follow them.</summary>
+    Public Sub LoadOptions()
+        tvwOptions.Nodes.Clear()
+        DisplayStatus("Retrieving menu options..")
+        Dim nodes() As LinkNode = LinkNode.RetrieveAll(_MySocketProxy)
+        If nodes Is Nothing Then
+            DisplayStatus("No menu options were retrieved")
+            Return
+        End If
+        Dim shown() As LinkNode = nodes.Where(Function(n) LinkNode.ShouldLinkNodeBeDisplayed(n)).ToArray()
+        SystemSecurityManager.ResolveLinkNodeSecurity(shown)
+        Dim heading As LinkNode = Nothing
+        For Each node As LinkNode In shown
+            node.Text = Trim(node.Description)
+            If Not node.Enabled Then node.ForeColor = SystemColors.GrayText
+            If node.RecordType = "H" Then
+                heading = node
+                tvwOptions.Nodes.Add(node)
+            ElseIf heading IsNot Nothing Then
+                heading.Nodes.Add(node)
+            Else
+                tvwOptions.Nodes.Add(node)
+            End If
+        Next
+        tvwOptions.ExpandAll()
+        DisplayStatus("")
+    End Sub
+
+    Private Sub cboMode_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboMode.SelectedIndexChanged
+        If cboMode.SelectedIndex >= 0 Then _ProgMode = CType(cboMode.SelectedIndex, Program_Modes)
+    End Sub
+
+    Private Sub tvwOptions_NodeMouseDoubleClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles tvwOptions.NodeMouseDoubleClick
+        OpenNode(TryCast(e.Node, LinkNode))
+    End Sub
+
+    Private Sub tvwOptions_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles tvwOptions.KeyDown
+        If e.KeyCode = Keys.Enter Then OpenNode(TryCast(tvwOptions.SelectedNode, LinkNode))
+    End Sub
+
+    ''' <summary>Starts the screen of a task node: a report, a master-file form or the import.</summary>
+    Public Sub OpenNode(ByVal node As LinkNode)
+        If node Is Nothing OrElse node.RecordType = "H" Then Return
+        If Not node.Enabled Then
+            DisplayStatus(Trim(node.Description) & " is not available to you")
+            Return
+        End If
+        Dim opened As Boolean = False
+        Dim screenId As String = Trim(node.ModuleOrTaskName).ToUpper()
+        If screenId.StartsWith("FAS") OrElse screenId.StartsWith("FAI") Then
+            OpenReport(node, screenId, opened)
+        ElseIf screenId.EndsWith("MF") Then
+            OpenMasterFileForm(node, screenId, opened)
+        ElseIf screenId = "IMPORT" Then
+            OpenImport(node, opened)
+        End If
+        If Not opened Then DisplayStatus(Trim(node.Description) & " (" & screenId & ") is not in this build yet")
+    End Sub
+
+    Partial Private Sub OpenReport(ByVal node As LinkNode, ByVal reportId As String, ByRef opened As Boolean)
+    End Sub
+
+    Partial Private Sub OpenMasterFileForm(ByVal node As LinkNode, ByVal formId As String, ByRef opened As Boolean)
+    End Sub
+
+    Partial Private Sub OpenImport(ByVal node As LinkNode, ByRef opened As Boolean)
+    End Sub
+
+End Class

@@ -1,0 +1,45 @@
+' Stand-in for the vendor framework's general routines, with the members that the program calls.
+Namespace TELTANORSystem.TELTANORNetBase
+
+    Public Module CoreRoutines
+
+        ''' <summary>Cuts or pads value to length; padRight False pads on the left (numbers).</summary>
+        Public Function GetFixedLengthString(ByVal value As String, ByVal length As Integer, ByVal padChar As Char, ByVal padRight As Boolean) As String
+            value = If(value, "")
+            If value.Length >= length Then Return value.Substring(0, length)
+            Return If(padRight, value.PadRight(length, padChar), value.PadLeft(length, padChar))
+        End Function
+
+        ''' <summary>A two-digit year as four digits: 50-99 are 19xx, 00-49 are 20xx.</summary>
+        Public Function getFullYear(ByVal year As String) As String
+            year = Trim(If(year, ""))
+            If year.Length <> 2 OrElse Not IsNumeric(year) Then Return year
+            Return If(CInt(year) >= 50, "19", "20") & year
+        End Function
+
+    End Module
+
+    Public Module TELTANORGlobal
+        Public Property GlobalWriteAccess As Boolean = True
+        Public Property ApplicationFriendlyName As String = "Fixed Asset Inventory"
+
+        ''' <summary>The user's own folder: the data folder.</summary>
+        Public ReadOnly Property TELTANORPathDataQCCUser As String
+            Get
+                Return AppServer.DataFolder
+            End Get
+        End Property
+
+        ''' <summary>A blank placeholder icon: the vendor's icon set is not here.</summary>
+        Public Function GetTELTANORIcon(ByVal name As String) As Icon
+            Using bmp As New Bitmap(16, 16)
+                Return Icon.FromHandle(bmp.GetHicon())
+            End Using
+        End Function
+
+        ''' <summary>There is no progress window to close.</summary>
+        Public Sub CloseProgress()
+        End Sub
+    End Module
+
+End Namespace
