@@ -297,7 +297,7 @@ Public Class ImportColumnManager
                 FieldNameShort = Trim(str.Substring(9, 6))
                 FieldName = Trim(str.Substring(16, 30))
                 FieldLength = CInt(str.Substring(47, 4))
-                FieldType = str.Substring(52, 52)
+                FieldType = str.Substring(52, 1)
                 isRequired = False
                 IsAdditionalField = True
             Catch ex As Exception

@@ -27,12 +27,9 @@ Partial Public Class frmReport
         End With
     End Sub
 
-    ''' <summary>
-    ''' Unlike the other retrieve routines, this one never calls GetBulkTags. It reads whatever tag
-    ''' set was last loaded, so that set must already be this report's when it runs.
-    ''' </summary>
     Private Sub RetrieveFAS127()
         With FAS127
+            If Not Preset.GetBulkTags(PresetSystem, _ReportSelection.ToUpper, "00", "0001") Then Exit Sub
             .qtxtReportName.Text = Preset.BulkTagsValue("Title", "")
             .qdtpPeriodEnd.Value = CDate(Preset.BulkTagsValue("PrdEnd", ""))
             .qtxtSkipLessThan.Text = Preset.BulkTagsValue("SkipAmt", "")

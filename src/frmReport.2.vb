@@ -41,6 +41,31 @@ Partial Public Class frmReport
     Private Shared dataFAI710(100) As String
     Private Shared dataFAI730(100) As String
     Private Shared dataFAI750(100) As String
+    Private _FAS020 As ucFAS020
+    Private _FAS030 As ucFAS030
+    Private _FAS040 As ucFAS040
+    Private _FAS070 As ucFAS070
+    Private _FAS080 As ucFAS080
+    Private _FAS090 As ucFAS090
+    Private _FAS100 As ucFAS100
+    Private _FAS105 As ucFAS105
+    Private _FAS108 As ucFAS108
+    Private _FAS110 As ucFAS110
+    Private _FAS120 As ucFAS120
+    Private _FAS125 As ucFAS125
+    Private _FAS127 As ucFAS127
+    Private _FAS130 As ucFAS130
+    Private _FAS131 As ucFAS131
+    Private _FAS140 As ucFAS140
+    Private _FAS150 As ucFAS150
+    Private _FAS160 As ucFAS160
+    Private _FAS200 As ucFAS200
+    Private _FAS260 As ucFAS260
+    Private _FAS270 As ucFAS270
+    Private _FAS280 As ucFAS280
+    Private _FAS290 As ucFAS290
+    Private _FAS300 As ucFAS300
+    Private _FAS500 As ucFAS500
 
     ''' <summary>
     ''' Each section panel is created on first read, and the same instance is returned afterwards,

@@ -4,34 +4,6 @@ Imports TELTANORSystem.TELTANORNetShared
 
 Partial Public Class frmReport
     Inherits System.Windows.Forms.Form
-    ''' <summary>
-    ''' Read-only here, so each FAS screen must be assigned before Load touches it.
-    ''' </summary>
-    Friend ReadOnly Property FAS020 As ucFAS020
-    Friend ReadOnly Property FAS030 As ucFAS030
-    Friend ReadOnly Property FAS040 As ucFAS040
-    Friend ReadOnly Property FAS080 As ucFAS080
-    Friend ReadOnly Property FAS090 As ucFAS090
-    Friend ReadOnly Property FAS100 As ucFAS100
-    Friend ReadOnly Property FAS105 As ucFAS105
-    Friend ReadOnly Property FAS108 As ucFAS108
-    Friend ReadOnly Property FAS110 As ucFAS110
-    Friend ReadOnly Property FAS120 As ucFAS120
-    Friend ReadOnly Property FAS125 As ucFAS125
-    Friend ReadOnly Property FAS127 As ucFAS127
-    Friend ReadOnly Property FAS130 As ucFAS130
-    Friend ReadOnly Property FAS131 As ucFAS131
-    Friend ReadOnly Property FAS140 As ucFAS140
-    Friend ReadOnly Property FAS150 As ucFAS150
-    Friend ReadOnly Property FAS160 As ucFAS160
-    Friend ReadOnly Property FAS200 As ucFAS200
-    Friend ReadOnly Property FAS260 As ucFAS260
-    Friend ReadOnly Property FAS270 As ucFAS270
-    Friend ReadOnly Property FAS280 As ucFAS280
-    Friend ReadOnly Property FAS290 As ucFAS290
-    Friend ReadOnly Property FAS300 As ucFAS300
-    Friend ReadOnly Property FAS500 As ucFAS500
-    Friend ReadOnly Property FAS070 As ucFAS070
     Private Sub frmReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Runs first, before the icons and the screen are added.
         SetUpStatusStrips()

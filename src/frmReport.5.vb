@@ -7,36 +7,6 @@ Imports TELTANORSystem.TELTANORNetBase
 Partial Public Class frmReport
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' These are WithEvents so their events can be bound with Handles clauses. The FAI fields above
-    ''' are not.
-    ''' </summary>
-    Friend WithEvents FAS020 As ucFAS020
-    Friend WithEvents FAS030 As ucFAS030
-    Friend WithEvents FAS040 As ucFAS040
-    Friend WithEvents FAS080 As ucFAS080
-    Friend WithEvents FAS090 As ucFAS090
-    Friend WithEvents FAS100 As ucFAS100
-    Friend WithEvents FAS105 As ucFAS105
-    Friend WithEvents FAS108 As ucFAS108
-    Friend WithEvents FAS110 As ucFAS110
-    Friend WithEvents FAS120 As ucFAS120
-    Friend WithEvents FAS125 As ucFAS125
-    Friend WithEvents FAS127 As ucFAS127
-    Friend WithEvents FAS130 As ucFAS130
-    Friend WithEvents FAS131 As ucFAS131
-    Friend WithEvents FAS140 As ucFAS140
-    Friend WithEvents FAS150 As ucFAS150
-    Friend WithEvents FAS160 As ucFAS160
-    Friend WithEvents FAS200 As ucFAS200
-    Friend WithEvents FAS260 As ucFAS260
-    Friend WithEvents FAS270 As ucFAS270
-    Friend WithEvents FAS280 As ucFAS280
-    Friend WithEvents FAS290 As ucFAS290
-    Friend WithEvents FAS300 As ucFAS300
-    Friend WithEvents FAS500 As ucFAS500
-
-    Friend WithEvents FAS070 As ucFAS070
 
 #Region "UserControl Validations"
 
@@ -314,6 +284,7 @@ Partial Public Class frmReport
             If .qdtpPeriodEnd.DateOnScreen = TELTANORDateTimePicker2.ZERO_DATE Then
                 DisplayMsg("Period End Date is required.")
                 .qdtpPeriodEnd.Focus()
+                bRet = False
             End If
         End With
         Return bRet
@@ -442,14 +413,17 @@ Partial Public Class frmReport
             If .txtAge.Text.Trim = "" Then
                 DisplayMsg("The Fixed Asset Age is required.")
                 .txtAge.Focus()
+                bRet = False
             End If
             If .txtAmt.Text.Trim = "" Then
                 DisplayMsg("The Fixed Assets Amount Cutoff is required.")
                 .txtAmt.Focus()
+                bRet = False
             End If
             If .txtDisp.Text.Trim = "" Then
                 DisplayMsg("The Disposition is required.")
                 .txtDisp.Focus()
+                bRet = False
             End If
         End With
         Return bRet
@@ -714,7 +688,7 @@ Partial Public Class frmReport
         End If
 
         ' This handler is detached after every reply, whatever its content.
-        RemoveHandler EntryPoint._SCBJobMenu.NotifyReceiveComplete, AddressOf ProcessReport
+        RemoveHandler EntryPoint._SCBJobMenu.NotifyProcessCommand, AddressOf ProcessReport
 
     End Sub
 

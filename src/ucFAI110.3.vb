@@ -35,7 +35,6 @@ Partial Public Class ucFAI110
             .qtxtType2_09.Text = ""
             .qtxtType2_10.Text = ""
             .qcboCat3.Text = ""
-            ' Category 3 has nine type boxes, not ten. The field list declares no qtxtType3_10.
             .qtxtType3_01.Text = ""
             .qtxtType3_02.Text = ""
             .qtxtType3_03.Text = ""
@@ -45,6 +44,7 @@ Partial Public Class ucFAI110
             .qtxtType3_07.Text = ""
             .qtxtType3_08.Text = ""
             .qtxtType3_09.Text = ""
+            .qtxtType3_10.Text = ""
             .qcboCat4.Text = ""
             .qtxtType4_01.Text = ""
             .qtxtType4_02.Text = ""

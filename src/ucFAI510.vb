@@ -55,14 +55,14 @@ Public Class ucFAI510
             If My.Forms.frmReport.FAI510.qcboInvSet.Text <> "" Then
                 ' Items are "code - description", so the first 6 characters carry the inventory
                 ' set code.
-                .Append(Left(My.Forms.frmReport.FAI510.qcboInvSet.Text, 6))
+                .Append(Strings.Left(My.Forms.frmReport.FAI510.qcboInvSet.Text, 6))
             Else
                 ' Blanks keep later fields at fixed positions when nothing is selected.
                 .Append(Space(6))
             End If
             If My.Forms.frmReport.FAI510.qcboUpMode.Text <> "" Then
                 ' Items start with the mode digit, so this sends "1" or "2".
-                .Append(Left(My.Forms.frmReport.FAI510.qcboUpMode.Text, 1))
+                .Append(Strings.Left(My.Forms.frmReport.FAI510.qcboUpMode.Text, 1))
             Else
                 .Append(Space(1))
             End If

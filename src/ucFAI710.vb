@@ -47,7 +47,7 @@ Public Class ucFAI710
             ' Sends only the leading code letter of the list entry, such as "3" from "3 - Barcode
             ' number". An empty box still takes one space.
             If frmReport.FAI710.qcboSortSeq.Text <> "" Then
-                .Append(Left(frmReport.FAI710.qcboSortSeq.Text, 1))
+                .Append(Strings.Left(frmReport.FAI710.qcboSortSeq.Text, 1))
             Else
                 .Append(Space(1))
             End If
@@ -115,25 +115,25 @@ Public Class ucFAI710
             End If
 
             If frmReport.FAI710.qcboAdded.Text <> "" Then
-                .Append(Left(frmReport.FAI710.qcboAdded.Text, 1))
+                .Append(Strings.Left(frmReport.FAI710.qcboAdded.Text, 1))
             Else
                 .Append(Space(1))
             End If
 
             If frmReport.FAI710.qcboResolved.Text <> "" Then
-                .Append(Left(frmReport.FAI710.qcboResolved.Text, 1))
+                .Append(Strings.Left(frmReport.FAI710.qcboResolved.Text, 1))
             Else
                 .Append(Space(1))
             End If
 
             If frmReport.FAI710.qcboTransferred.Text <> "" Then
-                .Append(Left(frmReport.FAI710.qcboTransferred.Text, 1))
+                .Append(Strings.Left(frmReport.FAI710.qcboTransferred.Text, 1))
             Else
                 .Append(Space(1))
             End If
 
             If frmReport.FAI710.qcboLost.Text <> "" Then
-                .Append(Left(frmReport.FAI710.qcboLost.Text, 1))
+                .Append(Strings.Left(frmReport.FAI710.qcboLost.Text, 1))
             Else
                 .Append(Space(1))
             End If

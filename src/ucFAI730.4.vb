@@ -22,7 +22,7 @@ Partial Public Class ucFAI730
             ' An empty category writes two spaces, so its ten type codes still land at the same
             ' offsets. Left keeps at most the first two characters of the combo text.
             If CType(frmReport.FAI730.qcboCat1, ComboBox).Text <> "" Then
-                .Append(Left(CType(frmReport.FAI730.qcboCat1, ComboBox).Text, 2))
+                .Append(Strings.Left(CType(frmReport.FAI730.qcboCat1, ComboBox).Text, 2))
             Else
                 .Append(Space(2))
             End If
@@ -41,7 +41,7 @@ Partial Public Class ucFAI730
             .Append(GetFixedLengthString(CType(frmReport.FAI730.qtxtType1_09, TextBox).Text, 4, " ", True))
             .Append(GetFixedLengthString(CType(frmReport.FAI730.qtxtType1_10, TextBox).Text, 4, " ", True))
             If CType(frmReport.FAI730.qcboCat2, ComboBox).Text <> "" Then
-                .Append(Left(CType(frmReport.FAI730.qcboCat2, ComboBox).Text, 2))
+                .Append(Strings.Left(CType(frmReport.FAI730.qcboCat2, ComboBox).Text, 2))
             Else
                 .Append(Space(2))
             End If
@@ -57,7 +57,7 @@ Partial Public Class ucFAI730
             .Append(GetFixedLengthString(CType(frmReport.FAI730.qtxtType2_09, TextBox).Text, 4, " ", True))
             .Append(GetFixedLengthString(CType(frmReport.FAI730.qtxtType2_10, TextBox).Text, 4, " ", True))
             If CType(frmReport.FAI730.qcboCat3, ComboBox).Text <> "" Then
-                .Append(Left(CType(frmReport.FAI730.qcboCat3, ComboBox).Text, 2))
+                .Append(Strings.Left(CType(frmReport.FAI730.qcboCat3, ComboBox).Text, 2))
             Else
                 .Append(Space(2))
             End If
@@ -73,7 +73,7 @@ Partial Public Class ucFAI730
             .Append(GetFixedLengthString(CType(frmReport.FAI730.qtxtType3_09, TextBox).Text, 4, " ", True))
             .Append(GetFixedLengthString(CType(frmReport.FAI730.qtxtType3_10, TextBox).Text, 4, " ", True))
             If CType(frmReport.FAI730.qcboCat4, ComboBox).Text <> "" Then
-                .Append(Left(CType(frmReport.FAI730.qcboCat4, ComboBox).Text, 2))
+                .Append(Strings.Left(CType(frmReport.FAI730.qcboCat4, ComboBox).Text, 2))
             Else
                 .Append(Space(2))
             End If
@@ -89,7 +89,7 @@ Partial Public Class ucFAI730
             .Append(GetFixedLengthString(CType(frmReport.FAI730.qtxtType4_09, TextBox).Text, 4, " ", True))
             .Append(GetFixedLengthString(CType(frmReport.FAI730.qtxtType4_10, TextBox).Text, 4, " ", True))
             If CType(frmReport.FAI730.qcboCat5, ComboBox).Text <> "" Then
-                .Append(Left(CType(frmReport.FAI730.qcboCat5, ComboBox).Text, 2))
+                .Append(Strings.Left(CType(frmReport.FAI730.qcboCat5, ComboBox).Text, 2))
             Else
                 .Append(Space(2))
             End If

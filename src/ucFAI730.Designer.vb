@@ -3,68 +3,68 @@ Partial Class ucFAI730
 
     Friend WithEvents grpGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents lblReptName As System.Windows.Forms.Label
-    Friend WithEvents qtxtReportName As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qdatDispDate As QSSSystem.GUI.Controls.QSSDateTimePicker
-    Friend WithEvents qdatChangeDate As QSSSystem.GUI.Controls.QSSDateTimePicker
+    Friend WithEvents qtxtReportName As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qdatDispDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker
+    Friend WithEvents qdatChangeDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker
     Friend WithEvents lblChangeDate As System.Windows.Forms.Label
     Friend WithEvents lblDispDate As System.Windows.Forms.Label
-    Friend WithEvents qdatInvDate As QSSSystem.GUI.Controls.QSSDateTimePicker
+    Friend WithEvents qdatInvDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker
     Friend WithEvents lblFromDate As System.Windows.Forms.Label
     Friend WithEvents grpInvSets As System.Windows.Forms.GroupBox
-    Friend WithEvents qbtnInvSel As QSSSystem.GUI.Controls.QSSCommandButton
-    Friend WithEvents qtxtSet10 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet09 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet08 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet07 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet06 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet05 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet04 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet03 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet02 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtSet01 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qbtnInvSel As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents qtxtSet10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtSet01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents grpDispos As System.Windows.Forms.GroupBox
-    Friend WithEvents qbtnDispSel As QSSSystem.GUI.Controls.QSSCommandButton
-    Friend WithEvents qtxtDisp10 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp09 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp08 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp07 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp06 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp05 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp04 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp03 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp02 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtDisp01 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qbtnDispSel As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents qtxtDisp10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtDisp01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents grpType5 As System.Windows.Forms.GroupBox
     Friend WithEvents lblType5 As System.Windows.Forms.Label
-    Friend WithEvents qbtnTypeSel5 As QSSSystem.GUI.Controls.QSSCommandButton
-    Friend WithEvents qtxtType5_10 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_09 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_08 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_07 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_06 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_05 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_04 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_03 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_02 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType5_01 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qbtnTypeSel5 As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents qtxtType5_10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType5_01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents grpType1 As System.Windows.Forms.GroupBox
     Friend WithEvents lblType1 As System.Windows.Forms.Label
-    Friend WithEvents qbtnTypeSel1 As QSSSystem.GUI.Controls.QSSCommandButton
-    Friend WithEvents qtxtType1_10 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_09 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_08 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_07 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_06 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_05 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_04 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_03 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_02 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType1_01 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qbtnTypeSel1 As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents qtxtType1_10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType1_01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents grpType4 As System.Windows.Forms.GroupBox
     Friend WithEvents lblType4 As System.Windows.Forms.Label
-    Friend WithEvents qbtnTypeSel4 As QSSSystem.GUI.Controls.QSSCommandButton
-    Friend WithEvents qtxtType4_10 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType4_09 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType4_08 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents qtxtType4_07 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qbtnTypeSel4 As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents qtxtType4_10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType4_09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType4_08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType4_07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
 End Class

@@ -231,6 +231,7 @@ Partial Public Class ucFAI750
             .qtxtType3_07.Text = ""
             .qtxtType3_08.Text = ""
             .qtxtType3_09.Text = ""
+            .qtxtType3_10.Text = ""
             .qcboCat4.Text = ""
             .qtxtType4_01.Text = ""
             .qtxtType4_02.Text = ""

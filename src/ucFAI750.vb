@@ -5,29 +5,29 @@ Partial Public Class ucFAI750
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents qtxtType2_06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtType2_05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtType2_04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtType2_03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtType2_02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtType2_01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qtxtType2_06 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtType2_05 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtType2_04 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtType2_03 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtType2_02 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtType2_01 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents grpSite As System.Windows.Forms.GroupBox
-    Friend WithEvents qbtnSiteSel As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents qbtnSiteSel As QSSSystem.GUI.Controls.QSSCommandButton
     ''' <summary>
     ''' Sites, disposal codes and inventory sets use the same ten-box layout as the type groups,
     ''' each with its own selection button.
     ''' </summary>
-    Friend WithEvents qtxtSite10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSite01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qcboCat1 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents qtxtSite10 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite09 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite08 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite07 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite06 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite05 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite04 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite03 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite02 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSite01 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qcboCat1 As QSSSystem.GUI.Controls.QSSComboBox
     Friend WithEvents lblCat5 As System.Windows.Forms.Label
     Friend WithEvents lblCat4 As System.Windows.Forms.Label
     Friend WithEvents lblCat3 As System.Windows.Forms.Label
@@ -35,33 +35,33 @@ Partial Public Class ucFAI750
     Friend WithEvents lblCat1 As System.Windows.Forms.Label
     Friend WithEvents lblFromDate As System.Windows.Forms.Label
     Friend WithEvents grpInvSets As System.Windows.Forms.GroupBox
-    Friend WithEvents qbtnInvSel As TELTANORSystem.GUI.Controls.TELTANORCommandButton
-    Friend WithEvents qtxtSet10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtSet01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qdatDispDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker
+    Friend WithEvents qbtnInvSel As QSSSystem.GUI.Controls.QSSCommandButton
+    Friend WithEvents qtxtSet10 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet09 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet08 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet07 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet06 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet05 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet04 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet03 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet02 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtSet01 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qdatDispDate As QSSSystem.GUI.Controls.QSSDateTimePicker
     Friend WithEvents grpDispos As System.Windows.Forms.GroupBox
-    Friend WithEvents qbtnDispSel As TELTANORSystem.GUI.Controls.TELTANORCommandButton
-    Friend WithEvents qtxtDisp10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
-    Friend WithEvents qtxtDisp01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents qbtnDispSel As QSSSystem.GUI.Controls.QSSCommandButton
+    Friend WithEvents qtxtDisp10 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp09 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp08 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp07 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp06 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp05 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp04 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp03 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp02 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents qtxtDisp01 As QSSSystem.GUI.Controls.QSSTextBox
     Friend WithEvents lblDispDate As System.Windows.Forms.Label
-    Friend WithEvents qdatChangeDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker
-    Friend WithEvents qdatInvDate As TELTANORSystem.GUI.Controls.TELTANORDateTimePicker
+    Friend WithEvents qdatChangeDate As QSSSystem.GUI.Controls.QSSDateTimePicker
+    Friend WithEvents qdatInvDate As QSSSystem.GUI.Controls.QSSDateTimePicker
     Friend WithEvents lblChangeDate As System.Windows.Forms.Label
 
     ''' <summary>

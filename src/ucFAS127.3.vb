@@ -220,7 +220,7 @@ Partial Public Class ucFAS127
     ''' LoadDropDowns runs outside the Try, so its errors still reach the caller. Only icon failures
     ''' are swallowed.
     ''' </summary>
-    Private Sub ucFAS127_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ucFAS127_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadDropDowns()
         Try
             ' If fetching the icon throws, the line that clears the caption is skipped, so the
@@ -469,7 +469,7 @@ Partial Public Class ucFAS127
 
     Private Sub CategorySelFormReturn()
         Try
-            RemoveHandler _mfSelForm.DataReturned, AddressOf LocationSelFormReturn
+            RemoveHandler _mfSelForm.DataReturned, AddressOf CategorySelFormReturn
         Catch ex As Exception
         End Try
         LoadSelectedCategory(_mfSelForm.GetReturnArray)

@@ -197,5 +197,5 @@ Partial Public Class ucFAS127
     Friend WithEvents btnCategorySelections As System.Windows.Forms.Button
 
     Private _mfSelForm As frmMasterFileSelect
-    Private dtSort, dtOrder As DataTable
+    Private dtSort As New DataTable, dtOrder As New DataTable
 End Class
