@@ -3,8 +3,8 @@ Namespace TELTANORSystem.TELTANORNetBase
 
     Public Module CoreRoutines
 
-        ''' <summary>Cuts or pads value to length; padRight False pads on the left (numbers).</summary>
-        Public Function GetFixedLengthString(ByVal value As String, ByVal length As Integer, ByVal padChar As Char, ByVal padRight As Boolean) As String
+        ''' <summary>Cuts or pads value to length; padRight False (the default) pads on the left.</summary>
+        Public Function GetFixedLengthString(ByVal value As String, ByVal length As Integer, Optional ByVal padChar As Char = " "c, Optional ByVal padRight As Boolean = False) As String
             value = If(value, "")
             If value.Length >= length Then Return value.Substring(0, length)
             Return If(padRight, value.PadRight(length, padChar), value.PadLeft(length, padChar))
@@ -41,5 +41,16 @@ Namespace TELTANORSystem.TELTANORNetBase
         Public Sub CloseProgress()
         End Sub
     End Module
+
+End Namespace
+
+Namespace QSSSystem.QSSNetBase
+
+    ''' <summary>The same routines under the framework's older name.</summary>
+    Public Class CoreRoutines
+        Public Shared Function GetFixedLengthString(ByVal value As String, ByVal length As Integer, Optional ByVal padChar As Char = " "c, Optional ByVal padRight As Boolean = False) As String
+            Return TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(value, length, padChar, padRight)
+        End Function
+    End Class
 
 End Namespace
