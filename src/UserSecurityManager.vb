@@ -67,13 +67,14 @@ Public NotInheritable Class UserSecurityManager
         ' Add throws ArgumentException when the key is already present. The Catch swallows it, and
         ' if the CHGDIS Add fails, CHGFY is not added either.
         Try
-            ' Only CHGDIS and CHGFY are added here. Every other key must be in SecuritySettings
-            ' before its USERSEC_ class is first touched. The Dictionary indexer throws
+            ' Only CHGDIS, CHGFY and WARAPH (ucSearch) are added here. Every other key must be in
+            ' SecuritySettings before its USERSEC_ class is first touched. The Dictionary indexer throws
             ' KeyNotFoundException for a missing key, and a shared constructor that throws leaves
             ' that class unusable (TypeInitializationException) for the rest of the process.
             With SecuritySettings
                 .Add(CHGDIS, sb.ToString)
                 .Add(CHGFY, TELTANORClass.ProcessRequestForUSERSEC(CHGFY, 1, 70))
+                .Add(WARAPH, TELTANORClass.ProcessRequestForUSERSEC(WARAPH, 1, 70))
             End With
         Catch ex As Exception
         End Try

@@ -211,6 +211,7 @@ Namespace TELTANORSystem.Databases.GLDSYS
         End Property
         Public Sub FromRecord(ByVal record As String) Implements IMasterfileRetriever.FromRecord
             DiNo = Field(record, 0, 2) : DiYear = Field(record, 2, 2) : DiName = Field(record, 4, 40)
+            ReadAccountLayout(record)
         End Sub
     End Structure
 

@@ -2,7 +2,7 @@
 ' server: SignIn.Run reads the session from signin.txt in the data folder (Key=Value lines).
 Namespace TELTANORSystem.TELTANORNetBase
 
-    Public Class TELTANORClass
+    Partial Public Class TELTANORClass
         Public Shared Property UserName As String = ""
         Public Shared Property UserDiNo As String = ""
         Public Shared Property UserDiName As String = ""
