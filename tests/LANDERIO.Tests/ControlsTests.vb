@@ -91,4 +91,20 @@ Public Class ControlsTests
         picker.FindForm().Close()
     End Sub
 
+    <Fact>
+    Public Sub AccountBoxLaysTheAccountOutInItsFields()
+        Dim acct As New TELTANORAccountClassEditingControl With {.FldCount = 3}
+        For Each f In {(0, 2), (1, 3), (2, 5)}
+            acct.FldLen(f.Item1) = f.Item2
+            acct.FldDelimiter(f.Item1) = "-"
+        Next
+        acct.FldPresetAllFields = "??????????"
+        acct.Setup()
+        Assert.Equal("??-???-?????", acct.Text)
+        acct.Text = "1234567890"
+        Assert.Equal("12-345-67890", acct.FormattedText)
+        acct.Text = "12-345-67890"
+        Assert.Equal("1234567890", acct.ClipText)
+    End Sub
+
 End Class
