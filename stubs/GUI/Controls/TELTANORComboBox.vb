@@ -248,7 +248,12 @@ Namespace TELTANORSystem.GUI.Controls
             Dim table As DataTable = Nothing
             If TypeOf _source Is DataTable Then table = DirectCast(_source, DataTable).DefaultView.ToTable()
             If TypeOf _source Is DataView Then table = DirectCast(_source, DataView).ToTable()
-            If MyBase.DataSource Is Nothing Then Items.Clear()
+            If MyBase.DataSource Is Nothing Then
+                ' The items in the list now (callers may have cleared Items themselves) go on top.
+                _added.Clear()
+                _added.AddRange(Items.OfType(Of ComboItem)())
+                Items.Clear()
+            End If
             If table Is Nothing OrElse _added.Count = 0 Then
                 MyBase.DataSource = _source
             Else
