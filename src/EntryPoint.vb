@@ -6,7 +6,7 @@ Imports TELTANORSystem.Databases.GLDSYS
 ''' The program's start: sign in, connect the callbacks and the proxy, load the master files, set
 ''' up security, then run the main window.
 ''' </summary>
-Public Module EntryPoint
+Partial Public Module EntryPoint
 
     Public _mainForm As frmMain
     Public _MySocketProxy As TELTANORSocketProxy
@@ -38,6 +38,7 @@ Public Module EntryPoint
         _SCBJobMenu = New MySocketCallBack()
         _HRSCB = New MySocketCallBack()
         _MySocketProxy = New TELTANORSocketProxy(_SCB)
+        TELTANORStartup.CallBack = _SCBJobMenu
         LoadMasterFiles()
         SystemSecurityManager.InitSystemSecurity()
         Return True

@@ -10,6 +10,10 @@ Namespace TELTANORSystem.TELTANORNetBase
             Return If(padRight, value.PadRight(length, padChar), value.PadLeft(length, padChar))
         End Function
 
+        Public Function GetFixedLengthString(ByVal value As Integer, ByVal length As Integer, Optional ByVal padChar As Char = " "c, Optional ByVal padRight As Boolean = False) As String
+            Return GetFixedLengthString(value.ToString(), length, padChar, padRight)
+        End Function
+
         ''' <summary>A two-digit year as four digits: 50-99 are 19xx, 00-49 are 20xx.</summary>
         Public Function getFullYear(ByVal year As String) As String
             year = Trim(If(year, ""))
