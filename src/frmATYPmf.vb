@@ -40,6 +40,7 @@ Public Class frmATYPmf
         ' Set up icons on top of the form.
         SetupMenuIcons()
         SetupToolbar()
+        SetFormMode()
       
     End Sub
     ''' <summary>
@@ -55,6 +56,12 @@ Public Class frmATYPmf
 #Region "File Menu Subs"
 Private Sub PrintForm()
    TELTANORFormPrinter.PrintForm(Me, True, True)
+End Sub
+Private Sub tsbPrintForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+   PrintForm()
+End Sub
+Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbClose.Click, tsmClose.Click
+   Close()
 End Sub
 #End Region
 

@@ -36,6 +36,7 @@ Public Class frmBLDGmf
         ' Tooltips and images set here replace the designer values, so edit them here.
         SetupMenuIcons()
         SetupToolbar()
+        SetFormMode()
     End Sub
     ''' <summary>
     ''' Runs on every repaint and reads _referenceNode.Text, so the form must be built with the
@@ -47,6 +48,12 @@ Public Class frmBLDGmf
     End Sub
     Private Sub PrintForm()
         TELTANORFormPrinter.PrintForm(Me, True, True)
+    End Sub
+    Private Sub tsbPrintForm_Click(sender As Object, e As EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+        PrintForm()
+    End Sub
+    Private Sub tsbClose_Click(sender As Object, e As EventArgs) Handles tsbClose.Click, tsmClose.Click
+        Close()
     End Sub
     'Set icons on menu items
     Private Sub SetupMenuIcons()
@@ -135,8 +142,8 @@ Public Class frmBLDGmf
         End If
     End Sub
     ''' <summary>
-    ''' Apart from FormHolding(False), nothing in this class calls this, so until then tslMode keeps
-    ''' its designer text and _MyMode is unset.
+    ''' Runs when the form loads and again from FormHolding(False), so tslMode and _MyMode follow the
+    ''' main form's ProgMode.
     ''' </summary>
     Private Sub SetFormMode()
         Dim progTodo As Program_Modes

@@ -51,6 +51,8 @@ Public Class frmCATmf
       'Set up toolbar and menu bar tooltips
       SetupMenuIcons()
       SetupToolbar()
+      'Set form mode from the main form
+      SetFormMode()
 
    End Sub
    ''' <summary>
@@ -66,6 +68,16 @@ Public Class frmCATmf
 
    Private Sub PrintForm()
       TELTANORFormPrinter.PrintForm(Me, True, True)
+   End Sub
+
+   Private Sub tsbPrintForm_Click(sender As Object,
+                                  e As EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+      PrintForm()
+   End Sub
+
+   Private Sub tsbClose_Click(sender As Object,
+                              e As EventArgs) Handles tsbClose.Click, tsmClose.Click
+      Close()
    End Sub
 
 #Region "Icon Subroutines"

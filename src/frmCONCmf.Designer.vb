@@ -128,6 +128,7 @@ Partial Class frmCONCmf
         'tsbSave
         '
         Me.tsbSave.AccessibleRole = System.Windows.Forms.AccessibleRole.ToolBar
+        Me.tsbSave.Enabled = False
         Me.tsbSave.Image = CType(resources.GetObject("tsbSave.Image"), System.Drawing.Image)
         Me.tsbSave.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbSave.Name = "tsbSave"
@@ -137,6 +138,7 @@ Partial Class frmCONCmf
         '
         'tsbSaveClose
         '
+        Me.tsbSaveClose.Enabled = False
         Me.tsbSaveClose.Image = CType(resources.GetObject("tsbSaveClose.Image"), System.Drawing.Image)
         Me.tsbSaveClose.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbSaveClose.Name = "tsbSaveClose"
@@ -205,6 +207,7 @@ Partial Class frmCONCmf
         '
         'tsmSave
         '
+        Me.tsmSave.Enabled = False
         Me.tsmSave.Name = "tsmSave"
         Me.tsmSave.ShortcutKeys = System.Windows.Forms.Keys.F9
         Me.tsmSave.Size = New System.Drawing.Size(199, 22)
@@ -213,6 +216,7 @@ Partial Class frmCONCmf
         '
         'tsmSaveClose
         '
+        Me.tsmSaveClose.Enabled = False
         Me.tsmSaveClose.Name = "tsmSaveClose"
         Me.tsmSaveClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F9), System.Windows.Forms.Keys)
         Me.tsmSaveClose.Size = New System.Drawing.Size(199, 22)

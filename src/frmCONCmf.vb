@@ -57,12 +57,13 @@ Public Class frmCONCmf
         ' values, including the save button tooltip.
         SetupMenuIcons()
         SetupToolbar()
+        SetFormMode()
 
     End Sub
-    Private Sub frmCONCmf_ParentChanged(sender As Object, e As EventArgs) Handles MyBase.ParentChanged
+    Private Sub frmCONCmf_Paint(sender As Object, e As EventArgs) Handles Me.Paint
 
         ' This needs the two-argument constructor, because with the default one _referenceNode is
-        ' Nothing and .Text throws. The caption is rebuilt each time the form gets a new parent.
+        ' Nothing and .Text throws. The caption is rebuilt on every repaint.
         CoreRoutines.SetupFormCaption(Me, "Fixed Asset Inventory - " & _referenceNode.Text, TELTANORClass.UserDiNo & " - " & TELTANORClass.UserDiName, "TELTANOR/OASIS")
 
     End Sub
@@ -75,6 +76,12 @@ Public Class frmCONCmf
         'Call the standard form print routine which automatically puts a header and footer on the newly printed form
         TELTANORFormPrinter.PrintForm(Me, True, True)
 
+    End Sub
+    Private Sub tsbPrintForm_Click(sender As Object, e As EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+        PrintForm()
+    End Sub
+    Private Sub tsbClose_Click(sender As Object, e As EventArgs) Handles tsbClose.Click, tsmClose.Click
+        Close()
     End Sub
 #End Region
 #Region "Toolbar and Menu Setup and Processing"
@@ -187,8 +194,8 @@ Public Class frmCONCmf
 
     End Sub
     ''' <summary>
-    ''' This is private and only called when a hold is released, so the mode label and save/clear
-    ''' states are not set at load.
+    ''' Called at load and when a hold is released, so the mode label and save/clear states follow
+    ''' the main form's ProgMode.
     ''' </summary>
     Private Sub SetFormMode()
         '####################################################################################################################

@@ -41,6 +41,7 @@ Public Class frmDISPmf
         tmrRotate.Enabled = True
         SetupMenuIcons()
         SetupToolbar()
+        SetFormMode()
     End Sub
 
     Private Sub frmDISPmf_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
@@ -51,6 +52,16 @@ Public Class frmDISPmf
     Private Sub PrintForm()
 
         TELTANORFormPrinter.PrintForm(Me, True, True)
+
+    End Sub
+    Private Sub tsbPrintForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+
+        PrintForm()
+
+    End Sub
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click, tsmClose.Click
+
+        Close()
 
     End Sub
     Private Sub SetupMenuIcons()

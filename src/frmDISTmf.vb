@@ -34,6 +34,7 @@ Public Class frmDISTmf
 
         SetupMenuIcons()
         SetupToolbar()
+        SetFormMode()
     End Sub
 
     Private Sub frmDISTmf_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
@@ -44,6 +45,14 @@ Public Class frmDISTmf
 
     Private Sub PrintForm()
         TELTANORFormPrinter.PrintForm(Me, True, True)
+    End Sub
+
+    Private Sub tsbPrintForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+        PrintForm()
+    End Sub
+
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click, tsmClose.Click
+        Close()
     End Sub
 
     Private Sub SetupMenuIcons()

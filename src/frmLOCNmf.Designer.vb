@@ -131,6 +131,7 @@ Partial Class frmLOCNmf
         'tsbSave
         '
         Me.tsbSave.AccessibleRole = System.Windows.Forms.AccessibleRole.ToolBar
+        Me.tsbSave.Enabled = False
         Me.tsbSave.Image = CType(resources.GetObject("tsbSave.Image"), System.Drawing.Image)
         Me.tsbSave.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbSave.Name = "tsbSave"
@@ -140,6 +141,7 @@ Partial Class frmLOCNmf
         '
         'tsbSaveClose
         '
+        Me.tsbSaveClose.Enabled = False
         Me.tsbSaveClose.Image = CType(resources.GetObject("tsbSaveClose.Image"), System.Drawing.Image)
         Me.tsbSaveClose.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbSaveClose.Name = "tsbSaveClose"
@@ -208,6 +210,7 @@ Partial Class frmLOCNmf
         '
         'tsmSave
         '
+        Me.tsmSave.Enabled = False
         Me.tsmSave.Name = "tsmSave"
         Me.tsmSave.ShortcutKeys = System.Windows.Forms.Keys.F9
         Me.tsmSave.Size = New System.Drawing.Size(199, 22)
@@ -216,6 +219,7 @@ Partial Class frmLOCNmf
         '
         'tsmSaveClose
         '
+        Me.tsmSaveClose.Enabled = False
         Me.tsmSaveClose.Name = "tsmSaveClose"
         Me.tsmSaveClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F9), System.Windows.Forms.Keys)
         Me.tsmSaveClose.Size = New System.Drawing.Size(199, 22)

@@ -39,6 +39,7 @@ Public Class frmLOCNmf
 
     SetupMenuIcons()
     SetupToolbar()
+    SetFormMode()
   End Sub
 
   ''' <summary>
@@ -56,6 +57,14 @@ Public Class frmLOCNmf
 
   Private Sub PrintForm()
     TELTANORFormPrinter.PrintForm(Me, True, True)
+  End Sub
+
+  Private Sub tsbPrintForm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+    PrintForm()
+  End Sub
+
+  Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbClose.Click, tsmClose.Click
+    Close()
   End Sub
 
   Private Sub SetupMenuIcons()

@@ -44,6 +44,7 @@ Public Class frmODOmf
         tmrRotate.Enabled = True
         Call SetupMenuIcons()
         Call SetupToolbar()
+        Call SetFormMode()
     End Sub
     Private Sub frmODOmf_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' This runs on every repaint, so the caption follows any change to the node text or to the
@@ -53,6 +54,12 @@ Public Class frmODOmf
     End Sub
     Private Sub PrintForm()
         Call TELTANORFormPrinter.PrintForm(Me, True, True)
+    End Sub
+    Private Sub tsbPrintForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+        Call PrintForm()
+    End Sub
+    Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbClose.Click, tsmClose.Click
+        Call Close()
     End Sub
     Private Sub SetupMenuIcons()
 

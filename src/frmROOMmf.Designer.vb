@@ -125,6 +125,7 @@ Partial Class frmROOMmf
         'tsbSave
         '
         Me.tsbSave.AccessibleRole = System.Windows.Forms.AccessibleRole.ToolBar
+        Me.tsbSave.Enabled = False
         Me.tsbSave.Image = CType(resources.GetObject("tsbSave.Image"), System.Drawing.Image)
         Me.tsbSave.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbSave.Name = "tsbSave"
@@ -134,6 +135,7 @@ Partial Class frmROOMmf
         '
         'tsbSaveClose
         '
+        Me.tsbSaveClose.Enabled = False
         Me.tsbSaveClose.Image = CType(resources.GetObject("tsbSaveClose.Image"), System.Drawing.Image)
         Me.tsbSaveClose.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbSaveClose.Name = "tsbSaveClose"
@@ -202,6 +204,7 @@ Partial Class frmROOMmf
         '
         'tsmSave
         '
+        Me.tsmSave.Enabled = False
         Me.tsmSave.Name = "tsmSave"
         Me.tsmSave.ShortcutKeys = System.Windows.Forms.Keys.F9
         Me.tsmSave.Size = New System.Drawing.Size(199, 22)
@@ -210,6 +213,7 @@ Partial Class frmROOMmf
         '
         'tsmSaveClose
         '
+        Me.tsmSaveClose.Enabled = False
         Me.tsmSaveClose.Name = "tsmSaveClose"
         Me.tsmSaveClose.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F9), System.Windows.Forms.Keys)
         Me.tsmSaveClose.Size = New System.Drawing.Size(199, 22)

@@ -49,6 +49,7 @@ Public Class frmROOMmf
         tmrRotate.Enabled = True
         Call SetupMenuIcons()
         Call SetupToolbar()
+        Call SetFormMode()
 
     End Sub
 
@@ -63,6 +64,16 @@ Public Class frmROOMmf
     Private Sub PrintForm()
 
         Call TELTANORFormPrinter.PrintForm(Me, True, True)
+    End Sub
+
+    Private Sub tsbPrintForm_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbPrintForm.Click, tsmPrint.Click
+
+        Call PrintForm()
+    End Sub
+
+    Private Sub tsbClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsbClose.Click, tsmClose.Click
+
+        Call Close()
     End Sub
 
     Private Sub SetupMenuIcons()
