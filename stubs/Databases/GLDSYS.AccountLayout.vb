@@ -1,6 +1,7 @@
 ' Stand-in for the vendor framework's district record (GLDSYS DISTRICT): its account-class layout,
 ' read from district.txt after the name (from column 45): number of fields 2, account-class length
-' 2, then up to 10 fields of field id 2, length 2, delimiter 1, type 1 (A letters, N digits).
+' 2, then up to 10 fields of field id 2, length 2, delimiter 1, type 1 (A letters, N digits), then
+' (from column 115) the account title 20 and the fund field's position 1.
 Imports TELTANORSystem.TELTANORNetBase
 
 Namespace TELTANORSystem.Databases.GLDSYS
@@ -14,6 +15,9 @@ Namespace TELTANORSystem.Databases.GLDSYS
         Public AcFieldLen() As Integer
         Public AcFieldDelim() As String
         Public AcFieldType() As String
+        Public AcctTitle As String
+        ''' <summary>1-based position of the fund among the account fields.</summary>
+        Public FundLoc As Integer
 
         Public ReadOnly Property No As String
             Get
@@ -38,6 +42,8 @@ Namespace TELTANORSystem.Databases.GLDSYS
                 AcFieldDelim(i) = If(record IsNot Nothing AndAlso record.Length > pos + 4 AndAlso i < AcNoFields, record.Substring(pos + 4, 1), "")
                 AcFieldType(i) = Field(record, pos + 5, 1)
             Next
+            AcctTitle = Field(record, 114, 20)
+            FundLoc = CInt(Val(Field(record, 134, 1)))
         End Sub
     End Structure
 

@@ -168,13 +168,14 @@ End Namespace
 
 Namespace TELTANORSystem.Databases.GLDSYS
 
-    ''' <summary>fieldmaster.txt: field id 2, mnemonic 2, short name 10, name 30.</summary>
+    ''' <summary>fieldmaster.txt: field id 2, mnemonic 2, short name 10, name 30, balance-sheet flag 1 (Y/N).</summary>
     Partial Public Class M_FIELD_MASTER
         Implements IMasterfileRetriever
         Public Property FieldId As String = ""
         Public Property FieldMnemonic As String = ""
         Public Property FieldNameShort As String = ""
         Public Property FieldName As String = ""
+        Public Property BalSheet As Boolean
         Public ReadOnly Property MasterFileName As String Implements IMasterfileRetriever.MasterFileName
             Get
                 Return "fieldmaster.txt"
@@ -186,7 +187,7 @@ Namespace TELTANORSystem.Databases.GLDSYS
             End Get
         End Property
         Public Sub FromRecord(ByVal record As String) Implements IMasterfileRetriever.FromRecord
-            FieldId = Field(record, 0, 2) : FieldMnemonic = Field(record, 2, 2) : FieldNameShort = Field(record, 4, 10) : FieldName = Field(record, 14, 30)
+            FieldId = Field(record, 0, 2) : FieldMnemonic = Field(record, 2, 2) : FieldNameShort = Field(record, 4, 10) : FieldName = Field(record, 14, 30) : BalSheet = Field(record, 44, 1) = "Y"
         End Sub
     End Class
 

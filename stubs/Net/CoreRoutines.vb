@@ -3,15 +3,11 @@ Namespace TELTANORSystem.TELTANORNetBase
 
     Public Module CoreRoutines
 
-        ''' <summary>Cuts or pads value to length; padRight False (the default) pads on the left.</summary>
-        Public Function GetFixedLengthString(ByVal value As String, ByVal length As Integer, Optional ByVal padChar As Char = " "c, Optional ByVal padRight As Boolean = False) As String
-            value = If(value, "")
-            If value.Length >= length Then Return value.Substring(0, length)
-            Return If(padRight, value.PadRight(length, padChar), value.PadLeft(length, padChar))
-        End Function
-
-        Public Function GetFixedLengthString(ByVal value As Integer, ByVal length As Integer, Optional ByVal padChar As Char = " "c, Optional ByVal padRight As Boolean = False) As String
-            Return GetFixedLengthString(value.ToString(), length, padChar, padRight)
+        ''' <summary>Cuts or pads the text of value to length; padRight False (the default) pads on the left.</summary>
+        Public Function GetFixedLengthString(ByVal value As Object, ByVal length As Integer, Optional ByVal padChar As Char = " "c, Optional ByVal padRight As Boolean = False) As String
+            Dim text As String = If(value Is Nothing, "", value.ToString())
+            If text.Length >= length Then Return text.Substring(0, length)
+            Return If(padRight, text.PadRight(length, padChar), text.PadLeft(length, padChar))
         End Function
 
         ''' <summary>A two-digit year as four digits: 50-99 are 19xx, 00-49 are 20xx.</summary>
@@ -50,11 +46,9 @@ End Namespace
 
 Namespace QSSSystem.QSSNetBase
 
-    ''' <summary>The same routines under the framework's older name.</summary>
+    ''' <summary>The same routines under the framework's older name (QSSClass holds them).</summary>
     Public Class CoreRoutines
-        Public Shared Function GetFixedLengthString(ByVal value As String, ByVal length As Integer, Optional ByVal padChar As Char = " "c, Optional ByVal padRight As Boolean = False) As String
-            Return TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(value, length, padChar, padRight)
-        End Function
+        Inherits QSSClass
     End Class
 
 End Namespace

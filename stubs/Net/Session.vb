@@ -38,5 +38,9 @@ End Namespace
 Namespace QSSSystem.QSSNetBase
     Public Class QSSClass
         Inherits TELTANORSystem.TELTANORNetBase.TELTANORClass
+
+        Public Shared Function GetFixedLengthString(ByVal value As Object, ByVal length As Integer, Optional ByVal padChar As Char = " "c, Optional ByVal padRight As Boolean = False) As String
+            Return TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(value, length, padChar, padRight)
+        End Function
     End Class
 End Namespace
