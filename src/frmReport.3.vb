@@ -271,6 +271,7 @@ Partial Public Class frmReport
                 Me.Size = New Size(ucFAS500.MySize.Width + 100, ucFAS500.MySize.Height + 170)
                 SetFormTitle("Fixed Asset Clean Sweep (FAS500)")
         End Select
+        RegisterRequiredFields(Me.Controls.OfType(Of UserControl)().FirstOrDefault())
     End Sub
     ''' <summary>
     ''' Raises the window above its siblings once it is first shown.

@@ -639,6 +639,8 @@ Partial Public Class frmReport
                             EntryPoint.booServerResponse = True
                         Else
                             MsgBox("Job launched: " & Strings.Left(strInfo, 10), MsgBoxStyle.Information, "Launch Job")
+                            frmRecentJobs.RecordJob(Strings.Left(strInfo, 10), _ReportSelection)
+                            tsmRecentJobs.Enabled = True
                             DisplayMsg("Last Job " & Strings.Left(strInfo, 10))
                             _IsProcessing = False
                             EntryPoint.booServerResponse = True

@@ -27,3 +27,47 @@ Public Module TestData
     End Function
 
 End Module
+
+''' <summary>
+''' Answers the message boxes shown while it is alive (they are modal, and a test has nobody to
+''' click them): each is recorded as "caption: text" and answered with the button named.
+''' </summary>
+Public Class MessageBoxAnswerer
+    Implements IDisposable
+
+    Public ReadOnly Shown As New List(Of String)
+    Public Property Answer As String
+    Private WithEvents _timer As New Timer With {.Interval = 100}
+
+    Public Sub New(Optional ByVal answer As String = "OK")
+        Me.Answer = answer
+        _timer.Start()
+    End Sub
+
+    Private Sub _timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name <> "MessageBoxForm" OrElse Not f.Visible Then Continue For
+            Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Shown.Add(f.Text & ": " & CStr(text?.GetValue(f)))
+            Dim button As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+            If button IsNot Nothing Then button.PerformClick() Else f.Close()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Stop()
+    End Sub
+
+End Class
+
+Public Module Pump
+    ''' <summary>Lets the UI run until the condition holds or the seconds pass; the condition's last value.</summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 10) As Boolean
+        Dim until As Date = Now.AddSeconds(seconds)
+        While Not condition() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+        Return condition()
+    End Function
+End Module
