@@ -178,6 +178,10 @@ Public Class frmFASImport
     End Sub
 
 
+    Private Sub tsmSaveClose_Click(sender As Object, e As EventArgs) Handles tsmSaveClose.Click, tsbSaveClose.Click
+        If Me.Cursor <> Windows.Forms.Cursors.WaitCursor AndAlso Me.SaveData() Then Me.Close()
+    End Sub
+
     Private Sub tsbClose_Click(sender As Object, e As EventArgs) Handles tsmClose.Click, tsbClose.Click
         If Me.Cursor <> Windows.Forms.Cursors.WaitCursor Then
             Try
@@ -303,6 +307,7 @@ Public Class frmFASImport
             Case ImportMode.Format003Mode
                 Me.SaveFormat001()
         End Select
+        booSuccessfulSave = Not _BooServerError
 
         _booDataVerified = False
         _booDataSaved = True
@@ -1469,7 +1474,7 @@ Public Class frmFASImport
 
     End Sub
 
-    Private Sub tsbImportAssets_Click(sender As Object, e As EventArgs) Handles tsbImportAssets.Click
+    Private Sub tsbImportAssets_Click(sender As Object, e As EventArgs) Handles tsbImportAssets.Click, tsmImportAssets.Click
         If Me.Cursor <> Windows.Forms.Cursors.WaitCursor Then
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
             Try
@@ -1494,7 +1499,7 @@ Public Class frmFASImport
         End If
     End Sub
 
-    Private Sub tsbUpdateAssets_Click(sender As Object, e As EventArgs) Handles tsbUpdateAssets.Click
+    Private Sub tsbUpdateAssets_Click(sender As Object, e As EventArgs) Handles tsbUpdateAssets.Click, tsmUpdateAssets.Click
         If Me.Cursor <> Windows.Forms.Cursors.WaitCursor Then
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
             Try

@@ -29,6 +29,8 @@ Namespace TELTANORSystem.TELTANORNetBase
             TELTANORClass.UserYear = If(values.ContainsKey("UserYear"), values("UserYear"), "")
             TELTANORClass.UserSite = If(values.ContainsKey("UserSite"), values("UserSite"), "")
             TELTANORClass.SessionID = Guid.NewGuid().ToString("N").Substring(0, 8)
+            ' The user's folders (TELTANORPathDataQCCUser): Data for saved objects, temp for output.
+            Array.ForEach({"Data", "temp"}, Sub(d) Directory.CreateDirectory(Path.Combine(AppServer.DataFolder, d)))
             Return True
         End Function
     End Class

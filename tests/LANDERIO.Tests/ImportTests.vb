@@ -1,0 +1,231 @@
+Imports System.Reflection
+Imports TELTANORSystem.TELTANORNetBase
+
+<Collection("program")>
+Public Class ImportTests
+
+    Private _folder As String
+
+    ''' <summary>Starts the program and opens the import from the main window's tree.</summary>
+    Private Function OpenImport() As frmFASImport
+        _folder = StartProgram()
+        Info.VersionNumber = "001"
+        Dim main As frmMain = EntryPoint._mainForm
+        main.Show()
+        Application.DoEvents()
+        main.OpenNode(main.tvwOptions.Nodes.Cast(Of TreeNode).SelectMany(Function(h) h.Nodes.Cast(Of LinkNode)).First(Function(n) Trim(n.ModuleOrTaskName) = "IMPORT"))
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of frmFASImport).Last()
+    End Function
+
+    Private ReadOnly Property Info As ImportColumnManager.ImportColumnFieldsInfo
+        Get
+            Return ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo
+        End Get
+    End Property
+
+    Private Shared Function Headers(ByVal frm As frmFASImport) As String
+        Return String.Join(",", frm.grdMain.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText))
+    End Function
+
+    Private Shared Function Column(ByVal frm As frmFASImport, ByVal col As Integer) As String()
+        Return frm.grdMain.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(col).Value)).ToArray()
+    End Function
+
+    ''' <summary>Runs answer on the next modal window, once it is up.</summary>
+    Private Shared Sub OnNextDialog(ByVal answer As Action(Of Form))
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim dlg As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
+                               If dlg Is Nothing Then Return
+                               t.Dispose()
+                               answer(dlg)
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Sub Answer(ByVal result As DialogResult)
+        OnNextDialog(Sub(dlg) dlg.DialogResult = result)
+    End Sub
+
+    ''' <summary>Writes a fixed-length file (a header line, then the lines) and imports it.</summary>
+    Private Sub ImportFile(ByVal frm As frmFASImport, ParamArray lines() As String)
+        Dim file As String = Path.Combine(_folder, "upload.txt")
+        IO.File.WriteAllLines(file, {"HEADER LINE"}.Concat(lines))
+        frm.grdMain.ImportFileLocation = file
+        frm.tsbBulkImport.PerformClick()
+    End Sub
+
+    ''' <summary>Opens Configure Import, runs the steps on it, and saves.</summary>
+    Private Shared Sub Configure(ByVal frm As frmFASImport, ByVal steps As Action(Of frmConfigureFASImport))
+        OnNextDialog(Sub(dlg)
+                         Dim c = CType(dlg, frmConfigureFASImport)
+                         steps(c)
+                         c.btnSave.PerformClick()
+                     End Sub)
+        frm.tsmConfigureSearch.PerformClick()
+    End Sub
+
+    Private Shared Sub Pick(ByVal list As ListBox, ByVal shortName As String)
+        list.SelectedIndex = list.Items.Cast(Of String).ToList().FindIndex(Function(s) s.StartsWith(shortName & " "))
+    End Sub
+
+    Private Function Store() As String()
+        Return IO.File.ReadAllLines(Path.Combine(_folder, "assets.txt"))
+    End Function
+
+    Private Shared Function Asset(ByVal tag As String, ByVal site As String, ByVal desc As String, ByVal catg As String, ByVal cost As String) As String
+        Return tag.PadRight(8) & Space(10) & site & desc.PadRight(30) & catg & cost.PadLeft(9)
+    End Function
+
+    <Fact>
+    Public Sub OpeningTheImportShowsTheCatalogueColumnsOfVersion001()
+        Dim frm = OpenImport()
+        Assert.Equal("Status,TAG,ASSET,SITE,DESC,CATG,COST", Headers(frm))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ImportVerifyAndSaveAddTheGoodAssets()
+        Dim frm = OpenImport()
+        ImportFile(frm, Asset("T100", "0001", "OVERHEAD PROJECTOR", "0300", "1500"),
+                   Asset("T101", "0002", "SMART BOARD", "0300", "12A5"),
+                   Asset("T102", "0001", "GRAND PIANO", "0900", "9000"),
+                   Asset("T103", "0004", "BAND UNIFORMS", "0300", "3200"))
+        Assert.Equal({"T100", "T101", "T102", "T103"}, Column(frm, 1))
+        Answer(DialogResult.Yes)     ' errors: allow a save of the good lines
+        frm.tsbVerify.PerformClick()
+        Assert.Equal({"Verified", "Cost must be numeric", "Category 0900 not found", "Verified"}, Column(frm, 0))
+        frm.tsbSave.PerformClick()
+        Assert.Equal({"Added", "Cost must be numeric", "Category 0900 not found", "Added"}, Column(frm, 0))
+        Assert.Equal({"0000001004", "", "", "0000001005"}, Column(frm, 2))
+        Assert.Contains("01T100    00000010040001OVERHEAD PROJECTOR            0300000001500" & Space(23) & "00000", Store())
+        Assert.Contains("01T103    00000010050004BAND UNIFORMS                 0300000003200" & Space(23) & "00000", Store())
+        Assert.Equal(5, Store().Length)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UpdateAndDeleteAssetsChangeTheStore()
+        Dim frm = OpenImport()
+        frm.tsmUpdateAssets.PerformClick()
+        Assert.Equal("Status,ASSET", Headers(frm))
+        Configure(frm, Sub(c)
+                           For Each f In {"DESC", "COST"}
+                               Pick(c.lstUnused, f)
+                               c.btnInclude.PerformClick()
+                           Next
+                       End Sub)
+        Assert.Equal("Status,ASSET,DESC,COST", Headers(frm))
+        ImportFile(frm, "0000001001" & "MICROSCOPE, BINOCULAR".PadRight(30) & "2750".PadLeft(9), "0000009999" & "NOTHING".PadRight(30) & "1".PadLeft(9))
+        frm.tsbSave.PerformClick()
+        Assert.Equal({"Updated", "Asset 9999 not found"}, Column(frm, 0))
+        Assert.Equal("01T000000100000010010001MICROSCOPE, BINOCULAR         030000000275020190815MS-44821", Store()(0))
+        frm.tsmImportAssets.PerformClick()
+        Assert.Equal("Status,TAG,ASSET,SITE,DESC,CATG,COST", Headers(frm))
+
+        frm.tsmDeleteAssets.PerformClick()
+        Assert.Equal("Status,ASSET", Headers(frm))
+        ImportFile(frm, "0000001002")
+        frm.tsmSaveClose.PerformClick()
+        Assert.True(frm.IsDisposed)
+        Assert.DoesNotContain(Store(), Function(s) s.Contains("0000001002"))
+        Assert.Equal(2, Store().Length)
+    End Sub
+
+    <Fact>
+    Public Sub ConfigureImportExcludesAndMovesFieldsAndKeepsTheLayout()
+        Dim frm = OpenImport()
+        Configure(frm, Sub(c)
+                           For Each f In {"SERIAL", "QTY"}
+                               Pick(c.lstUnused, f)
+                               c.btnInclude.PerformClick()
+                           Next
+                           Pick(c.lstImported, "SERIAL")
+                           c.btnExclude.PerformClick()
+                           Pick(c.lstImported, "QTY")
+                           c.btnUp.PerformClick()
+                       End Sub)
+        Const layout As String = "Status,TAG,ASSET,SITE,DESC,CATG,QTY,COST"
+        Assert.Equal(layout, Headers(frm))
+        frm.Close()
+        ' A restart reads the catalogue again and merges the saved layout.
+        EntryPoint.StartUp()
+        Info.VersionNumber = "001"
+        Using again As New frmFASImport()
+            again.Show()
+            Assert.Equal(layout, Headers(again))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpOutputPrintAndClosingWithUnsavedDataSaves()
+        Dim frm = OpenImport()
+        Dim before = Directory.GetFiles(_folder, "*", SearchOption.AllDirectories)
+        frm.tsmHelpFixedAsset.PerformClick()
+        Dim written = Directory.GetFiles(_folder, "*", SearchOption.AllDirectories).Except(before)
+        Assert.Contains(written, Function(f) IO.File.ReadAllText(f).Contains("IMPORT NEW FIXED ASSETS - VERSION 001"))
+
+        ImportFile(frm, Asset("T200", "0003", "COPIER", "0300", "4100"))
+        frm.tsbGridOutput.PerformClick()
+        Assert.Equal({"Status" & vbTab & "TAG" & vbTab & "ASSET" & vbTab & "SITE" & vbTab & "DESC" & vbTab & "CATG" & vbTab & "COST", vbTab & "T200" & vbTab & vbTab & "0003" & vbTab & "COPIER" & vbTab & "0300" & vbTab & "4100"},
+                     IO.File.ReadAllLines(Path.Combine(_folder, "temp", "grdMain.txt")))
+        before = Directory.GetFiles(_folder, "*", SearchOption.AllDirectories)
+        frm.tsbPrintForm.PerformClick()
+        Assert.NotEmpty(Directory.GetFiles(_folder, "*", SearchOption.AllDirectories).Except(before))
+
+        Answer(DialogResult.OK)      ' no errors during validation
+        frm.tsbVerify.PerformClick()
+        Answer(DialogResult.Yes)     ' save before closing?
+        frm.tsbClose.PerformClick()
+        Assert.True(frm.IsDisposed)
+        Assert.Contains(Store(), Function(s) s.StartsWith("01T200    0000001004"))
+    End Sub
+
+    <Fact>
+    Public Sub RecordsAreBuiltInVersionOrderAtTheFieldLengths()
+        Dim frm = OpenImport()
+        Info.EnableDisableField("006", True)
+        Invoke(frm, "LoadMetadata")
+        Dim row As Integer = frm.grdMain.AddRow()
+        For Each cell In {"095=T9", "002=", "001=1", "003=DESK", "004=0300", "005=42", "006=2024-01-15"}
+            frm.grdMain(cell.Split("="c)(0), row).Value = cell.Split("="c)(1)
+        Next
+        ' Zero-filled numbers and site/asset (blank: zeros), padded text, CCYYMMDD dates; fields not
+        ' carried keep their width: spaces for text, zeros for numbers.
+        Assert.Equal("T9      " & "0000000000" & "0001" & "DESK".PadRight(30) & "0300" & "000000042" & "20240115" & Space(15) & "00000",
+                     Invoke(frm, "BuildRecordForServer", row, "001"))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RepliesGiveErrorEntriesOrTheSuccessAndAssetNumber()
+        Dim frm = OpenImport()
+        Dim entry = Function(text As String) ("005ERR   " & text).PadRight(50)
+        Dim reply = Function(info As String)
+                        Dim mh As New TELTANORSocketProxy.MessageHeaderNET With {.strCmd = "02", .strOption = "01", .strStatus = "02", .strRec_Size = info.Length.ToString("00000"), .strNum_Recs = "00001"}
+                        Invoke(frm, "ProcessCallServerForRecords", Nothing, mh, info, TELTANORSocketProxy.ServerRequestStatus.DataTransmission)
+                        Return CType(GetType(frmFASImport).GetField("ErrorMessages", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), ImportColumnManager.ImportColumnErrorMessage())
+                    End Function
+        GetType(frmFASImport).GetField("ErrorMessages", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, New ImportColumnManager.ImportColumnErrorMessage(0) {})
+        SetField(frm, "_BooServerVerify", True)
+        Dim header As String = "03000007   0000001234    050 "
+        reply(header & entry("Cost must be numeric") & entry("Quantity must be numeric"))
+        Dim msgs = reply(header)
+        Assert.Equal({"00007|Cost must be numeric|True", "00007|Quantity must be numeric|True", "00007|Verified|False"},
+                     msgs.Skip(1).Select(Function(m) m.TransactionNumber & "|" & Trim(m.EditText) & "|" & m.ErrorGiven))
+        SetField(frm, "_BooServerVerify", False)
+        Dim added = reply(header).Last()
+        Assert.Equal("Added|0000001234", added.EditText & "|" & added.AssetNumber)
+        frm.Close()
+    End Sub
+
+    Private Shared Function Invoke(ByVal frm As frmFASImport, ByVal name As String, ParamArray args() As Object) As Object
+        Return GetType(frmFASImport).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, args)
+    End Function
+
+    Private Shared Sub SetField(ByVal frm As frmFASImport, ByVal name As String, ByVal value As Object)
+        GetType(frmFASImport).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, value)
+    End Sub
+
+End Class
