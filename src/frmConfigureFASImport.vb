@@ -30,7 +30,7 @@ Public Class frmConfigureFASImport
         MaximizeBox = False
         MinimizeBox = False
         StartPosition = FormStartPosition.CenterParent
-        Controls.Add(New Label With {.Text = "Fields imported, in file order:", .Location = New Point(12, 10), .AutoSize = True})
+        Controls.Add(New Label With {.Text = "Fields imported, in file order (* required):", .Location = New Point(12, 10), .AutoSize = True})
         Controls.Add(New Label With {.Text = "Fields not imported:", .Location = New Point(372, 10), .AutoSize = True})
         lstImported = New ListBox With {.Name = "lstImported", .Location = New Point(12, 30), .Size = New Size(250, 250), .Font = New Font("Courier New", 9.0!)}
         lstUnused = New ListBox With {.Name = "lstUnused", .Location = New Point(372, 30), .Size = New Size(236, 250), .Font = New Font("Courier New", 9.0!)}

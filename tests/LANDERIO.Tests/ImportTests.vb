@@ -14,7 +14,7 @@ Public Class ImportTests
         main.Show()
         Application.DoEvents()
         main.OpenNode(main.tvwOptions.Nodes.Cast(Of TreeNode).SelectMany(Function(h) h.Nodes.Cast(Of LinkNode)).First(Function(n) Trim(n.ModuleOrTaskName) = "IMPORT"))
-        Application.DoEvents()
+        main.Close()
         Return Application.OpenForms.OfType(Of frmFASImport).Last()
     End Function
 
