@@ -50,6 +50,7 @@ Public Module EntryPoint
         _FASSETRoomDictionary = RetrieveMasterFile(Of M_ROOM)()
         _FASSETInvSetDictionary = RetrieveMasterFile(Of M_INV_SET)()
         _FASSETDispReasonDictionary = RetrieveMasterFile(Of DISP_REASON)()
+        _FASSETAssetTypeDictionary = RetrieveMasterFile(Of ASSET_TYPE)()
         _FieldMasterDictionary = RetrieveMasterFile(Of M_FIELD_MASTER)()
         _SortDictionary = _FieldMasterDictionary
         _GLDSYSDistrictDictionary = RetrieveMasterFile(Of DISTRICT)()

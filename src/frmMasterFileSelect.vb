@@ -235,7 +235,7 @@ Public Class frmMasterFileSelect
             intCtr += 1
         Next
 
-        comparer = New MasterFileDescComparer
+        comparer = New MasterFileDescComparer With {.MasterFileID = MasterFileID}
         Array.Sort(strArray, comparer)
         booSortByCode = False
         If booSortByDesc = True Then
@@ -291,6 +291,10 @@ Public Class frmMasterFileSelect
 
     Private Sub qbtnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qbttnRemove.Click
         DoRemove()
+    End Sub
+
+    Private Sub BoxGotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles qlstbx0.GotFocus, qlstbx1.GotFocus, qlstbx2.GotFocus, qlstbx3.GotFocus, qlstbx4.GotFocus, qlstbx5.GotFocus, qlstbx6.GotFocus, qlstbx7.GotFocus, qlstbx8.GotFocus, qlstbx9.GotFocus, qlstbx10.GotFocus, qlstbx11.GotFocus, qlstbx12.GotFocus, qlstbx13.GotFocus, qlstbx14.GotFocus, qlstbx15.GotFocus, qlstbx16.GotFocus, qlstbx17.GotFocus, qlstbx18.GotFocus, qlstbx19.GotFocus
+        _CurrentTextBox = CInt(Mid(CType(sender, ListBox).Name, 7))
     End Sub
 
     ''' <summary>
@@ -537,7 +541,7 @@ Public Class frmMasterFileSelect
         DoReturn()
     End Sub
 
-    Private Sub CancelCloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpBttnCancel.Click
+    Private Sub CancelCloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpMnItmClose.Click
         DoClose()
     End Sub
 
@@ -545,7 +549,7 @@ Public Class frmMasterFileSelect
         DoReturn()
     End Sub
 
-    Private Sub mnuClearScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpMnItmClose.Click
+    Private Sub mnuClearScreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpMnItmClear.Click
         ClearBoxes()
     End Sub
 
@@ -565,14 +569,22 @@ Public Class frmMasterFileSelect
         DoPrint()
     End Sub
 
+    Private Sub SortByCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlStrpBttnSortByAlpha.Click, tlStrpMnItmSortByAlpha.Click
+        SortByAlpha()
+    End Sub
+
+    Private Sub SortByDesc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSortbyDesc.Click, ToolStripMenuItem1.Click
+        SortByDesc()
+    End Sub
+
     Public Class MasterFileDescComparer
         Implements IComparer
+        Public MasterFileID As String
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
             Dim startpoint As Integer = 0
-            ' MasterFileID is read through the My.Forms default instance of this form rather than
-            ' passed in. Any value not listed leaves the start point at 0, and the whole text is
-            ' compared.
-            Select Case My.Forms.frmMasterFileSelect.MasterFileID
+            ' MasterFileID is the sorting form's. Any value not listed leaves the start point at 0,
+            ' and the whole text is compared.
+            Select Case MasterFileID
                 Case "location"
                     startpoint = 7
                 Case "asdf"

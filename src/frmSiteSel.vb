@@ -1,7 +1,7 @@
 Imports TELTANORSystem.TELTANORNetBase.TELTANORGlobal
 Imports TELTANORSystem.TELTANORNetBase
 Imports TELTANORSystem.GUI.Controls
-Imports qsssystem.ConstantsAndStructures.TELTANOREnumerations
+Imports TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations
 Imports TELTANORSystem.Databases
 Imports TELTANORSystem.Databases.FASSET
 
@@ -216,7 +216,7 @@ Public Class frmSiteSel
                 Dim kvp As KeyValuePair(Of String, IMasterfileRetriever)
                 For Each kvp In _FASSETSiteDictionary
                     fi = kvp.Value
-                    _Sites.Add(fi.No, fi.Name)
+                    If fi.DiNo = TELTANORClass.UserDiNo Then _Sites.Add(fi.No, fi.Name)
                 Next
             End If
         End If

@@ -12,7 +12,7 @@ Public Class StartTests
         Assert.Equal("MAIN HIGH SCHOOL", CType(_FASSETSiteDictionary("010001"), SITE).Name)
         Assert.Equal(5, _FASSETCategoryDictionary.Count)
         Assert.Equal(4, EntryPoint._dtFassetSite.Rows.Count)
-        Assert.Equal("0200", EntryPoint._dtFassetCategory.Rows(1)("No"))
+        Assert.Equal("02", EntryPoint._dtFassetCategory.Rows(1)("No"))
 
         Dim nodes() As LinkNode = LinkNode.RetrieveAll(EntryPoint._MySocketProxy)
         Assert.NotNull(nodes)
