@@ -77,11 +77,15 @@ Friend MustInherit Class frmCodeSel
     End Property
 
     Friend Function GetReturnArray() As String()
-        Return Enumerable.Range(0, 10).Select(Function(i) Strings.Left(Box(i).Text, _Width)).ToArray()
+        Return Texts().Select(Function(t) Strings.Left(t, _Width)).ToArray()
     End Function
 
     Private Function Box(ByVal i As Integer) As TELTANORTextBox
         Return CType(Controls("qtxtData" & i), TELTANORTextBox)
+    End Function
+
+    Private Function Texts() As String()
+        Return Enumerable.Range(0, 10).Select(Function(i) Box(i).Text).ToArray()
     End Function
 
     Private Sub frmCodeSel_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
@@ -98,7 +102,7 @@ Friend MustInherit Class frmCodeSel
     Private Sub frmCodeSel_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
         ClearBoxes()
         For i As Integer = 0 To 9
-            Dim code As String = Trim(If(_Data IsNot Nothing AndAlso i < _Data.Length, _Data(i), ""))
+            Dim code As String = Trim(_Data(i))
             If _Codes.ContainsKey(code) Then Box(i).Text = code & " - " & _Codes(code)
         Next
         ReorderBoxes()
@@ -110,10 +114,10 @@ Friend MustInherit Class frmCodeSel
     End Sub
 
     Private Sub ReorderBoxes()
-        Dim texts As List(Of String) = Enumerable.Range(0, 10).Select(Function(i) Box(i).Text).Where(Function(t) t <> "").OrderBy(Function(t) t, StringComparer.Ordinal).ToList()
+        Dim chosen As List(Of String) = Texts().Where(Function(t) t <> "").OrderBy(Function(t) t, StringComparer.Ordinal).ToList()
         ClearBoxes()
-        For i As Integer = 0 To texts.Count - 1
-            Box(i).Text = texts(i)
+        For i As Integer = 0 To chosen.Count - 1
+            Box(i).Text = chosen(i)
         Next
     End Sub
 
@@ -126,10 +130,8 @@ Friend MustInherit Class frmCodeSel
 
     Private Sub DoAdd()
         Dim entry As String = CStr(lstData.SelectedItem)
-        Dim open As Integer = Enumerable.Range(0, 10).Concat({-1}).First(Function(i) i = -1 OrElse Box(i).Text = "")
-        If entry IsNot Nothing AndAlso open <> -1 AndAlso Not Enumerable.Range(0, 10).Any(Function(i) Box(i).Text = entry) Then
-            Box(open).Text = entry
-        End If
+        Dim open As Integer = Array.IndexOf(Texts(), "")
+        If entry IsNot Nothing AndAlso open <> -1 AndAlso Not Texts().Contains(entry) Then Box(open).Text = entry
         ReorderBoxes()
         lstData.Focus()
     End Sub
