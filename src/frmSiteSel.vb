@@ -1,7 +1,7 @@
 Imports TELTANORSystem.TELTANORNetBase.TELTANORGlobal
 Imports TELTANORSystem.TELTANORNetBase
 Imports TELTANORSystem.GUI.Controls
-Imports qsssystem.ConstantsAndStructures.TELTANOREnumerations
+Imports TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations
 Imports TELTANORSystem.Databases
 Imports TELTANORSystem.Databases.FASSET
 

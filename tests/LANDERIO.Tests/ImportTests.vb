@@ -75,7 +75,7 @@ Public Class ImportTests
     End Function
 
     Private Shared Function Asset(ByVal tag As String, ByVal site As String, ByVal desc As String, ByVal catg As String, ByVal cost As String) As String
-        Return tag.PadRight(8) & Space(10) & site & desc.PadRight(30) & catg & cost.PadLeft(9)
+        Return tag.PadRight(8) & Space(10) & site & desc.PadRight(30) & catg.PadRight(4) & cost.PadLeft(9)
     End Function
 
     <Fact>
@@ -88,19 +88,19 @@ Public Class ImportTests
     <Fact>
     Public Sub ImportVerifyAndSaveAddTheGoodAssets()
         Dim frm = OpenImport()
-        ImportFile(frm, Asset("T100", "0001", "OVERHEAD PROJECTOR", "0300", "1500"),
-                   Asset("T101", "0002", "SMART BOARD", "0300", "12A5"),
-                   Asset("T102", "0001", "GRAND PIANO", "0900", "9000"),
-                   Asset("T103", "0004", "BAND UNIFORMS", "0300", "3200"))
+        ImportFile(frm, Asset("T100", "0001", "OVERHEAD PROJECTOR", "03", "1500"),
+                   Asset("T101", "0002", "SMART BOARD", "03", "12A5"),
+                   Asset("T102", "0001", "GRAND PIANO", "09", "9000"),
+                   Asset("T103", "0004", "BAND UNIFORMS", "03", "3200"))
         Assert.Equal({"T100", "T101", "T102", "T103"}, Column(frm, 1))
         Answer(DialogResult.Yes)     ' errors: allow a save of the good lines
         frm.tsbVerify.PerformClick()
-        Assert.Equal({"Verified", "Cost must be numeric", "Category 0900 not found", "Verified"}, Column(frm, 0))
+        Assert.Equal({"Verified", "Cost must be numeric", "Category 09 not found", "Verified"}, Column(frm, 0))
         frm.tsbSave.PerformClick()
-        Assert.Equal({"Added", "Cost must be numeric", "Category 0900 not found", "Added"}, Column(frm, 0))
+        Assert.Equal({"Added", "Cost must be numeric", "Category 09 not found", "Added"}, Column(frm, 0))
         Assert.Equal({"0000001004", "", "", "0000001005"}, Column(frm, 2))
-        Assert.Contains("01T100    00000010040001OVERHEAD PROJECTOR            0300000001500" & Space(23) & "00000", Store())
-        Assert.Contains("01T103    00000010050004BAND UNIFORMS                 0300000003200" & Space(23) & "00000", Store())
+        Assert.Contains("01T100    00000010040001OVERHEAD PROJECTOR            03  000001500" & Space(23) & "00000", Store())
+        Assert.Contains("01T103    00000010050004BAND UNIFORMS                 03  000003200" & Space(23) & "00000", Store())
         Assert.Equal(5, Store().Length)
         frm.Close()
     End Sub
@@ -120,7 +120,7 @@ Public Class ImportTests
         ImportFile(frm, "0000001001" & "MICROSCOPE, BINOCULAR".PadRight(30) & "2750".PadLeft(9), "0000009999" & "NOTHING".PadRight(30) & "1".PadLeft(9))
         frm.tsbSave.PerformClick()
         Assert.Equal({"Updated", "Asset 9999 not found"}, Column(frm, 0))
-        Assert.Equal("01T000000100000010010001MICROSCOPE, BINOCULAR         030000000275020190815MS-44821", Store()(0))
+        Assert.Equal("01T000000100000010010001MICROSCOPE, BINOCULAR         03  00000275020190815MS-44821", Store()(0))
         frm.tsmImportAssets.PerformClick()
         Assert.Equal("Status,TAG,ASSET,SITE,DESC,CATG,COST", Headers(frm))
 
@@ -167,9 +167,9 @@ Public Class ImportTests
         help.Close()
         Dim before = Directory.GetFiles(_folder, "*", SearchOption.AllDirectories)
 
-        ImportFile(frm, Asset("T200", "0003", "COPIER", "0300", "4100"))
+        ImportFile(frm, Asset("T200", "0003", "COPIER", "03", "4100"))
         frm.tsbGridOutput.PerformClick()
-        Assert.Equal({"Status" & vbTab & "TAG" & vbTab & "ASSET" & vbTab & "SITE" & vbTab & "DESC" & vbTab & "CATG" & vbTab & "COST", vbTab & "T200" & vbTab & vbTab & "0003" & vbTab & "COPIER" & vbTab & "0300" & vbTab & "4100"},
+        Assert.Equal({"Status" & vbTab & "TAG" & vbTab & "ASSET" & vbTab & "SITE" & vbTab & "DESC" & vbTab & "CATG" & vbTab & "COST", vbTab & "T200" & vbTab & vbTab & "0003" & vbTab & "COPIER" & vbTab & "03" & vbTab & "4100"},
                      IO.File.ReadAllLines(Path.Combine(_folder, "temp", "grdMain.txt")))
         before = Directory.GetFiles(_folder, "*", SearchOption.AllDirectories)
         frm.Show()
