@@ -37,14 +37,6 @@ Partial Public Module modGlobal
         Return theDate.ToString("MMddyy")
     End Function
 
-    Public Function getMMDDYYYYDateFromDate(ByVal theDate As Date) As String
-        Return theDate.ToString("MMddyyyy")
-    End Function
-
-    Public Function getDateFromCCYYMMDDString(ByVal ccyymmdd As String) As Date
-        Return Date.ParseExact(ccyymmdd, "yyyyMMdd", Globalization.CultureInfo.InvariantCulture)
-    End Function
-
     ''' <summary>value padded on the left with zeros to size (never cut).</summary>
     Public Function ZeroPad(ByVal value As String, ByVal size As Integer) As String
         Return If(value, "").PadLeft(size, "0"c)

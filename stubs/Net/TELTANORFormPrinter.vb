@@ -15,7 +15,8 @@ Namespace TELTANORSystem.TELTANORNetBase
         ''' </summary>
         Public Shared Sub PrintForm(ByVal form As Form, ByVal printCopy As Boolean, ByVal asOnScreen As Boolean)
             Const band As Integer = 24
-            Dim area As Rectangle = form.RectangleToScreen(form.ClientRectangle)
+            ' Only the part of the form that is on the screen can be copied.
+            Dim area As Rectangle = Rectangle.Intersect(form.RectangleToScreen(form.ClientRectangle), Screen.PrimaryScreen.Bounds)
             Using shot As New Bitmap(Math.Max(area.Width, 1), Math.Max(area.Height, 1))
                 ' Mono's DrawToBitmap leaves out the child controls, so the page is taken from the
                 ' screen, once a menu that was just clicked has closed and the form is repainted.
