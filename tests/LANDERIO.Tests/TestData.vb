@@ -26,6 +26,44 @@ Public Module TestData
         Return folder
     End Function
 
+    Private _folder As String
+
+    ''' <summary>Starts the program and opens a report from the main window's tree, as a user does.</summary>
+    Public Function OpenReport(ByVal reportId As String) As frmReport
+        _folder = StartProgram()
+        Dim main As frmMain = EntryPoint._mainForm
+        main.Show()
+        Application.DoEvents()
+        main.OpenNode(main.tvwOptions.Nodes.Cast(Of TreeNode).SelectMany(Function(h) h.Nodes.Cast(Of LinkNode)).First(Function(n) Trim(n.ModuleOrTaskName) = reportId))
+        Application.DoEvents()
+        Return EntryPoint._ReportForm
+    End Function
+
+    ''' <summary>The jobs in the stand-in's job log of the last program started.</summary>
+    Public Function JobLog() As String()
+        Dim file As String = Path.Combine(_folder, "joblog.txt")
+        Return If(IO.File.Exists(file), IO.File.ReadAllLines(file), New String() {})
+    End Function
+
+    ''' <summary>The message of a job-log line: from the program id on (offsets as in the Send).</summary>
+    Public Function JobMessage(ByVal logLine As String) As String
+        Return logLine.Substring(69)
+    End Function
+
+    ''' <summary>Submits from the toolbar, answering the message boxes; what they said.</summary>
+    Public Function SubmitReport(ByVal form As frmReport) As List(Of String)
+        Using boxes As New MessageBoxAnswerer()
+            form.tlStrpBttnSubmit.PerformClick()
+            Return boxes.Shown
+        End Using
+    End Function
+
+    Public Sub CloseAllForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+    End Sub
+
 End Module
 
 ''' <summary>
