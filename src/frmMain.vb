@@ -54,6 +54,7 @@ Public Class frmMain
             End If
         Next
         tvwOptions.ExpandAll()
+        If tvwOptions.Nodes.Count > 0 Then tvwOptions.SelectedNode = tvwOptions.Nodes(0)
         DisplayStatus("")
     End Sub
 
