@@ -107,7 +107,7 @@ Partial Public Class ucSearch
         FormatNumericFields()
 
         'ensure district selected is valid if not empty or 00
-        If Trim(CurrDist) <> "" AndAlso CurrDist <> "00" AndAlso Trim(CurrFY) <> "" AndAlso GetGLDSYSDistrictObject(TELTANORNetBase.CoreRoutines.GetFixedLengthString(CurrDist, 3, "0"c, False), getFullYear(CurrFY)) Is Nothing Then
+        If Trim(CurrDist) <> "" AndAlso CurrDist <> "00" AndAlso Trim(CurrFY) <> "" AndAlso GetGLDSYSDistrictObject(TELTANORNetBase.CoreRoutines.GetFixedLengthString(CurrDist, 2, "0"c, False), Strings.Right(CurrFY, 2)) Is Nothing Then
             DisplayStatusInMainForm("The selected Dist/FY information is not available")
             Return False
         End If
@@ -194,9 +194,9 @@ Partial Public Class ucSearch
             'populate dist dropdown with duplicates removed
             .Items.Clear()
             .AddItem("", "")
-            For Each kvp As KeyValuePair(Of String, GlobalServerCalls.GLDSYSDistrict) In _GLDSYSDistrictDictionary
-                If UserSecurityManager.IsDistrictAllowed(kvp.Value.DistNo) Then
-                    distNo = kvp.Value.Value.No
+            For Each kvp As KeyValuePair(Of String, IMasterfileRetriever) In _GLDSYSDistrictDictionary
+                If UserSecurityManager.IsDistrictAllowed(CType(kvp.Value, Databases.GLDSYS.DISTRICT).No) Then
+                    distNo = CType(kvp.Value, Databases.GLDSYS.DISTRICT).No
 
                     If Not .Items.Contains(distNo) Then
                         .AddItem(distNo, distNo)

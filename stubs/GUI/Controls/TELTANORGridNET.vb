@@ -1,7 +1,7 @@
 ' Stand-in for the vendor framework's grid: a DataGridView with the settings that the designers
 ' write; GridFont, HeaderFont, RowHeight and Editable set the cells' font, the header font, the
-' row height and whether cells can be edited. (The import calls are written with the import, in
-' another part of this class.)
+' row height and whether cells can be edited; GetCurrentRow gives the current row's index. (The
+' import calls are written with the import, in another part of this class.)
 Namespace TELTANORSystem.GUI.Controls
 
     Partial Public Class TELTANORGridNET
@@ -64,6 +64,11 @@ Namespace TELTANORSystem.GUI.Controls
                 Me.ReadOnly = Not value
             End Set
         End Property
+
+        ''' <summary>The index of the current row, or -1 when there is none.</summary>
+        Public Function GetCurrentRow() As Integer
+            Return If(CurrentRow Is Nothing, -1, CurrentRow.Index)
+        End Function
     End Class
 
 End Namespace
