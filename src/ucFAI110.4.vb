@@ -112,9 +112,8 @@ Partial Public Class ucFAI110
             .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(CType(frmReport.FAI110.qtxtLocal, Control).Text, 8, " "c, True))
             .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(CType(frmReport.FAI110.qtxtState, Control).Text, 8, " "c, True))
             .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(CType(frmReport.FAI110.qtxtFederal, Control).Text, 8, " "c, True))
-            ' The date control's text is packed in 6 characters at offset 464, so its display
-            ' format decides what lands in this field.
-            .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(CType(frmReport.FAI110.qdatInvDate, Control).Text, 6, " "c, True))
+            ' The inventory date goes in as MMddyy at offset 464, six blanks when none is shown.
+            .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(If(isZeroDate(frmReport.FAI110.qdatInvDate.DateOnScreen), "", Format(frmReport.FAI110.qdatInvDate.DateOnScreen, "MMddyy")), 6, " "c, True))
             ' Cost from and cost to are 14 characters each, at offsets 470 and 484.
             .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(CType(frmReport.FAI110.qtxtCostRangeFrom, Control).Text, 14, " "c, True))
             .Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(CType(frmReport.FAI110.qtxtCostRangeTo, Control).Text, 14, " "c, True))

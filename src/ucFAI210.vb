@@ -60,7 +60,7 @@ Public Class ucFAI210
 #Region "Private Method"
     ''' <summary>
     ''' Reads the controls of frmReport.FAI210, not of this instance. Field widths are fixed: title
-    ''' 30, each file and the group 8, inventory set 6, mode 1, giving 109 characters in all.
+    ''' 30, each file and the group 8, inventory set 6, mode 1, giving 125 characters in all.
     ''' </summary>
     Private Function GetData() As String
         Dim strData As New StringBuilder(2000)
@@ -74,6 +74,8 @@ Public Class ucFAI210
             .Append(GetFixedLengthString(frmReport.FAI210.qtxtFile6.Text, 8, " "c, True))
             .Append(GetFixedLengthString(frmReport.FAI210.qtxtFile7.Text, 8, " "c, True))
             .Append(GetFixedLengthString(frmReport.FAI210.qtxtFile8.Text, 8, " "c, True))
+            .Append(GetFixedLengthString(frmReport.FAI210.qtxtFile9.Text, 8, " "c, True))
+            .Append(GetFixedLengthString(frmReport.FAI210.qtxtFile10.Text, 8, " "c, True))
             .Append(GetFixedLengthString(frmReport.FAI210.qtxtGroup.Text, 8, " "c, True))
             If frmReport.FAI210.qcboInvSet.Text <> "" Then
                 .Append(GetFixedLengthString(frmReport.FAI210.qcboInvSet.Text, 6, " "c, True))
@@ -81,9 +83,8 @@ Public Class ucFAI210
                 .Append(Space(6))
             End If
 
-            ' The mode character is sent only when an inventory set is chosen; "2 - Update and
-            ' report" yields "2".
-            If frmReport.FAI210.qcboInvSet.Text <> "" Then
+            ' "2 - Update and report" yields "2".
+            If frmReport.FAI210.qcboUpMode.Text <> "" Then
                 .Append(Strings.Left(frmReport.FAI210.qcboUpMode.Text, 1))
             Else
                 .Append(" ")

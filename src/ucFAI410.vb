@@ -37,8 +37,8 @@ Public Class ucFAI410
         Dim vHeadMsg As String = "FAI410" & ".!PJFAS.!PACT           "
 
         Dim vBody As String = My.Forms.frmReport.FAI410.GetData
-        ' Zero-padded to 4 digits. The body is always 69 characters (30+6+2+30+1), so this gives
-        ' "0069".
+        ' Zero-padded to 4 digits. The body is always 73 characters (30+6+6+30+1), so this gives
+        ' "0073".
         Dim vLen As String = TELTANORNetBase.CoreRoutines.GetFixedLengthString(vBody.Length, 4, "0"c, False)
 
         ' Layout is header, 8 blanks, district (2), site (4), year (2), a fixed 24-character
@@ -67,14 +67,14 @@ Public Class ucFAI410
                 .Append(Space(6)) 'invset
             End If
             If My.Forms.frmReport.FAI410.qcboDispCode.Text <> "" Then
-                .Append(Microsoft.VisualBasic.Left(My.Forms.frmReport.FAI410.qcboDispCode.Text, 2))
-                ' Skips the first 6 characters of the "Code - Name" entry. The name field is then
-                ' fixed at 30 characters.
-                .Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(My.Forms.frmReport.FAI410.qcboDispCode.Text.Substring(6), 30, CChar(" "), True))
+                .Append(Microsoft.VisualBasic.Left(My.Forms.frmReport.FAI410.qcboDispCode.Text, 6))
+                ' Skips the 6-character code and " - " of the "Code - Name" entry. The name field is
+                ' then fixed at 30 characters.
+                .Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(My.Forms.frmReport.FAI410.qcboDispCode.Text.Substring(9), 30, CChar(" "), True))
             Else
-                ' Blank 2-character code plus 30-character name keeps later fields at their
+                ' Blank 6-character code plus 30-character name keeps later fields at their
                 ' offsets.
-                .Append(Space(32)) 'disp code
+                .Append(Space(36)) 'disp code
             End If
             If My.Forms.frmReport.FAI410.qcboUpMode.Text <> "" Then
                 ' Only the leading digit of "1 - ..." or "2 - ..." is sent.

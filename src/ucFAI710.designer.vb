@@ -410,7 +410,7 @@ Partial Class ucFAI710
         Me.qcboLost.GrowToFit = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORControlGrowToFitSpecs.None
         Me.qcboLost.HasAssociateLabel = False
         Me.qcboLost.IsMasterFile = False
-        Me.qcboLost.Items.AddRange(New Object() {"Y - Yes", "N - No ", "B - Both"})
+        Me.qcboLost.Items.AddRange(New Object() {"Y - Yes", "N - No", "B - Both"})
         Me.qcboLost.Location = New System.Drawing.Point(268, 218)
         Me.qcboLost.Name = "qcboLost"
         Me.qcboLost.Size = New System.Drawing.Size(147, 21)
@@ -444,7 +444,7 @@ Partial Class ucFAI710
         Me.qcboTransferred.GrowToFit = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORControlGrowToFitSpecs.None
         Me.qcboTransferred.HasAssociateLabel = False
         Me.qcboTransferred.IsMasterFile = False
-        Me.qcboTransferred.Items.AddRange(New Object() {"Y - Yes", "N - No ", "B - Both"})
+        Me.qcboTransferred.Items.AddRange(New Object() {"Y - Yes", "N - No", "B - Both"})
         Me.qcboTransferred.Location = New System.Drawing.Point(268, 191)
         Me.qcboTransferred.Name = "qcboTransferred"
         Me.qcboTransferred.Size = New System.Drawing.Size(147, 21)
@@ -478,7 +478,7 @@ Partial Class ucFAI710
         Me.qcboResolved.GrowToFit = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORControlGrowToFitSpecs.None
         Me.qcboResolved.HasAssociateLabel = False
         Me.qcboResolved.IsMasterFile = False
-        Me.qcboResolved.Items.AddRange(New Object() {"O - Online", "F - Barcode File", "J - Job ", "B - Both", "N - None"})
+        Me.qcboResolved.Items.AddRange(New Object() {"O - Online", "F - Barcode File", "J - Job", "B - Both", "N - None"})
         Me.qcboResolved.Location = New System.Drawing.Point(268, 164)
         Me.qcboResolved.Name = "qcboResolved"
         Me.qcboResolved.Size = New System.Drawing.Size(147, 21)
@@ -512,7 +512,7 @@ Partial Class ucFAI710
         Me.qcboAdded.GrowToFit = TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORControlGrowToFitSpecs.None
         Me.qcboAdded.HasAssociateLabel = False
         Me.qcboAdded.IsMasterFile = False
-        Me.qcboAdded.Items.AddRange(New Object() {"O - Online", "J - Job ", "B - Both"})
+        Me.qcboAdded.Items.AddRange(New Object() {"O - Online", "J - Job", "B - Both"})
         Me.qcboAdded.Location = New System.Drawing.Point(268, 137)
         Me.qcboAdded.Name = "qcboAdded"
         Me.qcboAdded.Size = New System.Drawing.Size(147, 21)

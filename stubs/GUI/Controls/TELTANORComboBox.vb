@@ -1,6 +1,7 @@
 ' Stand-in for the vendor framework's combo box: a ComboBox with the designer properties, the
 ' caption label, Editable (no typing or picking when False), and the list calls AddItem, Clear
 ' and ListCount. Items added with AddItem stay at the top of the list when a DataSource is set.
+' Setting Text to "" clears the selection, also in a drop-down list.
 Imports TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations
 
 Namespace TELTANORSystem.GUI.Controls
@@ -135,6 +136,16 @@ Namespace TELTANORSystem.GUI.Controls
 #End Region
 
 #Region "List"
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                If String.IsNullOrEmpty(value) Then SelectedIndex = -1
+                MyBase.Text = value
+            End Set
+        End Property
+
         ''' <summary>One item added with AddItem: shows text, gives value.</summary>
         Private NotInheritable Class ComboItem
             Public ReadOnly Text As String

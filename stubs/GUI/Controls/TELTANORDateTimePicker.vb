@@ -1,7 +1,8 @@
 ' Stand-in for the vendor framework's date pickers (TELTANORDateTimePicker and
 ' TELTANORDateTimePicker2): a DateTimePicker with the designer properties, the caption label,
 ' Editable, and the date on screen: ClearDate empties the picker and DateOnScreen then gives
-' ZERO_DATE, until a date is set or picked.
+' ZERO_DATE, until a date is set or picked. Text is the date as shown ("" when empty): setting ""
+' empties the picker, setting a date in its format shows that date.
 Imports TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations
 
 Namespace TELTANORSystem.GUI.Controls
@@ -136,6 +137,21 @@ Namespace TELTANORSystem.GUI.Controls
                     Me.Value = value
                     If ShowCheckBox Then Checked = True
                     ShowDate(True)
+                End If
+            End Set
+        End Property
+
+        Public Overrides Property Text As String
+            Get
+                Return If(DateOnScreen = ZERO_DATE, "", MyBase.Text)
+            End Get
+            Set(ByVal value As String)
+                If String.IsNullOrWhiteSpace(value) Then
+                    ClearDate()
+                ElseIf _format = DateTimePickerFormat.Custom AndAlso Not String.IsNullOrWhiteSpace(_customFormat) Then
+                    DateOnScreen = Date.ParseExact(value, _customFormat, Globalization.CultureInfo.CurrentCulture)
+                Else
+                    DateOnScreen = Date.Parse(value)
                 End If
             End Set
         End Property
