@@ -17,9 +17,10 @@ Public Module TestData
         Return target
     End Function
 
-    ''' <summary>Signs in and loads the master files as the program's start does, without the main window.</summary>
-    Public Function StartProgram() As String
-        Dim folder As String = FreshDataFolder()
+    ''' <summary>Signs in and loads the master files as the program's start does, without the main window;
+    ''' on the data folder given (to start again on what an earlier run left), else on a fresh one.</summary>
+    Public Function StartProgram(Optional ByVal folder As String = Nothing) As String
+        If folder Is Nothing Then folder = FreshDataFolder() Else Environment.SetEnvironmentVariable("LANDERIO_DATA", folder)
         Environment.SetEnvironmentVariable("LANDERIO_SERVER_TIMEOUT", "3")
         Assert.True(EntryPoint.StartUp())
         EntryPoint._mainForm = New frmMain()
@@ -29,8 +30,8 @@ Public Module TestData
     Private _folder As String
 
     ''' <summary>Starts the program and opens a report from the main window's tree, as a user does.</summary>
-    Public Function OpenReport(ByVal reportId As String) As frmReport
-        _folder = StartProgram()
+    Public Function OpenReport(ByVal reportId As String, Optional ByVal folder As String = Nothing) As frmReport
+        _folder = StartProgram(folder)
         Dim main As frmMain = EntryPoint._mainForm
         main.Show()
         Application.DoEvents()

@@ -219,7 +219,16 @@ Namespace TELTANORSystem.GUI.Controls
             End Get
             Set(ByVal value As Object)
                 If MyBase.DataSource IsNot Nothing Then
-                    MyBase.SelectedValue = value
+                    ' As Windows Forms finds it in a bound table: the value is converted to the
+                    ' column's type first (1 finds "1"); Mono compares without converting.
+                    Dim found As Integer = -1
+                    For i As Integer = 0 To Items.Count - 1
+                        If value IsNot Nothing AndAlso Convert.ToString(FilterItemOnProperty(Items(i), MyBase.ValueMember)) = Convert.ToString(value) Then found = i : Exit For
+                    Next
+                    SelectedIndex = found
+                    ' No row of that value: no selection (Mono's bound list goes to its first row
+                    ' on the first -1 and is empty after the second).
+                    If found < 0 Then SelectedIndex = -1
                     Return
                 End If
                 For i As Integer = 0 To Items.Count - 1

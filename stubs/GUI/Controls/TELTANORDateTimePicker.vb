@@ -173,6 +173,17 @@ Namespace TELTANORSystem.GUI.Controls
             MyBase.CustomFormat = If(withDate, _customFormat, " ")
         End Sub
 
+        ''' <summary>Setting a date shows it, also the date an emptied picker still holds.</summary>
+        Public Shadows Property Value As Date
+            Get
+                Return MyBase.Value
+            End Get
+            Set(ByVal value As Date)
+                MyBase.Value = value
+                If _cleared AndAlso (Not ShowCheckBox OrElse Checked) Then ShowDate(True)
+            End Set
+        End Property
+
         Protected Overrides Sub OnValueChanged(ByVal eventargs As EventArgs)
             If _cleared AndAlso (Not ShowCheckBox OrElse Checked) Then ShowDate(True)
             MyBase.OnValueChanged(eventargs)
