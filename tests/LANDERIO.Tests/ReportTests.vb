@@ -113,7 +113,7 @@ Public Class ReportTests
     <Fact>
     Public Sub APresetIsKeptOverARestartThroughTheMenuKeys()
         Dim f As frmReport = OpenReport("FAS080")
-        Fill(f, "qtxtReportName=NEW ASSETS;" & Locs & Cats & "qdtpCutoffDate=2026-01-05;qchkCutoff=True")
+        Fill(f, "qtxtReportName=NEW ASSETS;" & Locs & Cats & "qchkCutoff=True") ' no cutoff date
         SubmitReport(f)
         PressKey(f, Keys.Control Or Keys.A)
         PressKey(f, Keys.Shift Or Keys.F1)
@@ -155,6 +155,7 @@ Public Class ReportTests
         Assert.Empty(JobLog())
     End Sub
 
+    ''' <summary>A category or location list left empty is that open end (00, 99, 0000, 9999); empty date pairs pass.</summary>
     <Fact>
     Public Sub ARangeListLeftEmptyOnOneSideIsOpenOnThatSide()
         Dim f As frmReport = OpenReport("FAS100")

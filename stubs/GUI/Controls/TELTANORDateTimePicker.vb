@@ -173,12 +173,16 @@ Namespace TELTANORSystem.GUI.Controls
             MyBase.CustomFormat = If(withDate, _customFormat, " ")
         End Sub
 
-        ''' <summary>Setting a date shows it, also the date an emptied picker still holds.</summary>
+        ''' <summary>
+        ''' Setting a date shows it, also the date an emptied picker still holds; ZERO_DATE (what
+        ''' DateOnScreen gives for an empty picker) empties it.
+        ''' </summary>
         Public Shadows Property Value As Date
             Get
                 Return MyBase.Value
             End Get
             Set(ByVal value As Date)
+                If value = ZERO_DATE Then ClearDate() : Return
                 MyBase.Value = value
                 If _cleared AndAlso (Not ShowCheckBox OrElse Checked) Then ShowDate(True)
             End Set
