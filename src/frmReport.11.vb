@@ -176,7 +176,7 @@ Partial Public Class frmReport
                 Catch ex As Exception
                 End Try
 
-                lstr = ""
+                lstr = Preset.BulkTagsValue("Break", "")
 
                 ' Sort slots 1-16 map key "Sort01" to control "qtxtSort01". Format(lint, "00")
                 ' pads the number, so 7 gives "07".

@@ -2,57 +2,57 @@ Partial Class ucAccountSelection
     Inherits System.Windows.Forms.UserControl
 
     Friend WithEvents QssLabel45 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo12 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom12 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom12 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel46 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo11 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom11 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents cboFieldName12 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents cboFieldName11 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents txtRangeTo11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom11 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents cboFieldName12 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents cboFieldName11 As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents QssLabel44 As QSSSystem.GUI.Controls.QSSLabel
     Friend WithEvents QssLabel43 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo10 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom10 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom10 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel42 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo09 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom09 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom09 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel41 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo08 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom08 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom08 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel40 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo07 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom07 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom07 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel39 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo06 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom06 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom06 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel38 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo05 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom05 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom05 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel37 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo04 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom04 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom04 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel36 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo03 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom03 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom03 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel35 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo02 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom02 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom02 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel34 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents txtRangeTo01 As QSSSystem.GUI.Controls.QSSTextBox
-    Friend WithEvents txtRangeFrom01 As QSSSystem.GUI.Controls.QSSTextBox
+    Friend WithEvents txtRangeTo01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
+    Friend WithEvents txtRangeFrom01 As TELTANORSystem.GUI.Controls.TELTANORTextBox
     Friend WithEvents QssLabel33 As QSSSystem.GUI.Controls.QSSLabel
-    Friend WithEvents cboFieldName10 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents cboFieldName9 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents cboFieldName8 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents cboFieldName7 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents cboFieldName6 As QSSSystem.GUI.Controls.QSSComboBox
+    Friend WithEvents cboFieldName10 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents cboFieldName9 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents cboFieldName8 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents cboFieldName7 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents cboFieldName6 As TELTANORSystem.GUI.Controls.TELTANORComboBox
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
-    Friend WithEvents cboFieldName5 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents cboFieldName4 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents cboFieldName3 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents cboFieldName2 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents btnLookup10 As QSSSystem.GUI.Controls.QSSCommandButton
-    Friend WithEvents btnLookup09 As QSSSystem.GUI.Controls.QSSCommandButton
-    Friend WithEvents cboFieldName1 As QSSSystem.GUI.Controls.QSSComboBox
-    Friend WithEvents btnLookup08 As QSSSystem.GUI.Controls.QSSCommandButton
+    Friend WithEvents cboFieldName5 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents cboFieldName4 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents cboFieldName3 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents cboFieldName2 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents btnLookup10 As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents btnLookup09 As TELTANORSystem.GUI.Controls.TELTANORCommandButton
+    Friend WithEvents cboFieldName1 As TELTANORSystem.GUI.Controls.TELTANORComboBox
+    Friend WithEvents btnLookup08 As TELTANORSystem.GUI.Controls.TELTANORCommandButton
 End Class

@@ -100,122 +100,122 @@ Partial Public Class ucAccountSelection
     ''' Each range box pads to the size of the field chosen in the combo with the same number. The
     ''' first two characters of the combo text are passed to GetFieldSize as the field code.
     ''' </summary>
-    Private Sub txtRangeFrom01_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom01_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom01.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName1.Text, 2))
         Me.txtRangeFrom01.Text = ZeroPad(Me.txtRangeFrom01.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo01_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo01_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo01.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName1.Text, 2))
         Me.txtRangeTo01.Text = ZeroPad(Me.txtRangeTo01.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom02_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom02_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom02.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName2.Text, 2))
         Me.txtRangeFrom02.Text = ZeroPad(Me.txtRangeFrom02.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo02_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo02_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo02.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName2.Text, 2))
         Me.txtRangeTo02.Text = ZeroPad(Me.txtRangeTo02.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom03_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom03_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom03.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName3.Text, 2))
         Me.txtRangeFrom03.Text = ZeroPad(Me.txtRangeFrom03.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo03_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo03_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo03.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName3.Text, 2))
         Me.txtRangeTo03.Text = ZeroPad(Me.txtRangeTo03.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom04_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom04_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom04.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName4.Text, 2))
         Me.txtRangeFrom04.Text = ZeroPad(Me.txtRangeFrom04.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo04_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo04_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo04.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName4.Text, 2))
         Me.txtRangeTo04.Text = ZeroPad(Me.txtRangeTo04.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom05_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom05_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom05.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName5.Text, 2))
         Me.txtRangeFrom05.Text = ZeroPad(Me.txtRangeFrom05.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo05_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo05_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo05.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName5.Text, 2))
         Me.txtRangeTo05.Text = ZeroPad(Me.txtRangeTo05.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom06_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom06_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom06.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName6.Text, 2))
         Me.txtRangeFrom06.Text = ZeroPad(Me.txtRangeFrom06.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo06_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo06_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo06.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName6.Text, 2))
         Me.txtRangeTo06.Text = ZeroPad(Me.txtRangeTo06.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom07_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom07_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom07.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName7.Text, 2))
         Me.txtRangeFrom07.Text = ZeroPad(Me.txtRangeFrom07.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo07_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo07_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo07.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName7.Text, 2))
         Me.txtRangeTo07.Text = ZeroPad(Me.txtRangeTo07.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom08_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom08_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom08.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName8.Text, 2))
         Me.txtRangeFrom08.Text = ZeroPad(Me.txtRangeFrom08.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo08_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo08_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo08.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName8.Text, 2))
         Me.txtRangeTo08.Text = ZeroPad(Me.txtRangeTo08.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom09_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom09_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom09.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName9.Text, 2))
         Me.txtRangeFrom09.Text = ZeroPad(Me.txtRangeFrom09.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo09_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo09_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo09.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName9.Text, 2))
         Me.txtRangeTo09.Text = ZeroPad(Me.txtRangeTo09.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom10_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom10_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom10.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName10.Text, 2))
         Me.txtRangeFrom10.Text = ZeroPad(Me.txtRangeFrom10.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo10_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo10_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo10.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName10.Text, 2))
         Me.txtRangeTo10.Text = ZeroPad(Me.txtRangeTo10.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom11_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom11_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom11.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName11.Text, 2))
         Me.txtRangeFrom11.Text = ZeroPad(Me.txtRangeFrom11.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo11_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo11_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo11.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName11.Text, 2))
         Me.txtRangeTo11.Text = ZeroPad(Me.txtRangeTo11.Text, Size)
     End Sub
 
-    Private Sub txtRangeFrom12_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeFrom12_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeFrom12.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName12.Text, 2))
         Me.txtRangeFrom12.Text = ZeroPad(Me.txtRangeFrom12.Text, Size)
     End Sub
 
-    Private Sub txtRangeTo12_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtRangeTo12_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRangeTo12.Leave
         Dim Size As Integer = GetFieldSize(Strings.Left(Me.cboFieldName12.Text, 2))
         Me.txtRangeTo12.Text = ZeroPad(Me.txtRangeTo12.Text, Size)
     End Sub
@@ -243,7 +243,7 @@ Partial Public Class ucAccountSelection
     ''' pushed right.
     ''' </summary>
     Private Sub qacct01_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles qacct10.TextChanged, qacct09.TextChanged, qacct08.TextChanged, qacct07.TextChanged, qacct06.TextChanged, qacct05.TextChanged, qacct04.TextChanged, qacct03.TextChanged, qacct02.TextChanged, qacct01.TextChanged
-        Dim tmpacct = TryCast(sender, QSSSystem.GUI.Controls.QSSAccountClass)
+        Dim tmpacct = TryCast(sender, TELTANORSystem.GUI.Controls.TELTANORAccountClass)
         If tmpacct IsNot Nothing Then
             Try
                 With tmpacct

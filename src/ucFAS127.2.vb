@@ -1,4 +1,4 @@
-Imports QSSSystem.GUI.Controls
+Imports TELTANORSystem.GUI.Controls
 Imports QSSSystem.QSSNetBase
 
 Partial Public Class ucFAS127
@@ -31,27 +31,27 @@ Partial Public Class ucFAS127
             ' Controls are found by name among the direct children of grpGroupBox only. A renamed
             ' or moved control returns Nothing, and the following call then throws
             ' NullReferenceException.
-            DirectCast(Me.grpGroupBox.Controls("qcmbPrimarySort" & intLoop.ToString), QSSComboBox).SelectedValue = "  "
+            DirectCast(Me.grpGroupBox.Controls("qcmbPrimarySort" & intLoop.ToString), TELTANORComboBox).SelectedValue = "  "
         Next intLoop
         For intLoop = 1 To 10
-            DirectCast(Me.grpGroupBox.Controls("qtxtCatFrom" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtCatTo" & intLoop.ToString), QSSTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtCatFrom" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtCatTo" & intLoop.ToString), TELTANORTextBox).Clear()
         Next intLoop
         For intLoop = 1 To 7
-            DirectCast(Me.grpGroupBox.Controls("qtxtFunctionFrom" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtFunctionTo" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtLocationFrom" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtLocationTo" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtGLFundFrom" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtGLFundTo" & intLoop.ToString), QSSTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtFunctionFrom" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtFunctionTo" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtLocationFrom" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtLocationTo" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtGLFundFrom" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtGLFundTo" & intLoop.ToString), TELTANORTextBox).Clear()
         Next intLoop
         For intLoop = 1 To 8
-            DirectCast(Me.grpGroupBox.Controls("qtxtLocalFrom" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtLocalTo" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtStateFrom" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtStateTo" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtFederalFrom" & intLoop.ToString), QSSTextBox).Clear()
-            DirectCast(Me.grpGroupBox.Controls("qtxtFederalTo" & intLoop.ToString), QSSTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtLocalFrom" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtLocalTo" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtStateFrom" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtStateTo" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtFederalFrom" & intLoop.ToString), TELTANORTextBox).Clear()
+            DirectCast(Me.grpGroupBox.Controls("qtxtFederalTo" & intLoop.ToString), TELTANORTextBox).Clear()
         Next intLoop
 
     End Sub

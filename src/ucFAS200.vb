@@ -145,6 +145,9 @@ Partial Public Class ucFAS200
         End Try
 
         With cmbCategory1
+            ' Each list starts with a blank entry (value ""), which ClearField selects and GetData
+            ' sends as two spaces, so a category can be left out.
+            .AddItem("", "")
             .DataSource = EntryPoint._dtFassetCategory
             .ValueMember = "No"
             .DisplayMember = "Name"
@@ -171,6 +174,7 @@ Partial Public Class ucFAS200
             End Try
 
             .Clear()
+            .AddItem("", "")
             .DataSource = dt
             .ValueMember = "No"
             .DisplayMember = "Name"
@@ -193,6 +197,7 @@ Partial Public Class ucFAS200
             End Try
 
             .Clear()
+            .AddItem("", "")
             .DataSource = dt
             .ValueMember = "No"
             .DisplayMember = "Name"
@@ -216,6 +221,7 @@ Partial Public Class ucFAS200
             End Try
 
             .Clear()
+            .AddItem("", "")
             .DataSource = dt
             .ValueMember = "No"
             .DisplayMember = "Name"
@@ -238,6 +244,7 @@ Partial Public Class ucFAS200
             End Try
 
             .Clear()
+            .AddItem("", "")
             .DataSource = dt
             .ValueMember = "No"
             .DisplayMember = "Name"

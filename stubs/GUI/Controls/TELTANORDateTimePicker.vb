@@ -9,8 +9,9 @@ Namespace TELTANORSystem.GUI.Controls
     Partial Public Class TELTANORDateTimePicker
         Inherits DateTimePicker
 
-        ''' <summary>What DateOnScreen gives for an empty picker.</summary>
-        Public Shared ReadOnly ZERO_DATE As Date = Date.MinValue
+        ''' <summary>What DateOnScreen gives for an empty picker: 12/31/1899 (ucFAS070 sends a date
+        ''' that formats as 12311899 as no date).</summary>
+        Public Shared ReadOnly ZERO_DATE As Date = #12/31/1899#
 
         Private ReadOnly _caption As CaptionLabel
         Private ReadOnly _look As EditLook
@@ -137,6 +138,18 @@ Namespace TELTANORSystem.GUI.Controls
                     If ShowCheckBox Then Checked = True
                     ShowDate(True)
                 End If
+            End Set
+        End Property
+
+        ''' <summary>Setting the date shows it (and checks the box), also on an emptied picker.</summary>
+        Public Shadows Property Value As Date
+            Get
+                Return MyBase.Value
+            End Get
+            Set(ByVal value As Date)
+                MyBase.Value = value
+                If ShowCheckBox Then Checked = True
+                ShowDate(True)
             End Set
         End Property
 

@@ -180,8 +180,9 @@ Namespace TELTANORSystem.GUI.Controls
         Public Property UnformattedLength As Integer
         Public Property GridReturnUnformatted As Boolean
 
-        ' The designer writes these two as flags (False), so here they are flags.
+        ' The designer writes these three as flags (False), so here they are flags.
         Public Shadows Property AutoCompleteCustomSource As Boolean
+        Public Shadows Property AutoCompleteSource As Boolean
         Public Shadows Property Lines As Boolean
     End Class
 
