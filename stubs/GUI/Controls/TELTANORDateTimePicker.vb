@@ -10,8 +10,9 @@ Namespace TELTANORSystem.GUI.Controls
     Partial Public Class TELTANORDateTimePicker
         Inherits DateTimePicker
 
-        ''' <summary>What DateOnScreen gives for an empty picker.</summary>
-        Public Shared ReadOnly ZERO_DATE As Date = Date.MinValue
+        ''' <summary>What DateOnScreen gives for an empty picker: 12/31/1899 (ucFAS070 sends a date
+        ''' that formats as 12311899 as no date).</summary>
+        Public Shared ReadOnly ZERO_DATE As Date = #12/31/1899#
 
         Private ReadOnly _caption As CaptionLabel
         Private ReadOnly _look As EditLook
@@ -190,8 +191,8 @@ Namespace TELTANORSystem.GUI.Controls
         End Sub
 
         ''' <summary>
-        ''' Setting a date shows it, also the date an emptied picker still holds; ZERO_DATE (what
-        ''' DateOnScreen gives for an empty picker) empties it.
+        ''' Setting a date shows it (and checks the box), also the date an emptied picker still
+        ''' holds; ZERO_DATE (what DateOnScreen gives for an empty picker) empties it.
         ''' </summary>
         Public Shadows Property Value As Date
             Get
@@ -200,7 +201,8 @@ Namespace TELTANORSystem.GUI.Controls
             Set(ByVal value As Date)
                 If value = ZERO_DATE Then ClearDate() : Return
                 MyBase.Value = value
-                If _cleared AndAlso (Not ShowCheckBox OrElse Checked) Then ShowDate(True)
+                If ShowCheckBox Then Checked = True
+                ShowDate(True)
             End Set
         End Property
 
