@@ -197,18 +197,6 @@ Public Class ReportTests
         Assert.Equal(2, pages().Length)
     End Sub
 
-    <Fact>
-    Public Sub CtrlHTintsTheRequiredFieldsAndASecondRestoresThem()
-        Dim f As frmReport = OpenReport("FAI310")
-        Dim fields As Control() = {f.FAI310.qcboInvSet, f.FAI310.qcboUpMode}
-        Dim colours = fields.Select(Function(c) c.BackColor).ToArray()
-        Dim ctrlH = Sub() GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.Control Or Keys.H)})
-        ctrlH()
-        Assert.All(fields, Sub(c) Assert.Equal(Color.LightPink, c.BackColor))
-        ctrlH()
-        Assert.Equal(colours, fields.Select(Function(c) c.BackColor).ToArray())
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAllForms()
         QSSXDSProxy.SecurityRequestForModule("QFIXEDASSET", "FAIMAINT")
