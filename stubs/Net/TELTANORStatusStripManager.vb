@@ -1,8 +1,8 @@
-Imports TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations
-
 ' Stand-in for the vendor framework's status strip manager: it adds a status strip to a form and
 ' keeps it filled with the status message, the user-security text, the form mode, the date, the
 ' time and the user's year, district and site.
+Imports TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations
+
 Namespace TELTANORSystem.TELTANORNetBase
 
     Public Class TELTANORStatusStripManager

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports TELTANORSystem.TELTANORNetBase
 Imports TELTANORSystem.Databases.RETSYS
 

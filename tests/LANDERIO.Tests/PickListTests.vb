@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 <Collection("program")>
 Public Class PickListTests

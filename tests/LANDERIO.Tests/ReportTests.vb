@@ -1,6 +1,5 @@
 Imports TELTANORSystem.TELTANORNetBase
 Imports TELTANORSystem.GUI.Controls
-Imports System.Drawing
 
 <Collection("program")>
 Public Class ReportTests
