@@ -6,9 +6,11 @@ Imports TELTANORSystem.Databases.GLDSYS
 ''' The program's start: sign in, connect the callbacks and the proxy, load the master files, set
 ''' up security, then run the main window.
 ''' </summary>
-Partial Public Module EntryPoint
+Public Module EntryPoint
 
     Public _mainForm As frmMain
+    ''' <summary>The report form that is open: the default instance, which every Send reads.</summary>
+    Public _ReportForm As frmReport
     Public _MySocketProxy As TELTANORSocketProxy
     Public _SocketProxyJobMenu As TELTANORSocketProxy
     Public _SCB As MySocketCallBack
@@ -19,6 +21,13 @@ Partial Public Module EntryPoint
     Public _SortDictionary As Dictionary(Of String, IMasterfileRetriever)
     Public IsDevMode As Boolean = False
     Public booServerResponse As Boolean
+
+    ''' <summary>The job script window: the default instance that Submit clears.</summary>
+    Public ReadOnly Property JobScriptForm As frmJobScript
+        Get
+            Return My.Forms.frmJobScript
+        End Get
+    End Property
 
     Public Sub Main()
         Application.EnableVisualStyles()

@@ -77,25 +77,48 @@ Public Class frmMain
             DisplayStatus(Trim(node.Description) & " is not available to you")
             Return
         End If
-        Dim opened As Boolean = False
         Dim screenId As String = Trim(node.ModuleOrTaskName).ToUpper()
+        Dim screen As Form
         If screenId.StartsWith("FAS") OrElse screenId.StartsWith("FAI") Then
-            OpenReport(node, screenId, opened)
-        ElseIf screenId.EndsWith("MF") Then
-            OpenMasterFileForm(node, screenId, opened)
+            screen = ReportForm(node, screenId)
         ElseIf screenId = "IMPORT" Then
-            OpenImport(node, opened)
+            screen = New frmFASImport() With {.MyLinkNode = node}
+        Else
+            screen = MasterFileForm(node, screenId)
         End If
-        If Not opened Then DisplayStatus(Trim(node.Description) & " (" & screenId & ") is not in this build yet")
+        If screen Is Nothing Then
+            DisplayStatus(Trim(node.Description) & " (" & screenId & ") has no screen")
+        Else
+            screen.Show()
+        End If
     End Sub
 
-    Partial Private Sub OpenReport(ByVal node As LinkNode, ByVal reportId As String, ByRef opened As Boolean)
-    End Sub
+    ''' <summary>
+    ''' The report request (FASnnn, FAInnn) in the default report form, which every screen's Send
+    ''' reads.
+    ''' </summary>
+    Private Function ReportForm(ByVal node As LinkNode, ByVal reportId As String) As Form
+        If My.Forms.frmReport.Visible Then My.Forms.frmReport.Close()
+        frmReport.LoadSelection(reportId)
+        My.Forms.frmReport.MyLinkNode = node
+        EntryPoint._ReportForm = My.Forms.frmReport
+        Return My.Forms.frmReport
+    End Function
 
-    Partial Private Sub OpenMasterFileForm(ByVal node As LinkNode, ByVal formId As String, ByRef opened As Boolean)
-    End Sub
-
-    Partial Private Sub OpenImport(ByVal node As LinkNode, ByRef opened As Boolean)
-    End Sub
+    ''' <summary>The master-file form of a node's task name (e.g. BLDGMF: frmBLDGmf), or Nothing.</summary>
+    Private Function MasterFileForm(ByVal node As LinkNode, ByVal formId As String) As Form
+        Select Case formId
+            Case "ATYPMF" : Return New frmATYPmf(Me, node)
+            Case "BLDGMF" : Return New frmBLDGmf(Me, node)
+            Case "CATMF" : Return New frmCATmf(Me, node)
+            Case "CONCMF" : Return New frmCONCmf(Me, node)
+            Case "DISPMF" : Return New frmDISPmf(Me, node)
+            Case "DISTMF" : Return New frmDISTmf(Me, node)
+            Case "LOCNMF" : Return New frmLOCNmf(Me, node)
+            Case "ODOMF" : Return New frmODOmf(Me, node)
+            Case "ROOMMF" : Return New frmROOMmf(Me, node)
+            Case Else : Return Nothing
+        End Select
+    End Function
 
 End Class

@@ -23,6 +23,8 @@ Public Module modGlobal
     Public _FASSETRoomDictionary As Dictionary(Of String, IMasterfileRetriever)
     Public _FASSETInvSetDictionary As Dictionary(Of String, IMasterfileRetriever)
     Public _FASSETDispReasonDictionary As Dictionary(Of String, IMasterfileRetriever)
+    ''' <summary>The asset-type master file; frmTypeSel lists it.</summary>
+    Public _FASSETAssetTypeDictionary As Dictionary(Of String, IMasterfileRetriever)
     Public _FieldMasterDictionary As Dictionary(Of String, IMasterfileRetriever)
     Public _GLDSYSDistrictDictionary As Dictionary(Of String, IMasterfileRetriever)
     Public dctDistrict As Dictionary(Of String, IMasterfileRetriever)
@@ -71,6 +73,18 @@ Public Module modGlobal
             pieces.Add(theString.Substring(pos, Math.Min(size, theString.Length - pos)))
         Next
         Return pieces.ToArray()
+    End Function
+
+    ''' <summary>A two-digit year as four digits, as the framework reads it (ValidateAccount).</summary>
+    Public Function getFullYear(ByVal year As String) As String
+        Return CoreRoutines.getFullYear(year)
+    End Function
+
+    ''' <summary>A site number as the status strips show it: four digits when numeric, else the text trimmed.</summary>
+    Public Function ProcessSiteNumber(ByVal site As String) As String
+        site = Trim(If(site, ""))
+        If site <> "" AndAlso IsNumeric(site) Then Return CInt(site).ToString("0000")
+        Return site
     End Function
 
 End Module

@@ -31,8 +31,6 @@ Partial Public Class AppServer
         Public Sub Send(ByVal status As String, ByVal info As String, Optional ByVal cmd As String = Nothing, Optional ByVal opt As String = Nothing, Optional ByVal recSize As Integer = -1, Optional ByVal numRecs As Integer = -1)
             info = If(info, "")
             Dim mh As New TELTANORSocketProxy.MessageHeaderNET
-            mh.strApp = Task.Task_App
-            mh.strModule = Task.Task_Module
             mh.strCmd = If(cmd, Command.Command)
             mh.strOption = If(opt, Command.CmdOption)
             mh.strStatus = status

@@ -20,8 +20,6 @@ Namespace TELTANORSystem.TELTANORNetBase
     Public Class TELTANORSocketProxy
 
         Public Structure MessageHeaderNET
-            Public strApp As String
-            Public strModule As String
             Public strCmd As String
             Public strOption As String
             Public strStatus As String
@@ -51,12 +49,6 @@ Namespace TELTANORSystem.TELTANORNetBase
         Public Sub New(ByVal callBack As TELTANORSocketCallBack)
             _callBack = callBack
         End Sub
-
-        Public ReadOnly Property CallBack As TELTANORSocketCallBack
-            Get
-                Return _callBack
-            End Get
-        End Property
 
         Public Sub SendCommand(ByVal cmdInfo As ServerCommandInfo)
             SendCommand(If(cmdInfo.TaskInfo, TaskInfo), cmdInfo)
