@@ -132,13 +132,7 @@ Namespace TELTANORSystem.GUI.Controls
                 Return Value.Date
             End Get
             Set(ByVal value As Date)
-                If value = ZERO_DATE Then
-                    ClearDate()
-                Else
-                    Me.Value = value
-                    If ShowCheckBox Then Checked = True
-                    ShowDate(True)
-                End If
+                Me.Value = value
             End Set
         End Property
 
