@@ -37,7 +37,8 @@ Namespace TELTANORSystem.TELTANORNetBase
             DeleteFailed = 6
         End Enum
 
-        Private Shared _poster As Control
+        ''' <summary>Posts the replies to the thread that sent the request: each UI thread has its own.</summary>
+        <ThreadStatic> Private Shared _poster As Control
         Private WithEvents _timer As Timer
         Private ReadOnly _callBack As TELTANORSocketCallBack
 
