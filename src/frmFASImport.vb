@@ -107,6 +107,7 @@ Public Class frmFASImport
         GetMasterFiles()
 
         UpdateFormCaption()
+        ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.VersionNumber = "001"
         LoadMetadata()
 
         ChangeDatePickerStyle(Me, TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations.TELTANORDatePickerStyle.Standard)

@@ -24,6 +24,9 @@ Partial Public Class frmReport
         Me.tlStrpBttnClose.Image = TELTANORGlobal.GetTELTANORIcon("icoEXITS24").ToBitmap ' Exit
         Me.tlStrpBttnClose.ToolTipText = "Close Form [F12]"
         SetupMenuAndButton(tsmRecentJobs, Nothing, "icoRECENTJOB24", Nothing)
+        ' Once a job was launched in this session, every report screen offers the list.
+        tsmRecentJobs.Enabled = frmRecentJobs.LaunchedJobs.Count > 0
+        If tsmRecentJobs.Enabled Then tsmRecentJobs.Text = "Recently Submitted Jobs"
         SetupMenuAndButton(ViewJobScriptToolStripMenuItem, Nothing, "icoVIEWJOB24", Nothing)
         ' The selection must match one case label exactly. If nothing matches, no screen is added
         ' and the form keeps its existing size and title.

@@ -641,6 +641,7 @@ Partial Public Class frmReport
                             MsgBox("Job launched: " & Strings.Left(strInfo, 10), MsgBoxStyle.Information, "Launch Job")
                             frmRecentJobs.RecordJob(Strings.Left(strInfo, 10), _ReportSelection)
                             tsmRecentJobs.Enabled = True
+                            tsmRecentJobs.Text = "Recently Submitted Jobs"
                             DisplayMsg("Last Job " & Strings.Left(strInfo, 10))
                             _IsProcessing = False
                             EntryPoint.booServerResponse = True

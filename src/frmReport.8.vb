@@ -26,10 +26,7 @@ Partial Public Class frmReport
 
             End Try
             Preset.AddBulkTagValue("Title", .qtxtReportName.Text)
-            ' SelectedValue is Nothing when no item is selected. ToString then throws
-            ' NullReferenceException outside any Try, so the method stops and SaveBulkTags below
-            ' is never called. The same holds for every SelectedValue.ToString line in these
-            ' methods.
+            ' SelectedValue is empty when no item is selected, which GetData reads as the open end.
             Preset.AddBulkTagValue("CatFrom", .cmbBegCategory.SelectedValue.ToString)
             Preset.AddBulkTagValue("CatEnd", .cmbEndCategory.SelectedValue.ToString)
             Preset.SaveBulkTags(PresetSystem, _ReportSelection.ToUpper, "00", "0001")
@@ -398,8 +395,8 @@ Partial Public Class frmReport
 
             'Save primary sorts
             For idx = 1 To 6
-                ' This method has no Try around its loops. A missing control or an empty
-                ' SelectedValue throws here and ends the method before SaveBulkTags, so none of
+                ' This method has no Try around its loops. A missing control throws here and
+                ' ends the method before SaveBulkTags, so none of
                 ' this report's tags are saved. Keys are unpadded (Sort1 to Sort6), unlike the
                 ' Sort01 form in FAS070.
                 cbo = DirectCast(.grpGroupBox.Controls("qcmbPrimarySort" & idx.ToString), _

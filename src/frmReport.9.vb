@@ -113,8 +113,7 @@ Partial Public Class frmReport
         End Try
         With UC
             Preset.AddBulkTagValue("Title", .qtxtReportName.Text)
-            ' SelectedValue is Nothing when no item is selected, and ToString then throws; nothing
-            ' in this method catches it, so SaveBulkTags is not reached.
+            ' SelectedValue is empty when no item is selected.
             Preset.AddBulkTagValue("Sort", .qcmbSort.SelectedValue.ToString)
             Preset.AddBulkTagValue("Year", .qtxtReplacementYear.Text)
             Preset.AddBulkTagValue("LocFrom", .cmbBegLocation.SelectedValue.ToString)

@@ -37,9 +37,9 @@ Partial Public Module modGlobal
         Return theDate.ToString("MMddyy")
     End Function
 
-    ''' <summary>value padded on the left with zeros to size (never cut).</summary>
+    ''' <summary>value padded on the left with zeros to size (never cut); empty stays empty.</summary>
     Public Function ZeroPad(ByVal value As String, ByVal size As Integer) As String
-        Return If(value, "").PadLeft(size, "0"c)
+        Return If(value = "", "", value.PadLeft(size, "0"c))
     End Function
 
     ''' <summary>Gives a menu item and a toolbar button (either may be Nothing) the named icon and tool tip.</summary>

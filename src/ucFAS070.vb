@@ -149,7 +149,7 @@ Public Class ucFAS070
 
             ' The field combos are named cboFieldName1 to cboFieldName12 without padding, but the
             ' range boxes use two digits. Each slot adds 2+8+8 = 18 characters. A slot whose combo
-            ' has no SelectedValue throws and is skipped.
+            ' has no row picked adds position 00 and its range boxes.
             For intIndex = 1 To 12
                 Try
                     sFieldID = DirectCast(Me.UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & intIndex.ToString), TELTANORSystem.GUI.Controls.TELTANORComboBox).SelectedValue.ToString()

@@ -111,7 +111,7 @@ Public Class ucFAS108
                 stBuilder.Append(modGlobal.getMMDDYYDateFromDate(.qdtpDateTo.DateOnScreen))
             End If
 
-            ' SelectedValue must be set here or ToString throws. ClearField sets both lists after
+            ' SelectedValue must be set here or it is empty. ClearField sets both lists after
             ' they are loaded.
             stBuilder.Append(.cmbIncludeNoSerial.SelectedValue.ToString())
             stBuilder.Append(.cmbPrintTabBarCode.SelectedValue.ToString)

@@ -37,7 +37,7 @@ Partial Public Class ucFAS127
             Dim qCmb As TELTANORComboBox
 
             ' Each sort combo adds its 2-character value, so this part is always 12 wide. If a
-            ' combo has no selection, SelectedValue is Nothing and ToString throws.
+            ' combo has no selection, its SelectedValue is empty.
             For intSortCount As Integer = 1 To 6
                 ' Found by name, so the combos must stay named qcmbPrimarySort1 to
                 ' qcmbPrimarySort6 inside grpGroupBox. A name that is not found gives Nothing.

@@ -24,11 +24,10 @@ Namespace TELTANORSystem.TELTANORNetBase
                                      ByVal showCapsLock As Boolean, ByVal showNumLock As Boolean, ByVal showDistrict As Boolean,
                                      ByVal showSite As Boolean, ByVal showMode As Boolean, ByVal showMessage As Boolean,
                                      ByVal stripMode As TELTANORStatusStripMode, ByVal formMode As DATA_FORM_MODE)
-            If _strip IsNot Nothing Then
-                _form.Controls.Remove(_strip)
-                _strip.Dispose()
-                _clock.Dispose()
-            End If
+            ' A form keeps one strip: one set up before (by this or another manager) goes.
+            For Each old As Control In _form.Controls.Find("ssStatusManager", False)
+                old.Dispose()
+            Next
             _strip = New StatusStrip With {.Name = "ssStatusManager", .Dock = DockStyle.Bottom}
             _message = AddLabel("tslStatusMessage", showMessage, True)
             _usersec = AddLabel("tslUserSec", False, False)
@@ -48,7 +47,7 @@ Namespace TELTANORSystem.TELTANORNetBase
             _form.Controls.Add(_strip)
             _clock = New Timer With {.Interval = 1000}
             AddHandler _clock.Tick, Sub() UpdateInfo()
-            AddHandler _form.Disposed, Sub() _clock.Dispose()
+            AddHandler _strip.Disposed, Sub() _clock.Dispose()
             UpdateInfo()
             _clock.Start()
         End Sub

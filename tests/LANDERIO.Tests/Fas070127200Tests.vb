@@ -91,6 +91,26 @@ Public Class Fas070127200Tests
         Assert.Empty(JobLog())
     End Sub
 
+    ''' <summary>Range boxes only passed through stay empty; Clear Screen leaves each field list empty.</summary>
+    <Fact>
+    Public Sub Fas070RangeBoxesPassedThroughStayEmptyAndClearEmptiesTheFieldLists()
+        Dim form As frmReport = OpenReport("FAS070")
+        ShowTab(form.FAS070, 2)
+        Dim acc As ucAccountSelection = form.FAS070.UcAccountSelection1
+        acc.cboFieldName3.SelectedIndex = acc.cboFieldName3.FindStringExact("OB - OBJECT")
+        For Each box As Control In {acc.txtRangeFrom03, acc.txtRangeTo03, acc.txtRangeFrom04, acc.cboFieldName3}
+            box.Focus()
+            Application.DoEvents()
+        Next
+        Assert.Equal({"", "", ""}, {acc.txtRangeFrom03.Text, acc.txtRangeTo03.Text, acc.txtRangeFrom04.Text})
+        acc.txtRangeFrom03.Text = "01"
+        acc.txtRangeTo03.Text = "02"
+        form.tlStrpBttnClear.PerformClick()
+        Application.DoEvents()
+        Assert.Equal({"", ""}, {acc.cboFieldName3.Text, acc.txtRangeFrom03.Text})
+        Assert.Equal({"Launch Job: Job launched: J000000001"}, SubmitReport(form))
+    End Sub
+
     <Fact>
     Public Sub Fas127SubmitLogsPeriodSkipSortsAndPickedRanges()
         Dim form As frmReport = OpenReport("FAS127")

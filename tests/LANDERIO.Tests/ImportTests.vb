@@ -8,7 +8,6 @@ Public Class ImportTests
     ''' <summary>Starts the program and opens the import from the main window's tree.</summary>
     Private Function OpenImport() As frmFASImport
         _folder = StartProgram()
-        Info.VersionNumber = "001"
         Dim main As frmMain = EntryPoint._mainForm
         main.Show()
         Application.DoEvents()
@@ -130,6 +129,10 @@ Public Class ImportTests
         Assert.True(frm.IsDisposed)
         Assert.DoesNotContain(Store(), Function(s) s.Contains("0000001002"))
         Assert.Equal(2, Store().Length)
+        ' Reopened after Delete Assets, the import is back in add mode with the add layout.
+        frm = OpenImport()
+        Assert.True(frm.tsmImportAssets.Checked)
+        Assert.Equal("Status,TAG,ASSET,SITE,DESC,CATG,COST", Headers(frm))
     End Sub
 
     <Fact>

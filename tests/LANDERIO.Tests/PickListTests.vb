@@ -79,6 +79,7 @@ Public Class PickListTests
         data(0) = c2 : data(2) = c1
         Dim returned As New List(Of String())
         Dim f As Form = Open(formName, masterFileID, data, returned)
+        Assert.True(f.Controls.Find("ssStatusManager", False).Length <= 1, "one set of status strips")
         Assert.Equal({e1, e2, ""}, Slots(f).Take(3))
 
         AddEntry(f, e3)

@@ -117,7 +117,7 @@ Public Class ReportTests
         PressKey(f, Keys.Control Or Keys.A)
         PressKey(f, Keys.Shift Or Keys.F1)
         Assert.Equal("", f.FAS080.qtxtReportName.Text)
-        Assert.Null(f.FAS080.cmbEndCategory.SelectedValue)
+        Assert.Equal("", f.FAS080.cmbEndCategory.SelectedValue)
         PressKey(f, Keys.F12)
         Assert.True(f.IsDisposed)
 
@@ -127,6 +127,37 @@ Public Class ReportTests
         Assert.Equal("VEHICLES", f.FAS080.cmbEndCategory.Text)
         SubmitReport(f)
         Assert.Equal(Data(JobLog()(0)), Data(JobLog()(1)))
+    End Sub
+
+    ''' <summary>Whether the picker shows a date on screen: dark pixels left of its drop-down button.</summary>
+    Private Shared Function ShowsADate(ByVal picker As Control) As Boolean
+        Application.DoEvents()
+        Dim area As Rectangle = picker.RectangleToScreen(New Rectangle(4, 4, picker.Width - 28, picker.Height - 8))
+        Using shot As New Bitmap(area.Width, area.Height)
+            Using g As Graphics = Graphics.FromImage(shot)
+                g.CopyFromScreen(area.Location, Point.Empty, area.Size)
+            End Using
+            Return Enumerable.Range(0, area.Width * area.Height).Any(Function(i) shot.GetPixel(i Mod area.Width, i \ area.Width).GetBrightness() < 0.4)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Save Preset on ranges left as the screen opens: Clear and Retrieve show the date they hold,
+    ''' the blanks come back, and the job covers the whole range.
+    ''' </summary>
+    <Fact>
+    Public Sub APresetOfBlankRangesComesBackAndSendsTheWholeRange()
+        Dim f As frmReport = OpenReport("FAS080")
+        Fill(f, "qtxtReportName=ALL SITES;qdtpCutoffDate=2026-01-05")
+        PressKey(f, Keys.Control Or Keys.A)
+        PressKey(f, Keys.Shift Or Keys.F1)
+        Assert.False(ShowsADate(f.FAS080.qdtpCutoffDate))
+        Fill(f, Locs & Cats)
+        PressKey(f, Keys.Control Or Keys.T)
+        Assert.True(ShowsADate(f.FAS080.qdtpCutoffDate))
+        Assert.Equal("", f.FAS080.cmbBegLocation.Text)
+        SubmitReport(f)
+        Assert.Equal("ALL SITES".PadRight(30) & "00009999" & "0099" & "010526", Data(Assert.Single(JobLog())).Substring(0, 48))
     End Sub
 
     ''' <summary>The checks before a job is sent (CheckGenericRange's rules, the required fields).</summary>
@@ -166,7 +197,6 @@ Public Class ReportTests
     <Fact>
     Public Sub JobScriptAndRecentJobsShowTheJobsLaunched()
         Dim f As frmReport = OpenReport("FAS020")
-        Assert.False(f.tsmRecentJobs.Enabled)
         Fill(f, "qtxtReportName=FIRST")
         SubmitReport(f)
         Fill(f, "qtxtReportName=SECOND")
@@ -178,7 +208,11 @@ Public Class ReportTests
         Assert.Contains("!RUN FAS020.PJFAS.PACT;INFO=""SECOND", script.RichText)
         Assert.DoesNotContain("FIRST", script.RichText)
 
+        ' Every report screen opened after a job was launched offers the list.
+        PressKey(f, Keys.F12)
+        f = OpenReport("FAS030", AppServer.DataFolder)
         Assert.True(f.tsmRecentJobs.Enabled)
+        Assert.Equal("Recently Submitted Jobs", f.tsmRecentJobs.Text)
         PressKey(f, Keys.Alt Or Keys.V)
         Dim grid As DataGridView = Application.OpenForms.OfType(Of frmRecentJobs).Single().grdJobs
         Assert.True(grid.Visible)

@@ -1,7 +1,8 @@
 ' Stand-in for the vendor framework's combo box: a ComboBox with the designer properties, the
 ' caption label, Editable (no typing or picking when False), and the list calls AddItem, Clear
 ' and ListCount. Items added with AddItem stay at the top of the list when a DataSource is set.
-' Setting Text to "" clears the selection, also in a drop-down list.
+' Setting Text to "" clears the selection, also in a drop-down list; with no item picked,
+' SelectedValue is "" (an empty value, as the framework's combo gives it).
 Imports TELTANORSystem.ConstantsAndStructures.TELTANOREnumerations
 
 Namespace TELTANORSystem.GUI.Controls
@@ -141,7 +142,8 @@ Namespace TELTANORSystem.GUI.Controls
                 Return MyBase.Text
             End Get
             Set(ByVal value As String)
-                If String.IsNullOrEmpty(value) Then SelectedIndex = -1
+                ' Twice: Mono's bound list goes to its first row on the first -1.
+                If String.IsNullOrEmpty(value) Then SelectedIndex = -1 : SelectedIndex = -1
                 MyBase.Text = value
             End Set
         End Property
@@ -221,9 +223,10 @@ Namespace TELTANORSystem.GUI.Controls
             End Set
         End Property
 
-        ''' <summary>The selected item's value: the bound row's ValueMember, or an AddItem value.</summary>
+        ''' <summary>The selected item's value: the bound row's ValueMember, or an AddItem value; "" when none is picked.</summary>
         Public Shadows Property SelectedValue As Object
             Get
+                If SelectedIndex < 0 Then Return ""
                 If MyBase.DataSource IsNot Nothing Then Return MyBase.SelectedValue
                 Dim item As ComboItem = TryCast(SelectedItem, ComboItem)
                 Return If(item Is Nothing, SelectedItem, item.Value)

@@ -182,6 +182,8 @@ Namespace TELTANORSystem.GUI.Controls
             _cleared = Not withDate
             MyBase.Format = If(withDate, _format, DateTimePickerFormat.Custom)
             MyBase.CustomFormat = If(withDate, _customFormat, " ")
+            ' Mono does not redraw on a new CustomFormat: what is shown must be what is held.
+            Invalidate()
         End Sub
 
         ''' <summary>
