@@ -42,7 +42,6 @@ Public Module EntryPoint
     ''' <summary>Everything before the main window; False when the sign-in fails.</summary>
     Public Function StartUp() As Boolean
         If Not SignIn.Run() Then Return False
-        IsDevMode = Environment.GetEnvironmentVariable("LANDERIO_DEVMODE") = "1"
         _SCB = New MySocketCallBack()
         _SCBJobMenu = New MySocketCallBack()
         _HRSCB = New MySocketCallBack()
@@ -76,17 +75,20 @@ Public Module EntryPoint
             _dtM_Field_Master.Rows.Add(fm.FieldId, fm.FieldMnemonic, fm.FieldNameShort, fm.FieldName, fm.FieldMnemonic & " - " & fm.FieldName)
         Next
 
-        _dtFassetSite = NoNameTable(_FASSETSiteDictionary.Values.Cast(Of SITE).Where(Function(s) s.DiNo = TELTANORClass.UserDiNo).Select(Function(s) {s.No, s.Name}))
-        _dtFassetCategory = NoNameTable(_FASSETCategoryDictionary.Values.Cast(Of CATEGORY).Where(Function(c) c.DiNo = TELTANORClass.UserDiNo).Select(Function(c) {c.No, c.Name}))
+        _dtFassetSite = NoNameTable()
+        For Each s As SITE In _FASSETSiteDictionary.Values
+            If s.DiNo = TELTANORClass.UserDiNo Then _dtFassetSite.Rows.Add(s.No, s.Name)
+        Next
+        _dtFassetCategory = NoNameTable()
+        For Each c As CATEGORY In _FASSETCategoryDictionary.Values
+            If c.DiNo = TELTANORClass.UserDiNo Then _dtFassetCategory.Rows.Add(c.No, c.Name)
+        Next
     End Sub
 
-    Private Function NoNameTable(ByVal rows As IEnumerable(Of String())) As DataTable
+    Private Function NoNameTable() As DataTable
         Dim dt As New DataTable()
         dt.Columns.Add("No")
         dt.Columns.Add("Name")
-        For Each r As String() In rows
-            dt.Rows.Add(r(0), r(1))
-        Next
         Return dt
     End Function
 

@@ -38,8 +38,11 @@ Public Class frmMain
             DisplayStatus("No menu options were retrieved")
             Return
         End If
-        Dim shown() As LinkNode = nodes.Where(Function(n) LinkNode.ShouldLinkNodeBeDisplayed(n)).ToArray()
-        SystemSecurityManager.ResolveLinkNodeSecurity(shown)
+        Dim shown As New List(Of LinkNode)
+        For Each node As LinkNode In nodes
+            If LinkNode.ShouldLinkNodeBeDisplayed(node) Then shown.Add(node)
+        Next
+        SystemSecurityManager.ResolveLinkNodeSecurity(shown.ToArray())
         Dim heading As LinkNode = Nothing
         For Each node As LinkNode In shown
             node.Text = Trim(node.Description)

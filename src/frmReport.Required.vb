@@ -1,25 +1,22 @@
-Imports System.Reflection
-
 Partial Public Class frmReport
 
     ''' <summary>
-    ''' Registers the screen's required fields for Ctrl+H: those its GetRequiredFields gives, or,
-    ''' for a screen without one, its controls tagged "R".
+    ''' Registers for Ctrl+H the controls tagged "R" on a screen that has no GetRequiredFields.
     ''' </summary>
-    Private Sub RegisterRequiredFields(ByVal panel As UserControl)
-        If panel Is Nothing Then Return
-        Dim getter As MethodInfo = panel.GetType().GetMethod("GetRequiredFields", BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-        Dim fields() As Control
-        If getter IsNot Nothing Then
-            fields = CType(getter.Invoke(panel, Nothing), Control())
-        Else
-            fields = TaggedRequired(panel).ToArray()
-        End If
-        If fields IsNot Nothing AndAlso fields.Length > 0 Then RequiredFieldsHighlighter.RegisterForm(Me, fields)
+    Private Sub RegisterTaggedRequired(ByVal panel As Control)
+        Dim fields As New List(Of Control)
+        AddTaggedRequired(panel, fields)
+        RequiredFieldsHighlighter.RegisterForm(Me, fields.ToArray())
     End Sub
 
-    Private Shared Function TaggedRequired(ByVal parent As Control) As IEnumerable(Of Control)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c.Tag Is String AndAlso Trim(CStr(c.Tag)) = "R", {c}, TaggedRequired(c)))
-    End Function
+    Private Shared Sub AddTaggedRequired(ByVal parent As Control, ByVal fields As List(Of Control))
+        For Each c As Control In parent.Controls
+            If TypeOf c.Tag Is String AndAlso Trim(CStr(c.Tag)) = "R" Then
+                fields.Add(c)
+            Else
+                AddTaggedRequired(c, fields)
+            End If
+        Next
+    End Sub
 
 End Class

@@ -62,7 +62,11 @@ Partial Public Module modGlobal
 
     Private Sub SetUserSetting(ByVal name As String, ByVal value As String)
         Dim lines As New List(Of String)
-        If IO.File.Exists(UserSettingsFile) Then lines.AddRange(IO.File.ReadAllLines(UserSettingsFile).Where(Function(l) Not l.StartsWith(name & "=")))
+        If IO.File.Exists(UserSettingsFile) Then
+            For Each line As String In IO.File.ReadAllLines(UserSettingsFile)
+                If Not line.StartsWith(name & "=") Then lines.Add(line)
+            Next
+        End If
         lines.Add(name & "=" & value)
         IO.File.WriteAllLines(UserSettingsFile, lines)
     End Sub

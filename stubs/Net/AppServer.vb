@@ -14,8 +14,6 @@ Partial Public Class AppServer
     End Class
 
     Public Class Request
-        Public Proxy As TELTANORSocketProxy
-        Public Task As ServerTaskInfo
         Public Command As ServerCommandInfo
         Public Replies As New List(Of Reply)
         ''' <summary>Set when the request is one part of a longer exchange and has no answer.</summary>
@@ -61,13 +59,6 @@ Partial Public Class AppServer
         End Get
     End Property
 
-    Public Shared ReadOnly Property TimeoutSeconds As Integer
-        Get
-            Dim s As String = Environment.GetEnvironmentVariable("LANDERIO_SERVER_TIMEOUT")
-            Return If(String.IsNullOrEmpty(s), 30, CInt(s))
-        End Get
-    End Property
-
     ''' <summary>The lines of a data file, or none when it does not exist.</summary>
     Public Shared Function ReadLines(ByVal fileName As String) As List(Of String)
         Dim p As String = Path.Combine(DataFolder, fileName)
@@ -80,8 +71,8 @@ Partial Public Class AppServer
         File.WriteAllLines(Path.Combine(DataFolder, fileName), lines)
     End Sub
 
-    Public Shared Function Handle(ByVal proxy As TELTANORSocketProxy, ByVal task As ServerTaskInfo, ByVal cmd As ServerCommandInfo) As Request
-        Dim req As New Request With {.Proxy = proxy, .Task = task, .Command = cmd}
+    Public Shared Function Handle(ByVal task As ServerTaskInfo, ByVal cmd As ServerCommandInfo) As Request
+        Dim req As New Request With {.Command = cmd}
         Dim name As String = String.Format("Handle_{0}_{1}_{2}_{3}", Trim(task.Task_App), Trim(task.Task_Module), cmd.Command, cmd.CmdOption)
         Dim m As MethodInfo = GetType(AppServer).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Static)
         If m Is Nothing Then

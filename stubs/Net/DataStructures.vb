@@ -22,7 +22,6 @@ Namespace TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures
         Public Property Command As String
         Public Property CmdOption As String
         Public Property SubOption As String
-        Public Property WaitFlag As String
         Public Property Data As String
         Public Property RecordSize As String
 
@@ -31,7 +30,6 @@ Namespace TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures
             Me.Command = command
             Me.CmdOption = cmdOption
             Me.SubOption = subOption
-            Me.WaitFlag = waitFlag
             Me.Data = If(data, "")
             RecordSize = Me.Data.Length.ToString("0000")
         End Sub

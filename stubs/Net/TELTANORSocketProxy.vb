@@ -2,7 +2,7 @@
 ' request is handed to the in-process application-server stand-in (AppServer), and its replies
 ' are posted back on the UI thread to the callback that the proxy was created with, so that the
 ' caller's DoEvents wait loop receives them. A request that is never answered ends in
-' ServerTimeout after LANDERIO_SERVER_TIMEOUT seconds (30 by default).
+' ServerTimeout after 30 seconds.
 Imports TELTANORSystem.ConstantsAndStructures.TELTANORDataStructures
 
 Namespace TELTANORSystem.TELTANORNetBase
@@ -57,7 +57,7 @@ Namespace TELTANORSystem.TELTANORNetBase
 
         Public Sub SendCommand(ByVal taskInfo As ServerTaskInfo, ByVal cmdInfo As ServerCommandInfo)
             StopTimer()
-            Dim req As AppServer.Request = AppServer.Handle(Me, taskInfo, cmdInfo)
+            Dim req As AppServer.Request = AppServer.Handle(taskInfo, cmdInfo)
             If _poster Is Nothing Then
                 _poster = New Control()
                 _poster.CreateControl()
@@ -74,7 +74,7 @@ Namespace TELTANORSystem.TELTANORNetBase
             Next
             If replies.Count = 0 OrElse replies.Last().Header.strStatus <> "03" AndAlso replies.Last().Header.strStatus <> "04" Then
                 If req.Silent Then Return
-                _timer = New Timer() With {.Interval = AppServer.TimeoutSeconds * 1000}
+                _timer = New Timer() With {.Interval = 30000}
                 _timer.Start()
             End If
         End Sub

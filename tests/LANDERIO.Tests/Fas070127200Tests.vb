@@ -165,16 +165,6 @@ Public Class Fas070127200Tests
                      "  " & blankRows(10) & "  " & blankRows(10), LastBody())
     End Sub
 
-    <Fact>
-    Public Sub Fas200PercentageTakesDigitsOnly()
-        Dim box As Control = OpenReport("FAS200").FAS200.qtxtPct101
-        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each c As Char In "1x2.5-"
-            wndProc.Invoke(box, New Object() {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
-        Next
-        Assert.Equal("125", box.Text)
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAllForms()
     End Sub

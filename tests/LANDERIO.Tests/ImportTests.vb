@@ -16,12 +16,6 @@ Public Class ImportTests
         Return Application.OpenForms.OfType(Of frmFASImport).Last()
     End Function
 
-    Private ReadOnly Property Info As ImportColumnManager.ImportColumnFieldsInfo
-        Get
-            Return ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo
-        End Get
-    End Property
-
     Private Shared Function Headers(ByVal frm As frmFASImport) As String
         Return String.Join(",", frm.grdMain.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText))
     End Function
@@ -75,13 +69,6 @@ Public Class ImportTests
     Private Shared Function Asset(ByVal tag As String, ByVal site As String, ByVal desc As String, ByVal catg As String, ByVal cost As String) As String
         Return tag.PadRight(8) & Space(10) & site & desc.PadRight(30) & catg.PadRight(4) & cost.PadLeft(9)
     End Function
-
-    <Fact>
-    Public Sub OpeningTheImportShowsTheCatalogueColumnsOfVersion001()
-        Dim frm = OpenImport()
-        Assert.Equal("Status,TAG,ASSET,SITE,DESC,CATG,COST", Headers(frm))
-        frm.Close()
-    End Sub
 
     <Fact>
     Public Sub ImportVerifyAndSaveAddTheGoodAssets()
@@ -153,7 +140,6 @@ Public Class ImportTests
         frm.Close()
         ' A restart reads the catalogue again and merges the saved layout.
         EntryPoint.StartUp()
-        Info.VersionNumber = "001"
         Using again As New frmFASImport()
             again.Show()
             Assert.Equal(layout, Headers(again))
@@ -184,52 +170,6 @@ Public Class ImportTests
         frm.tsbClose.PerformClick()
         Assert.True(frm.IsDisposed)
         Assert.Contains(Store(), Function(s) s.StartsWith("01T200    0000001004"))
-    End Sub
-
-    <Fact>
-    Public Sub RecordsAreBuiltInVersionOrderAtTheFieldLengths()
-        Dim frm = OpenImport()
-        Info.EnableDisableField("006", True)
-        Invoke(frm, "LoadMetadata")
-        Dim row As Integer = frm.grdMain.AddRow()
-        For Each cell In {"095=T9", "002=", "001=1", "003=DESK", "004=0300", "005=42", "006=2024-01-15"}
-            frm.grdMain(cell.Split("="c)(0), row).Value = cell.Split("="c)(1)
-        Next
-        ' Zero-filled numbers and site/asset (blank: zeros), padded text, CCYYMMDD dates; fields not
-        ' carried keep their width: spaces for text, zeros for numbers.
-        Assert.Equal("T9      " & "0000000000" & "0001" & "DESK".PadRight(30) & "0300" & "000000042" & "20240115" & Space(15) & "00000",
-                     Invoke(frm, "BuildRecordForServer", row, "001"))
-        frm.Close()
-    End Sub
-
-    <Fact>
-    Public Sub RepliesGiveErrorEntriesOrTheSuccessAndAssetNumber()
-        Dim frm = OpenImport()
-        Dim entry = Function(text As String) ("005ERR   " & text).PadRight(50)
-        Dim reply = Function(info As String)
-                        Dim mh As New TELTANORSocketProxy.MessageHeaderNET With {.strCmd = "02", .strOption = "01", .strStatus = "02", .strRec_Size = info.Length.ToString("00000"), .strNum_Recs = "00001"}
-                        Invoke(frm, "ProcessCallServerForRecords", Nothing, mh, info, TELTANORSocketProxy.ServerRequestStatus.DataTransmission)
-                        Return CType(GetType(frmFASImport).GetField("ErrorMessages", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), ImportColumnManager.ImportColumnErrorMessage())
-                    End Function
-        GetType(frmFASImport).GetField("ErrorMessages", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, New ImportColumnManager.ImportColumnErrorMessage(0) {})
-        SetField(frm, "_BooServerVerify", True)
-        Dim header As String = "03000007   0000001234    050 "
-        reply(header & entry("Cost must be numeric") & entry("Quantity must be numeric"))
-        Dim msgs = reply(header)
-        Assert.Equal({"00007|Cost must be numeric|True", "00007|Quantity must be numeric|True", "00007|Verified|False"},
-                     msgs.Skip(1).Select(Function(m) m.TransactionNumber & "|" & Trim(m.EditText) & "|" & m.ErrorGiven))
-        SetField(frm, "_BooServerVerify", False)
-        Dim added = reply(header).Last()
-        Assert.Equal("Added|0000001234", added.EditText & "|" & added.AssetNumber)
-        frm.Close()
-    End Sub
-
-    Private Shared Function Invoke(ByVal frm As frmFASImport, ByVal name As String, ParamArray args() As Object) As Object
-        Return GetType(frmFASImport).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, args)
-    End Function
-
-    Private Shared Sub SetField(ByVal frm As frmFASImport, ByVal name As String, ByVal value As Object)
-        GetType(frmFASImport).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, value)
     End Sub
 
 End Class

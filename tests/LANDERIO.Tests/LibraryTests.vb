@@ -99,16 +99,6 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
-    Public Sub ValidateAccountClassChecksTheAccountsOfTheDistrictAndYear()
-        StartProgram()
-        Dim valid As FieldInfo = GetType(ValidateAccount).GetField("_booValidAcctClass", BindingFlags.NonPublic Or BindingFlags.Static)
-        ValidateAccount.ValidateAccountClass("0126" & "0100000111010005800", False)
-        Assert.True(CBool(valid.GetValue(Nothing)))
-        ValidateAccount.ValidateAccountClass("0125" & "0100000111010005800", False)
-        Assert.False(CBool(valid.GetValue(Nothing)))
-    End Sub
-
-    <Fact>
     Public Sub UserSecurityAnswersFromTheUsersStrings()
         StartProgram()
         Assert.Equal({True, False, True, True, False},

@@ -1,20 +1,17 @@
 
+''' <summary>The pick lists, opened from the buttons of the screens that use them.</summary>
 <Collection("program")>
 Public Class PickListTests
+    Implements IDisposable
 
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
 
-    ''' <summary>Opens a pick list as its callers do: Data set, DataReturned and FormClosed handled, Show.</summary>
-    Private Shared Function Open(ByVal formName As String, ByVal masterFileID As String, ByVal data() As String, ByVal returned As List(Of String()), Optional ByVal setup As Action(Of Form) = Nothing) As Form
-        Dim t As Type = GetType(frmSiteSel).Assembly.GetType("LANDERIO." & formName)
-        Dim f As Form = CType(Activator.CreateInstance(t), Form)
-        t.GetProperty("Data", Hidden).SetValue(f, data)
-        If masterFileID IsNot Nothing Then t.GetProperty("MasterFileID", Hidden).SetValue(f, masterFileID)
-        Dim onReturn As Action = Sub() returned.Add(CType(t.GetMethod("GetReturnArray", Hidden).Invoke(f, Nothing), String()))
-        Dim ev As EventInfo = t.GetEvent("DataReturned", Hidden)
-        ev.GetAddMethod(True).Invoke(f, {[Delegate].CreateDelegate(ev.EventHandlerType, onReturn.Target, onReturn.Method)})
-        If setup IsNot Nothing Then setup(f)
-        f.Show()
+    ''' <summary>Clicks the screen's button and gives the pick list it opens.</summary>
+    Private Shared Function OpenList(ByVal panel As Control, ByVal button As String) As Form
+        Dim before As Form() = Application.OpenForms.Cast(Of Form).ToArray()
+        CType(panel.Controls.Find(button, True).Single(), Button).PerformClick()
+        Application.DoEvents()
+        Dim f As Form = Application.OpenForms.Cast(Of Form).Single(Function(x) Not before.Contains(x))
         ' There is no window manager under Xvfb to activate the shown form, so send what it would.
         Send(f, &H6, Keys.None)
         Return f
@@ -61,59 +58,45 @@ Public Class PickListTests
         Return Enumerable.Repeat("", n).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Add keeps the slots sorted without repeats, Remove clears the slot picked, Return hands the
+    ''' codes to the screen's boxes; reopened, the list shows them, and Clear empties every slot.
+    ''' </summary>
     <Theory>
-    <InlineData("frmSiteSel", Nothing, "0001 - MAIN HIGH SCHOOL", "0002 - LINCOLN ELEMENTARY", "0003 - DISTRICT OFFICE", 4)>
-    <InlineData("frmRoomSel", Nothing, "RM000101 - ROOM 101", "RM000102 - ROOM 102", "RM000201 - LIBRARY", 8)>
-    <InlineData("frmInvSetSel", Nothing, "INV001 - FALL INVENTORY", "INV002 - SPRING INVENTORY", "INV003 - YEAR END INVENTORY", 6)>
-    <InlineData("frmTypeSel", Nothing, "AUDI - AUDIO VISUAL", "COMP - COMPUTER EQUIPMENT", "FURN - FURNITURE", 4)>
-    <InlineData("frmBldgSel", Nothing, "BLDG0001 - MAIN BUILDING", "BLDG0002 - GYMNASIUM", "BLDG0003 - PORTABLE A", 8)>
-    <InlineData("frmDispSel", Nothing, "SCRAPD - SCRAPPED", "SOLDAU - SOLD AT AUCTION", "STOLEN - STOLEN", 6)>
-    <InlineData("frmMasterFileSelect", "location", "0001 - MAIN HIGH SCHOOL", "0002 - LINCOLN ELEMENTARY", "0003 - DISTRICT OFFICE", 4)>
-    <InlineData("frmMasterFileSelect", "category", "01 - LAND", "02 - BUILDINGS", "03 - EQUIPMENT", 2)>
-    <InlineData("frmMasterFileSelect", "building", "BLDG0001 - MAIN BUILDING", "BLDG0002 - GYMNASIUM", "BLDG0003 - PORTABLE A", 8)>
-    Public Sub PickListShowsAddsRemovesClearsAndReturnsCodes(ByVal formName As String, ByVal masterFileID As String, ByVal e1 As String, ByVal e2 As String, ByVal e3 As String, ByVal width As Integer)
-        StartProgram()
-        Dim c1 = e1.Substring(0, width), c2 = e2.Substring(0, width)
-        Dim size As Integer = If(masterFileID Is Nothing, 10, 20)
-        Dim data() As String = Blanks(size)
-        data(0) = c2 : data(2) = c1
-        Dim returned As New List(Of String())
-        Dim f As Form = Open(formName, masterFileID, data, returned)
+    <InlineData("FAI110", "qbtnSiteSel", "qtxtSite", "0001 - MAIN HIGH SCHOOL", "0002 - LINCOLN ELEMENTARY", "0003 - DISTRICT OFFICE")>
+    <InlineData("FAI110", "qbtnRoomSel", "qtxtRoom", "RM000101 - ROOM 101", "RM000102 - ROOM 102", "RM000201 - LIBRARY")>
+    <InlineData("FAI091", "qbtnInvSel", "qtxtSet", "INV001 - FALL INVENTORY", "INV002 - SPRING INVENTORY", "INV003 - YEAR END INVENTORY")>
+    <InlineData("FAI110", "qbtnBldgSel", "qtxtBldg", "BLDG0001 - MAIN BUILDING", "BLDG0002 - GYMNASIUM", "BLDG0003 - PORTABLE A")>
+    Public Sub PickListAddsRemovesClearsAndReturnsCodes(ByVal id As String, ByVal button As String, ByVal boxes As String, ByVal e1 As String, ByVal e2 As String, ByVal e3 As String)
+        Dim panel As Control = OpenReport(id).Controls.OfType(Of UserControl).Single()
+        Dim f As Form = OpenList(panel, button)
         Assert.True(f.Controls.Find("ssStatusManager", False).Length <= 1, "one set of status strips")
-        Assert.Equal({e1, e2, ""}, Slots(f).Take(3))
-
-        AddEntry(f, e3)
-        AddEntry(f, e1)
+        For Each entry As String In {e2, e3, e1, e1}
+            AddEntry(f, entry)
+        Next
         Assert.Equal({e1, e2, e3, ""}, Slots(f).Take(4))
 
-        CType(Find(f, "qtxtData1", "qlstbx1"), Control).Focus()
+        CType(Find(f, "qtxtData1"), Control).Focus()
         Application.DoEvents()
-        CType(Find(f, "qbtnRemove", "qbttnRemove"), Button).PerformClick()
+        CType(Find(f, "qbtnRemove"), Button).PerformClick()
         Assert.Equal({e1, e3, ""}, Slots(f).Take(3))
-
         CType(Find(f, "tlStrpBttnReturn"), ToolStripItem).PerformClick()
-        Dim expected() As String = Blanks(size)
-        expected(0) = c1 : expected(1) = e3.Substring(0, width)
-        Assert.Equal(expected, returned.Single().Take(size))
         Assert.False(f.Visible)
+        Dim code = Function(e As String) e.Substring(0, e.IndexOf(" - "))
+        Assert.Equal({code(e1), code(e3), ""}, {"01", "02", "03"}.Select(Function(n) Trim(panel.Controls.Find(boxes & n, True).Single().Text)))
 
-        f = Open(formName, masterFileID, data, returned)
+        f = OpenList(panel, button)
+        Assert.Equal({e1, e3, ""}, Slots(f).Take(3))
         CType(Find(f, "tlStrpBttnClear"), ToolStripItem).PerformClick()
         Assert.Equal(Blanks(10), Slots(f))
-        f.Close()
     End Sub
 
+    ''' <summary>The range pick list of FAS127: sorts, keeps slots in place, clears and closes.</summary>
     <Fact>
     Public Sub MasterFileSelectAsTheRangeScreenOpensItSortsClearsAndCloses()
-        StartProgram()
-        Dim data() As String = Blanks(20)
-        data(0) = "01" : data(1) = "03"
-        Dim returned As New List(Of String())
-        Dim asRange As Action(Of Form) = Sub(m)
-                                              CType(m, frmMasterFileSelect).MFasRange = True
-                                              CType(m, frmMasterFileSelect).AllowDups = True
-                                          End Sub
-        Dim f As frmMasterFileSelect = CType(Open("frmMasterFileSelect", "category", data, returned, asRange), frmMasterFileSelect)
+        Dim panel As Control = OpenReport("FAS127").FAS127
+        Dim f As frmMasterFileSelect = CType(OpenList(panel, "btnCategorySelections"), frmMasterFileSelect)
+        Assert.True(f.Controls.Find("ssStatusManager", False).Length <= 1, "one set of status strips")
         Dim list = Function() f.qlstBxFrom.Items.Cast(Of String).Select(Function(s) s.Substring(0, 2)).ToArray()
         Assert.Equal({"01", "02", "03", "04", "05"}, list())
 
@@ -127,6 +110,8 @@ Public Class PickListTests
         Assert.Equal({"01", "02", "03", "04", "05"}, list())
 
         ' As a range (MFasRange) the slots keep their places: Remove leaves a hole, Add fills it, duplicates allowed.
+        AddEntry(f, "01 - LAND")
+        AddEntry(f, "03 - EQUIPMENT")
         f.qlstbx1.Focus()
         f.qbttnRemove.PerformClick()
         AddEntry(f, "01 - LAND")
@@ -136,7 +121,11 @@ Public Class PickListTests
         Assert.Equal(Blanks(10), Slots(f))
         Press(f, Keys.F12)
         Assert.False(f.Visible)
-        Assert.Empty(returned)
+        Assert.Equal("", panel.Controls.Find("qtxtCatFrom1", True).Single().Text)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAllForms()
     End Sub
 
 End Class

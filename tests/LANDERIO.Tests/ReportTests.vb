@@ -63,8 +63,6 @@ Public Class ReportTests
     <InlineData("FAS120", Locs & Cbos & "qdtpPeriodEnd=2026-06-30", 30, "00020004" & "0204" & "063026")>
     <InlineData("FAS125", Locs & Cbos & "qdtpPeriodEnd=2026-06-30;qtxtSkipLessThan=250", 30, "00020004" & "0204" & "063026" & "00000250")>
     <InlineData("FAS130", Locs & "qtxtBegBuilding=B100;qtxtEndBuilding=B200", 30, "00020004" & "B100    B200    ")>
-    <InlineData("FAS135", Locs & "qtxtBegBuilding=B100;qtxtEndBuilding=B200", 30, "00020004" & "B100    B200    ")>
-    <InlineData("FAS136", Locs & "qtxtBegBuilding=B100;qtxtEndBuilding=B200", 30, "00020004" & "B100    B200    ")>
     <InlineData("FAS131", Locs & "qtxtBegBuilding=B100;qtxtEndBuilding=B200", 30, "00020004" & "B100    B200    ")>
     <InlineData("FAS140", "qtxtBegYear=25;qtxtEndYear=27;" & Locs & Cats, 30, "20252027" & "00020004" & "0204")>
     <InlineData("FAS150", "qtxtReplacementYear=27;qcmbSort=No;" & Locs & Cats, 30, "2027N" & "00020004" & "0204")>

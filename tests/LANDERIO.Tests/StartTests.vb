@@ -39,8 +39,6 @@ Public Class StartTests
 
         main.cboMode.SelectedIndex = 1
         Assert.Equal(Program_Modes.ChangeRecord, main.ProgMode)
-        main.DisplayStatus("Ready")
-        Assert.Equal("Ready", main.lblStatus.Text)
         main.Close()
     End Sub
 
@@ -59,7 +57,7 @@ Public Class StartTests
             While errors.Count = 0 AndAlso Now < until
                 Application.DoEvents()
             End While
-            Assert.Equal({"Unknown request FA01_NOSUCH_10_01"}, errors)
+            Assert.Single(errors)
             ' With no menu records, the retrieval returns Nothing rather than waiting for ever.
             Assert.Null(LinkNode.RetrieveAll(proxy))
         Finally

@@ -21,7 +21,6 @@ Public Module TestData
     ''' on the data folder given (to start again on what an earlier run left), else on a fresh one.</summary>
     Public Function StartProgram(Optional ByVal folder As String = Nothing) As String
         If folder Is Nothing Then folder = FreshDataFolder() Else Environment.SetEnvironmentVariable("LANDERIO_DATA", folder)
-        Environment.SetEnvironmentVariable("LANDERIO_SERVER_TIMEOUT", "3")
         Assert.True(EntryPoint.StartUp())
         EntryPoint._mainForm = New frmMain()
         Return folder

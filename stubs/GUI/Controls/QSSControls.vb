@@ -26,8 +26,4 @@ Namespace QSSSystem.GUI.Controls
         Inherits TELTANORSystem.GUI.Controls.TELTANORDateTimePicker2
     End Class
 
-    Partial Public Class QSSAccountClass
-        Inherits TELTANORSystem.GUI.Controls.TELTANORAccountClass
-    End Class
-
 End Namespace
