@@ -10,61 +10,27 @@ Imports TELTANORSystem.GUI.Controls
 ''' codes at the code width ("" for an empty slot).
 ''' </summary>
 Friend MustInherit Class frmCodeSel
-    Inherits Form
 
     Friend Event DataReturned()
     Private _Data() As String
     Private ReadOnly _Width As Integer
-    Private ReadOnly _ReadCodes As Func(Of IEnumerable(Of String()))
     Private ReadOnly _Codes As New SortedDictionary(Of String, String)
     Private _CurrentTextBox As Integer = 0
-    Friend ReadOnly lstData As New ListBox With {.Name = "lstData", .BackColor = Color.LemonChiffon, .Location = New Point(12, 101), .Size = New Size(306, 264), .Sorted = True, .ScrollAlwaysVisible = True}
-    Friend ReadOnly qbtnAdd As New TELTANORCommandButton With {.Name = "qbtnAdd", .Text = "Add", .Location = New Point(324, 101), .Size = New Size(92, 27)}
-    Friend ReadOnly qbtnRemove As New TELTANORCommandButton With {.Name = "qbtnRemove", .Text = "Remove", .Location = New Point(324, 134), .Size = New Size(92, 27)}
 
-    ''' <param name="readCodes">The master file's records as {district, code, name}.</param>
-    Protected Sub New(ByVal title As String, ByVal noun As String, ByVal width As Integer, ByVal readCodes As Func(Of IEnumerable(Of String())))
+    Protected Sub New(ByVal title As String, ByVal noun As String, ByVal width As Integer)
+        InitializeComponent()
         _Width = width
-        _ReadCodes = readCodes
         Text = title
-        ClientSize = New Size(729, 442)
-        Dim menu As New MenuStrip With {.Name = "MenuStrip1"}
-        Dim fileMenu As New ToolStripMenuItem("&File")
-        fileMenu.DropDownItems.Add(MenuItem("CancelCloseToolStripMenuItem", "&Cancel / Close", Keys.F12, AddressOf DoClose))
-        Dim options As New ToolStripMenuItem("&Options")
-        options.DropDownItems.AddRange({MenuItem("mnuAcceptData", "Accept &Data", Keys.F2, AddressOf DoReturn),
-            MenuItem("mnuClearScreen", "&Clear Screen", Keys.Shift Or Keys.F2, AddressOf ClearBoxes), New ToolStripSeparator(),
-            MenuItem("mnuAdd", "&Add " & noun, Keys.Control Or Keys.F6, AddressOf DoAdd),
-            MenuItem("mnuRemove", "&Remove " & noun, Keys.Control Or Keys.R, AddressOf DoRemove), New ToolStripSeparator(),
-            MenuItem("mnuPrintScreen", "&Print Screen", Keys.F11, AddressOf DoPrint)})
-        menu.Items.AddRange({fileMenu, options})
-        Dim bar As New ToolStrip With {.Name = "Toolbar1", .ImageScalingSize = New Size(24, 24)}
-        bar.Items.AddRange({BarButton("tlStrpBttnReturn", "Return Codes to Selection [F2]", "icoRETURN24", AddressOf DoReturn),
-            BarButton("tlStrpBttnClose", "Close/Cancel [F12]", "icoCANCEL24", AddressOf DoClose),
-            BarButton("tlStrpBttnClear", "Clear Selection [Shift + F2]", "icoERASE24", AddressOf ClearBoxes), New ToolStripSeparator(),
-            BarButton("tlStrpBttnPrint", "Print Screen [F11]", "icoPRINTSCREEN24", AddressOf DoPrint)})
-        For i As Integer = 0 To 9
-            Dim tb As New TELTANORTextBox With {.Name = "qtxtData" & i, .Editable = False, .Location = New Point(422, 101 + 26 * i), .Size = New Size(295, 20)}
-            AddHandler tb.GotFocus, AddressOf BoxGotFocus
-            Controls.Add(tb)
-        Next
-        AddHandler qbtnAdd.Click, Sub() DoAdd()
-        AddHandler qbtnRemove.Click, Sub() DoRemove()
-        Controls.AddRange({lstData, qbtnAdd, qbtnRemove, bar, menu})
-        MainMenuStrip = menu
+        mnuAdd.Text = "&Add " & noun
+        mnuRemove.Text = "&Remove " & noun
+        tlStrpBttnReturn.Image = TELTANORGlobal.GetTELTANORIcon("icoRETURN24").ToBitmap()
+        tlStrpBttnClose.Image = TELTANORGlobal.GetTELTANORIcon("icoCANCEL24").ToBitmap()
+        tlStrpBttnClear.Image = TELTANORGlobal.GetTELTANORIcon("icoERASE24").ToBitmap()
+        tlStrpBttnPrint.Image = TELTANORGlobal.GetTELTANORIcon("icoPRINTSCREEN24").ToBitmap()
     End Sub
 
-    Private Shared Function MenuItem(ByVal name As String, ByVal text As String, ByVal keys As Keys, ByVal action As Action) As ToolStripMenuItem
-        Dim item As New ToolStripMenuItem(text) With {.Name = name, .ShortcutKeys = keys}
-        AddHandler item.Click, Sub() action()
-        Return item
-    End Function
-
-    Private Shared Function BarButton(ByVal name As String, ByVal tip As String, ByVal icon As String, ByVal action As Action) As ToolStripButton
-        Dim item As New ToolStripButton(tip) With {.Name = name, .DisplayStyle = ToolStripItemDisplayStyle.Image, .Image = TELTANORGlobal.GetTELTANORIcon(icon).ToBitmap()}
-        AddHandler item.Click, Sub() action()
-        Return item
-    End Function
+    ''' <summary>The master file's records as {district, code, name}.</summary>
+    Protected MustOverride Function ReadCodes() As List(Of String())
 
     ''' <summary>Codes for the ten slots; blank or Nothing leaves a slot empty.</summary>
     Friend Property Data() As String()
@@ -77,7 +43,11 @@ Friend MustInherit Class frmCodeSel
     End Property
 
     Friend Function GetReturnArray() As String()
-        Return Texts().Select(Function(t) Strings.Left(t, _Width)).ToArray()
+        Dim codes(9) As String
+        For i As Integer = 0 To 9
+            codes(i) = Strings.Left(Box(i).Text, _Width)
+        Next
+        Return codes
     End Function
 
     Private Function Box(ByVal i As Integer) As TELTANORTextBox
@@ -85,11 +55,15 @@ Friend MustInherit Class frmCodeSel
     End Function
 
     Private Function Texts() As String()
-        Return Enumerable.Range(0, 10).Select(Function(i) Box(i).Text).ToArray()
+        Dim values(9) As String
+        For i As Integer = 0 To 9
+            values(i) = Box(i).Text
+        Next
+        Return values
     End Function
 
     Private Sub frmCodeSel_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
-        For Each rec As String() In _ReadCodes()
+        For Each rec As String() In ReadCodes()
             If rec(0) = TELTANORClass.UserDiNo AndAlso Not _Codes.ContainsKey(rec(1)) Then _Codes.Add(rec(1), rec(2))
         Next
         lstData.Items.Clear()
@@ -109,12 +83,16 @@ Friend MustInherit Class frmCodeSel
         lstData.Focus()
     End Sub
 
-    Private Sub BoxGotFocus(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BoxGotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles qtxtData0.GotFocus, qtxtData1.GotFocus, qtxtData2.GotFocus, qtxtData3.GotFocus, qtxtData4.GotFocus, qtxtData5.GotFocus, qtxtData6.GotFocus, qtxtData7.GotFocus, qtxtData8.GotFocus, qtxtData9.GotFocus
         _CurrentTextBox = CInt(Mid(CType(sender, Control).Name, 9))
     End Sub
 
     Private Sub ReorderBoxes()
-        Dim chosen As List(Of String) = Texts().Where(Function(t) t <> "").OrderBy(Function(t) t, StringComparer.Ordinal).ToList()
+        Dim chosen As New List(Of String)
+        For Each t As String In Texts()
+            If t <> "" Then chosen.Add(t)
+        Next
+        chosen.Sort(StringComparer.Ordinal)
         ClearBoxes()
         For i As Integer = 0 To chosen.Count - 1
             Box(i).Text = chosen(i)
@@ -131,7 +109,7 @@ Friend MustInherit Class frmCodeSel
     Private Sub DoAdd()
         Dim entry As String = CStr(lstData.SelectedItem)
         Dim open As Integer = Array.IndexOf(Texts(), "")
-        If entry IsNot Nothing AndAlso open <> -1 AndAlso Not Texts().Contains(entry) Then Box(open).Text = entry
+        If entry IsNot Nothing AndAlso open <> -1 AndAlso Array.IndexOf(Texts(), entry) = -1 Then Box(open).Text = entry
         ReorderBoxes()
         lstData.Focus()
     End Sub
@@ -148,12 +126,28 @@ Friend MustInherit Class frmCodeSel
         Close()
     End Sub
 
-    Private Sub DoPrint()
-        TELTANORFormPrinter.PrintForm(Me, True, True)
+    Private Sub qbtnAdd_Click(ByVal sender As Object, ByVal e As EventArgs) Handles qbtnAdd.Click, mnuAdd.Click
+        DoAdd()
     End Sub
 
-    Private Sub DoClose()
+    Private Sub qbtnRemove_Click(ByVal sender As Object, ByVal e As EventArgs) Handles qbtnRemove.Click, mnuRemove.Click
+        DoRemove()
+    End Sub
+
+    Private Sub tlStrpBttnReturn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlStrpBttnReturn.Click, mnuAcceptData.Click
+        DoReturn()
+    End Sub
+
+    Private Sub tlStrpBttnClose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlStrpBttnClose.Click, CancelCloseToolStripMenuItem.Click
         Close()
+    End Sub
+
+    Private Sub tlStrpBttnClear_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlStrpBttnClear.Click, mnuClearScreen.Click
+        ClearBoxes()
+    End Sub
+
+    Private Sub tlStrpBttnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlStrpBttnPrint.Click, mnuPrintScreen.Click
+        TELTANORFormPrinter.PrintForm(Me, True, True)
     End Sub
 
 End Class

@@ -5,14 +5,10 @@
 ''' saved layout.
 ''' </summary>
 Public Class frmConfigureFASImport
-    Inherits Form
 
     Public Property FormMode As frmFASImport.ImportMode
     Public Property DataChanged As Boolean
 
-    Friend WithEvents lstImported As ListBox
-    Friend WithEvents lstUnused As ListBox
-    Friend WithEvents btnInclude, btnExclude, btnTop, btnUp, btnDown, btnBottom, btnSave, btnCancel As Button
     Private _importedIds As New List(Of String)
     Private _unusedIds As New List(Of String)
 
@@ -21,36 +17,6 @@ Public Class frmConfigureFASImport
             Return ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo
         End Get
     End Property
-
-    Public Sub New()
-        Text = "Configure Import"
-        Name = "frmConfigureFASImport"
-        ClientSize = New Size(620, 330)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        MaximizeBox = False
-        MinimizeBox = False
-        StartPosition = FormStartPosition.CenterParent
-        Controls.Add(New Label With {.Text = "Fields imported, in file order (* required):", .Location = New Point(12, 10), .AutoSize = True})
-        Controls.Add(New Label With {.Text = "Fields not imported:", .Location = New Point(372, 10), .AutoSize = True})
-        lstImported = New ListBox With {.Name = "lstImported", .Location = New Point(12, 30), .Size = New Size(250, 250), .Font = New Font("Courier New", 9.0!)}
-        lstUnused = New ListBox With {.Name = "lstUnused", .Location = New Point(372, 30), .Size = New Size(236, 250), .Font = New Font("Courier New", 9.0!)}
-        Controls.AddRange({lstImported, lstUnused})
-        btnInclude = AddButton("btnInclude", "< Import", 270, 30)
-        btnExclude = AddButton("btnExclude", "Exclude >", 270, 62)
-        btnTop = AddButton("btnTop", "Top", 270, 120)
-        btnUp = AddButton("btnUp", "Up", 270, 152)
-        btnDown = AddButton("btnDown", "Down", 270, 184)
-        btnBottom = AddButton("btnBottom", "Bottom", 270, 216)
-        btnSave = AddButton("btnSave", "Save", 432, 292)
-        btnCancel = AddButton("btnCancel", "Cancel", 526, 292)
-        CancelButton = btnCancel
-    End Sub
-
-    Private Function AddButton(ByVal name As String, ByVal text As String, ByVal x As Integer, ByVal y As Integer) As Button
-        Dim b As New Button With {.Name = name, .Text = text, .Location = New Point(x, y), .Size = New Size(88, 26)}
-        Controls.Add(b)
-        Return b
-    End Function
 
     ''' <summary>The catalogue version of the mode: 001 import, 002 update, 003 delete.</summary>
     Private ReadOnly Property VersionCode As String

@@ -5,7 +5,15 @@ Friend Class frmDispSel
     Inherits frmCodeSel
 
     Public Sub New()
-        MyBase.New("Disposition Selection", "Disposition", 6, Function() _FASSETDispReasonDictionary.Values.Cast(Of DISP_REASON).Select(Function(r) {r.DiNo, r.Code, r.Name}))
+        MyBase.New("Disposition Selection", "Disposition", 6)
     End Sub
+
+    Protected Overrides Function ReadCodes() As List(Of String())
+        Dim codes As New List(Of String())
+        For Each r As DISP_REASON In _FASSETDispReasonDictionary.Values
+            codes.Add(New String() {r.DiNo, r.Code, r.Name})
+        Next
+        Return codes
+    End Function
 
 End Class

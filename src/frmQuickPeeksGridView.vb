@@ -1,15 +1,11 @@
 ''' <summary>Shows the records of one quick peek in a grid, a column a descriptor.</summary>
 Public Class frmQuickPeeksGridView
-    Inherits Form
 
     Private ReadOnly _QuickPeek As QuickPeekManager.QUICK_PEEK
-    Friend WithEvents grdDetail As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .RowHeadersVisible = False}
 
     Public Sub New(ByVal theQuickPeek As QuickPeekManager.QUICK_PEEK, ByVal qpd As QuickPeekManager.QUICKPEEK_DETAIL)
+        InitializeComponent()
         _QuickPeek = theQuickPeek
-        Size = New Size(640, 400)
-        StartPosition = FormStartPosition.CenterParent
-        Controls.Add(grdDetail)
     End Sub
 
     ''' <summary>One column a descriptor (hidden where its hide flag is Y), one row a record.</summary>

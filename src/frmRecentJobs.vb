@@ -1,20 +1,8 @@
 ''' <summary>Lists the jobs launched in this session, newest first.</summary>
 Public Class frmRecentJobs
-    Inherits Form
 
     ''' <summary>Job number, report and time of each job launched, in launch order.</summary>
     Friend Shared ReadOnly LaunchedJobs As New List(Of String())
-
-    Friend WithEvents grdJobs As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .RowHeadersVisible = False, .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
-
-    Public Sub New()
-        Text = "Recently Submitted Jobs"
-        Size = New Size(480, 300)
-        grdJobs.Columns.Add("Job", "Job")
-        grdJobs.Columns.Add("Report", "Report")
-        grdJobs.Columns.Add("Submitted", "Submitted")
-        Controls.Add(grdJobs)
-    End Sub
 
     Friend Shared Sub RecordJob(ByVal jobNumber As String, ByVal reportId As String)
         LaunchedJobs.Add({Trim(jobNumber), reportId, Now.ToString("MM/dd/yyyy HH:mm:ss")})

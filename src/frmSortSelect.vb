@@ -6,7 +6,6 @@ Imports TELTANORSystem.Databases.GLDSYS
 ''' mnemonics on in ValuesOut (16 slots, Nothing past the last) and raises ValuesOutReady.
 ''' </summary>
 Public Class frmSortSelect
-    Inherits Form
 
     Public Event ValuesOutReady()
 
@@ -14,22 +13,6 @@ Public Class frmSortSelect
     Public Property ValuesIn As String()
     Public Property ValuesOut As String()
     Public Property ReportTitle As String
-
-    Friend WithEvents lstFields As New ListBox With {.Location = New Point(10, 10), .Size = New Size(200, 240)}
-    Friend WithEvents lstSorts As New ListBox With {.Location = New Point(290, 10), .Size = New Size(200, 240)}
-    Friend WithEvents btnAdd As New Button With {.Text = "Add >", .Location = New Point(215, 60), .Size = New Size(70, 24)}
-    Friend WithEvents btnRemove As New Button With {.Text = "< Remove", .Location = New Point(215, 90), .Size = New Size(70, 24)}
-    Friend WithEvents btnUp As New Button With {.Text = "Up", .Location = New Point(215, 130), .Size = New Size(70, 24)}
-    Friend WithEvents btnDown As New Button With {.Text = "Down", .Location = New Point(215, 160), .Size = New Size(70, 24)}
-    Friend WithEvents btnOK As New Button With {.Text = "OK", .Location = New Point(330, 260), .Size = New Size(75, 24)}
-    Friend WithEvents btnCancel As New Button With {.Text = "Cancel", .Location = New Point(415, 260), .Size = New Size(75, 24)}
-
-    Public Sub New()
-        ClientSize = New Size(500, 295)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterScreen
-        Controls.AddRange(New Control() {lstFields, lstSorts, btnAdd, btnRemove, btnUp, btnDown, btnOK, btnCancel})
-    End Sub
 
     Private Sub frmSortSelect_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Text = "Sort Selection" & If(String.IsNullOrEmpty(ReportTitle), "", " - " & ReportTitle)
@@ -45,7 +28,13 @@ Public Class frmSortSelect
         Next
         For Each mnemonic As String In chosen
             If String.IsNullOrEmpty(Trim(mnemonic)) Then Continue For
-            Dim item As Object = lstFields.Items.Cast(Of Object).FirstOrDefault(Function(o) Strings.Left(CStr(o), 2) = mnemonic.PadRight(2))
+            Dim item As Object = Nothing
+            For Each o As Object In lstFields.Items
+                If Strings.Left(CStr(o), 2) = mnemonic.PadRight(2) Then
+                    item = o
+                    Exit For
+                End If
+            Next
             If item Is Nothing Then Continue For
             lstFields.Items.Remove(item)
             lstSorts.Items.Add(item)

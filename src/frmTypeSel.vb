@@ -5,7 +5,15 @@ Friend Class frmTypeSel
     Inherits frmCodeSel
 
     Public Sub New()
-        MyBase.New("Asset Type Selection", "Type", 4, Function() _FASSETAssetTypeDictionary.Values.Cast(Of ASSET_TYPE).Select(Function(r) {r.DiNo, r.Code, r.Name}))
+        MyBase.New("Asset Type Selection", "Type", 4)
     End Sub
+
+    Protected Overrides Function ReadCodes() As List(Of String())
+        Dim codes As New List(Of String())
+        For Each r As ASSET_TYPE In _FASSETAssetTypeDictionary.Values
+            codes.Add(New String() {r.DiNo, r.Code, r.Name})
+        Next
+        Return codes
+    End Function
 
 End Class
