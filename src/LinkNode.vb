@@ -303,6 +303,7 @@ Public Class LinkNode
         ' Detached at once, so a later reply on the shared callback object does not reparse into
         ' these results.
         RemoveHandler EntryPoint._SCB.NotifyReceiveComplete, AddressOf ProcessLinkNodeRetrieval
+        RemoveHandler EntryPoint._SCB.NotifyServerTimeout, AddressOf HandleTimeout
         ' Set before clearing _IsSearching, so RetrieveAll never sees both flags False before
         ' parsing finishes.
         _IsProcessing = True
@@ -349,8 +350,8 @@ Public Class LinkNode
                     ReDim Preserve buffers(x - 1)
                     theBuffer = Mid(RecordBuffers(i), position, RecordLen)
                     buffers(x - 1) = Mid(RecordBuffers(i), position, RecordLen)
-                    position += RecordLen
                 End If
+                position += RecordLen
             Next j
         Next i
 
@@ -387,7 +388,27 @@ Public Class LinkNode
     ''' node.
     ''' </summary>
     Public Overrides Function Clone() As Object
-        Return MemberwiseClone()
+        Dim ln As LinkNode = CType(MyBase.Clone(), LinkNode)
+        ln._SecurityFlag = _SecurityFlag
+        ln._enabled = _enabled
+        ln._writable = _writable
+        ln._RecordType = _RecordType
+        ln._OptionID = _OptionID
+        ln._Description = _Description
+        ln._Version = _Version
+        ln._Category_1 = _Category_1
+        ln._Category_2 = _Category_2
+        ln._Category_3 = _Category_3
+        ln._Category_RFU = _Category_RFU
+        ln._ModuleOrTaskFlag = _ModuleOrTaskFlag
+        ln._ModuleOrTaskName = _ModuleOrTaskName
+        ln._Description2 = _Description2
+        ln._TitleBarDescription = _TitleBarDescription
+        ln._HotKey = _HotKey
+        ln._ChildQuickPeeks = _ChildQuickPeeks
+        ln._UserAssociatedQuickPeeks = _UserAssociatedQuickPeeks
+        ln._RequiresLogging = _RequiresLogging
+        Return ln
     End Function
 
     Public Overrides Function ToString() As String
