@@ -293,7 +293,6 @@ Public Class MTransCtl
         If records(LBound(records)) Is Nothing Then
             TELTANORGlobal.CloseProgress()
             _IsProcessing = False
-            RaiseEvent NotifyGetRecordsDone()
 
         Else
             'Capture the record from the information returned
