@@ -67,6 +67,7 @@ Partial Public Class QuickPeekManager
         ci = New ServerCommandInfo(ti, C_CMD_QP, C_OPTION_DETAILS, "00", "N", strKey)
         ' Set before SendCommand; if a reply were raised during the send, setting it afterwards
         ' would leave the loop waiting forever.
+        _QuickPeekDetail = Nothing
         _IsProcessing = True
         _SearchSocket.SendCommand(ti, ci)
         _mainForm.DisplayStatus("Query sent to server. Waiting for reply..")
@@ -78,6 +79,7 @@ Partial Public Class QuickPeekManager
         Try
             ' Any matching reply ends the wait, but only statuses 03 and 04 detach the handlers,
             ' so removal is repeated here; a handler that is already gone is ignored.
+            RemoveHandler _SCB.NotifyReceiveComplete, AddressOf ProcessGetQuickPeekDetails
             RemoveHandler _SCB.NotifyServerTimeout, AddressOf HandleTimeOut
         Catch ex As Exception
 
@@ -538,6 +540,7 @@ Partial Public Class QuickPeekManager
         Dim ti As ServerTaskInfo = New ServerTaskInfo("HRE", "HRPPMN", "GENERAL")
         Dim ci As ServerCommandInfo
         ci = New ServerCommandInfo(ti, C_CMD_QP, C_OPTION_PEEK, "00", "N", strKey)
+        _QuickPeekResults = Nothing
         _IsProcessing = True
         _SearchSocket.SendCommand(ti, ci)
         Do While _IsProcessing = True
@@ -573,6 +576,7 @@ Partial Public Class QuickPeekManager
         Else
             qfqPeeksGridView.ShowDialog()
         End If
+        qfqPeeksGridView.Dispose()
 
     End Sub
 
