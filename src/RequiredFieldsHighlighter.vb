@@ -69,22 +69,18 @@ Public NotInheritable Class RequiredFieldsHighlighter
         RegisterForm(theForm, theControls)
     End Sub
     Public Shared Sub HighlightRegisteredForms(Highlight As Boolean)
-        Try
-            If Not _DataFormReqdFieldsMapDictionary Is Nothing Then
-                For Each thePair In _DataFormReqdFieldsMapDictionary
-                    Dim theForm As Form = thePair.Key
-                    If Highlight Then
-                        HighlightRequiredFields(theForm)
-                    Else
-                        UnHighlightRequiredFields(theForm)
-                    End If
-                Next
-                ' Raised only after every form is processed; an exception skips it silently.
-                RaiseEvent PinkChanged(Highlight)
-            End If
-        Catch x As Exception
-
-        End Try
+        If Not _DataFormReqdFieldsMapDictionary Is Nothing Then
+            For Each thePair In _DataFormReqdFieldsMapDictionary
+                Dim theForm As Form = thePair.Key
+                If Highlight Then
+                    HighlightRequiredFields(theForm)
+                Else
+                    UnHighlightRequiredFields(theForm)
+                End If
+            Next
+            ' Raised only after every form is processed; an exception skips it and reaches the caller.
+            RaiseEvent PinkChanged(Highlight)
+        End If
     End Sub
  
     Public Shared Sub HighlightRequiredFields(theForm As Form)
