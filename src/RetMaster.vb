@@ -111,6 +111,7 @@ Public Class RetMaster
                 RemoveHandler _SCB.NotifyReceiveComplete, AddressOf ProcessRecords
             ElseIf _IsUpdating Then
                 RemoveHandler _SCB.NotifyReceiveComplete, AddressOf UpdateDone
+                CloseProgress()
             End If
         Catch ex As Exception
 
@@ -136,6 +137,7 @@ Public Class RetMaster
                 RemoveHandler _SCB.NotifyReceiveComplete, AddressOf ProcessRecords
             ElseIf _IsUpdating Then
                 RemoveHandler _SCB.NotifyReceiveComplete, AddressOf UpdateDone
+                CloseProgress()
             End If
         Catch ex As Exception
 
@@ -254,6 +256,7 @@ Public Class RetMaster
     Protected Friend Sub ProcessRecords(ByVal sender As Object, ByRef MH As MessageHeaderNET, ByVal strInfo As String, ByVal ServerReqStatus As ServerRequestStatus)
         RemoveHandler _SCB.NotifyReceiveComplete, AddressOf ProcessRecords
         RemoveHandler _SCB.NotifyServerTimeout, AddressOf HandleTimeout
+        RemoveHandler _SCB.NotifyErrorInfo, AddressOf HandleError
 
         _IsProcessing = True
         ' _IsProcessing is set before _IsGettingRecords is cleared, so the second wait loop in
