@@ -325,6 +325,8 @@ Public Class SerializedObjectSaver
     ''' the status bar.
     ''' </summary>
     Private Shared Sub HandleTimeout(ByVal sender As Object)
+        RemoveHandler _SCB.NotifyProcessCommand, AddressOf ProcessCommand
+        RemoveHandler _SCB.NotifyServerTimeout, AddressOf HandleTimeout
         _IsSearching = False
         _IsProcessing = False
         _mainForm.DisplayStatus("Server timed out")
