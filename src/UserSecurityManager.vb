@@ -450,11 +450,11 @@ Public NotInheritable Class UserSecurityManager
                     t = str.Substring(3, 1) : r = OtherYearTransferFlag : Int32.TryParse(t, r) : OtherYearTransferFlag = r
                     t = str.Substring(4, 1) : r = DistrictFlag : Int32.TryParse(t, r) : DistrictFlag = r
                     t = str.Substring(5, 1) : r = FundFlag : Int32.TryParse(t, r) : FundFlag = r
-                    ' These four flags are read from positions 7 to 10 (indexes 6 to 9).
-                    RecordsApproved = HPYesNoToBoolean(str.Substring(6, 1), False)
-                    MustBalance = HPYesNoToBoolean(str.Substring(7, 1), False)
-                    MustEqualWarrant = HPYesNoToBoolean(str.Substring(8, 1), False)
-                    ReversePYtoCY = HPYesNoToBoolean(str.Substring(9, 1), False)
+                    ' These four flags are read from positions 11 to 14 (indexes 10 to 13).
+                    RecordsApproved = HPYesNoToBoolean(str.Substring(10, 1), False)
+                    MustBalance = HPYesNoToBoolean(str.Substring(11, 1), False)
+                    MustEqualWarrant = HPYesNoToBoolean(str.Substring(12, 1), False)
+                    ReversePYtoCY = HPYesNoToBoolean(str.Substring(13, 1), False)
                 Catch ex As Exception
                 End Try
             End If
@@ -628,13 +628,13 @@ Public NotInheritable Class UserSecurityManager
 #Region " Class member access methods"
 
         ''' <summary>
-        ''' Position 1 equal to "1" gives False. Any other character, a blank, or an empty string
-        ''' gives True.
+        ''' Position 1 equal to "1" gives True. Any other character, a blank, or an empty string
+        ''' gives False.
         ''' </summary>
         Private Shared Sub Parse(ByVal str As String)
             ' parse the string
 
-            _CanChangeDistrict = (Mid(str, 1, 1) <> "1")
+            _CanChangeDistrict = (Mid(str, 1, 1) = "1")
 
         End Sub
 
@@ -782,10 +782,10 @@ Public NotInheritable Class UserSecurityManager
 
         Public Shared Property SummerPay() As String
             Get
-                ' Only "R" passes through; F, Z, a blank or any other character reads as a single
+                ' Only "Z" passes through; F, a blank or any other character reads as a single
                 ' space.
-                If _SummerPay = "R" Then
-                    Return "R"
+                If _SummerPay = "Z" Then
+                    Return "Z"
                 Else
                     'return unspecified
                     Return " "

@@ -105,7 +105,7 @@ Public Class LibraryTests
                      {"01", "02", "03", "57", "0"}.Select(Function(d) UserSecurityManager.IsDistrictAllowed(d)))
         Assert.True(UserSecurityManager.USERSEC_CHGFY.AllowChange)
         Assert.Equal({"2024", "2025", "2026"}, UserSecurityManager.USERSEC_CHGFY.GetValidYears())
-        Assert.False(UserSecurityManager.USERSEC_WARAPH.CanChangeDistrict)
+        Assert.True(UserSecurityManager.USERSEC_WARAPH.CanChangeDistrict)
     End Sub
 
 End Class

@@ -18,9 +18,9 @@ Public Class SearchTests
         host.Controls.Add(search)
         host.Show()
         Application.DoEvents()
-        ' district.txt: 01 (two years), 03 and 05; CHGDIS allows 03, not 05; WARAPH "1" fixes the district.
+        ' district.txt: 01 (two years), 03 and 05; CHGDIS allows 03, not 05; WARAPH "1" lets the user change it.
         Assert.Equal({"  ", "01", "03"}, Texts(search.cmbDistrict))
-        Assert.False(search.cmbDistrict.Editable)
+        Assert.True(search.cmbDistrict.Editable)
         ' CHGFY "YY2426": the years 2024 to 2026, the logon year chosen.
         Assert.Equal({"", "2024", "2025", "2026"}, Texts(search.cmbFY))
         Assert.Equal({"01", "2026", "A - All"}, {search.CurrDist, search.CurrFY, search.cmbStatus.Text})
