@@ -312,6 +312,7 @@ Public Class ValidateAccount
                         ' A header status of 4 marks the class invalid without reading the reply
                         ' body.
                         If CLng(MH.strStatus) = 4 Then
+                            intAcctStat = CInt(MH.strStatus)
                             _booValidAcctClass = False
                         Else
                             ' Reply layout: characters 1-9 hold the field number, 10-20 the
