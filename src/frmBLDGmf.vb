@@ -106,7 +106,7 @@ Public Class frmBLDGmf
         dfi = New CultureInfo("en-US", False).DateTimeFormat
         'set date/time fields
         tslDate.Text = Now.ToShortDateString()
-        tslTime.Text = System.DateTime.Now.ToLongTimeString().ToString(dfi)
+        tslTime.Text = System.DateTime.Now.ToString("T", dfi)
         ' Rebuilt on every tick, so changes to the user's year, district or site show up without
         ' reopening the form.
         s = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
