@@ -121,7 +121,7 @@ Public Class frmDISPmf
         Dim MyDateTimeFormatInfo As DateTimeFormatInfo = New CultureInfo("en-US", False).DateTimeFormat
 
         tslDate.Text = Now.ToShortDateString
-        tslTime.Text = DateTime.Now.ToLongTimeString.ToString(MyDateTimeFormatInfo)
+        tslTime.Text = DateTime.Now.ToString("T", MyDateTimeFormatInfo)
 
         txtTempString = "Yr: " & getFullYear(UserYear) & " Dist: " & UserDiNo & " Site: " & ProcessSiteNumber(UserSite)
         tslInfo.Text = txtTempString
