@@ -236,7 +236,7 @@ Public Class frmInvSetSel
 
     Private Sub LoadInvSets()
 
-        If Not _GotSets AndAlso modGlobal._FASSETSiteDictionary IsNot Nothing Then
+        If Not _GotSets AndAlso modGlobal._FASSETInvSetDictionary IsNot Nothing Then
 
             Dim tmpInvSet As M_INV_SET = Nothing
 
