@@ -134,7 +134,7 @@ Public Class frmLOCNmf
 
     ' The date follows the current culture.
     tslDate.Text = Now.ToShortDateString
-    tslTime.Text = DateTime.Now.ToLongTimeString.ToString(dateTimeInfo)
+    tslTime.Text = DateTime.Now.ToString("T", dateTimeInfo)
 
     ' Update Information strip.
     coreInfo = "Yr: " & getFullYear(TELTANORClass.UserYear) & " " & "Dist: " & TELTANORClass.UserDiNo & " " & "Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
