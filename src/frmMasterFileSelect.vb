@@ -12,6 +12,7 @@ Public Class frmMasterFileSelect
     Private booSortByDesc As Boolean = False
     Private _CurrentTextBox As Integer = 0
     Private _GotBldgs As Boolean = False
+    Private _TextBoxesLoaded As Boolean = False
     Private _Bldgs As System.Collections.Generic.SortedDictionary(Of String, String) = New System.Collections.Generic.SortedDictionary(Of String, String)
 
     Public Sub New()
@@ -114,11 +115,14 @@ Public Class frmMasterFileSelect
     End Sub
 
     ''' <summary>
-    ''' Runs on every activation after Load, so Data and MasterFileID must be set before the form is
+    ''' Loads the slots on the first activation after Load, so Data and MasterFileID must be set before the form is
     ''' shown.
     ''' </summary>
     Private Sub frmBldgSel_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        LoadTextBoxesFromArray()
+        If Not _TextBoxesLoaded Then
+            _TextBoxesLoaded = True
+            LoadTextBoxesFromArray()
+        End If
         qlstBxFrom.Focus()
     End Sub
 
@@ -534,6 +538,7 @@ Public Class frmMasterFileSelect
     End Sub
 
     Private Sub DoClose()
+        _Canceled = True
         Me.Close()
     End Sub
 
