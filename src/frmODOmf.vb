@@ -114,7 +114,7 @@ Public Class frmODOmf
         Dim ufi As String
 
         tslDate.Text() = Now.ToShortDateString()
-        tslTime.Text() = Date.Now.ToLongTimeString.ToString(dateinfo)
+        tslTime.Text() = Date.Now.ToString("T", dateinfo)
 
         ufi = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
 
