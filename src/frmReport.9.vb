@@ -263,9 +263,9 @@ Partial Public Class frmReport
 
 #Region "FAS500 - Stock Inventory Control"
     Public Sub SaveFAS500()
-        ' Unlike the other save methods, everything here is inside one Try with an empty Catch: a
-        ' missing control or an empty cboUpdate stops the method silently, and SaveBulkTags is
-        ' then not called.
+        ' Unlike the other save methods, everything here is inside one Try: a missing control or
+        ' an empty cboUpdate stops the method, the error is shown in the status strip, and
+        ' SaveBulkTags is then not called.
         Try
             Dim UC As ucFAS500 = FAS500
             With UC
@@ -322,6 +322,7 @@ Partial Public Class frmReport
                 Preset.SaveBulkTags(PresetSystem, _ReportSelection.ToUpper, "00", "0001")
             End With
         Catch ex As Exception
+            DisplayMsg(ex.Message)
         End Try
     End Sub
 
