@@ -77,9 +77,13 @@ Friend Class frmRoomSel
     End Sub
 
     Private Sub frmRoomSel_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Activated fires whenever the form regains focus, so the slots are rebuilt from Data each
-        ' time.
-        LoadTextBoxesFromArray()
+        ' Activated fires whenever the form regains focus, so the slots are filled from Data only
+        ' the first time.
+        Static slotsLoaded As Boolean
+        If Not slotsLoaded Then
+            LoadTextBoxesFromArray()
+            slotsLoaded = True
+        End If
 
         lstData.Focus()
     End Sub
@@ -298,6 +302,7 @@ Friend Class frmRoomSel
     End Sub
 
     Private Sub DoClose()
+        _Canceled = True
         Me.Close()
     End Sub
 
