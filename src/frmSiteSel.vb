@@ -300,6 +300,7 @@ Public Class frmSiteSel
     End Sub
 
     Private Sub DoClose()
+        _Canceled = True
         Me.Close()
     End Sub
 
