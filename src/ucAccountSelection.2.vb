@@ -31,7 +31,7 @@ Partial Public Class ucAccountSelection
     End Property
 
     ''' <summary>
-    ''' Scans rows 1 to 10 and returns True if any account mask, field choice or range bound differs
+    ''' Scans rows 1 to 12 and returns True if any account mask, field choice or range bound differs
     ''' from the blank defaults. It returns False when nothing differs or when every lookup fails.
     ''' </summary>
     Private Function CheckForChangedDefaults() As Boolean
@@ -45,7 +45,7 @@ Partial Public Class ucAccountSelection
         'Inputs: none
         'Returns: whether the defaults have changed
 
-        For i = 1 To 10
+        For i = 1 To 12
             ' Each check has its own Try, so a missing or failing control skips only that one
             ' check, not the rest of the row.
             Try
