@@ -35,7 +35,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo01.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom01.Focus()
+                        txtRangeTo01.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -72,7 +72,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo02.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom02.Focus()
+                        txtRangeTo02.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -104,7 +104,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo03.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom03.Focus()
+                        txtRangeTo03.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -136,7 +136,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo04.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom04.Focus()
+                        txtRangeTo04.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -168,7 +168,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo05.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom05.Focus()
+                        txtRangeTo05.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -200,7 +200,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo06.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom06.Focus()
+                        txtRangeTo06.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -232,7 +232,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo07.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom07.Focus()
+                        txtRangeTo07.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -264,7 +264,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo08.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom08.Focus()
+                        txtRangeTo08.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -296,7 +296,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo09.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom09.Focus()
+                        txtRangeTo09.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -328,7 +328,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo10.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom10.Focus()
+                        txtRangeTo10.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -360,7 +360,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo11.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom11.Focus()
+                        txtRangeTo11.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
@@ -392,7 +392,7 @@ Partial Public Class ucAccountSelection
                 If txtRangeTo12.Text = "" Then
                     frmReport.DisplayMsg("Range To value is required for each specified range.")
                     Try
-                        txtRangeFrom12.Focus()
+                        txtRangeTo12.Focus()
                     Catch ex As Exception
                         'ignore any error when setting focus
                     End Try
