@@ -250,15 +250,18 @@ Partial Public Class ucAccountSelection
                     Dim theAcct As String = .FormattedText
                     ' Text is measured in a fixed Courier New 8.5 font, not in the box's own font,
                     ' so the width rule holds whatever font the box uses.
-                    Dim evalsize As SizeF = Me.CreateGraphics.MeasureString(theAcct, New Font("Courier New", 8.5))
+                    Dim evalsize As SizeF
+                    Using g As Graphics = Me.CreateGraphics, fnt As New Font("Courier New", 8.5)
+                        evalsize = g.MeasureString(theAcct, fnt)
+                    End Using
                     ' Keeps 30 px free beyond the measured text. For example, text 250 px wide in
                     ' a 200 px box makes the box 280 px.
                     If CInt(evalsize.Width) > tmpacct.Width - 30 Then
                         tmpacct.Width = CInt(evalsize.Width + 30)
                         ' The group box keeps 17 px past the box's right edge. With Left 100 and
-                        ' Width 280, the right edge is 380, so a group narrower than 363 becomes
+                        ' Width 280, the right edge is 380, so a group narrower than 397 becomes
                         ' 397 wide.
-                        If tmpacct.Left + tmpacct.Width > Me.grpAcctSelect.Width + 17 Then
+                        If tmpacct.Left + tmpacct.Width + 17 > Me.grpAcctSelect.Width Then
                             Me.grpAcctSelect.Width = tmpacct.Left + tmpacct.Width + 17
                             ' Keeps a 3 px gap between the two groups. For example, grpAcctSelect
                             ' at Left 10 and Width 397 moves grpRangeSelect to 410 if it sat left
