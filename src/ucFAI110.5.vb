@@ -66,6 +66,7 @@ Partial Public Class ucFAI110
 
 #Region " Site Selection "
     Private Sub qbtnSiteSel_Click(sender As Object, e As EventArgs) Handles qbtnSiteSel.Click
+        If _SiteSelForm IsNot Nothing AndAlso Not _SiteSelForm.IsDisposed Then _SiteSelForm.Close()
         _SiteSelForm = New frmSiteSel()
         _SiteSelForm.Data = GetSites()
         AddHandler _SiteSelForm.DataReturned, AddressOf SiteSelFormReturn
