@@ -207,6 +207,10 @@ Public Class ucFAI710
 
     ' Selection Form 
     Private Sub qbtnSetSel_Click(sender As Object, e As EventArgs) Handles qbtnSetSel.Click
+        If _SelForm IsNot Nothing AndAlso Not _SelForm.IsDisposed AndAlso _SelForm.Visible Then
+            _SelForm.Activate()
+            Return
+        End If
         _SelForm = New frmInvSetSel()
         ' Passes the ten current values in so the selection window opens with them. The window is
         ' modeless.
