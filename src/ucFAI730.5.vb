@@ -178,11 +178,11 @@ Partial Public Class ucFAI730
     Private Sub qbtnTypeSel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qbtnTypeSel1.Click
         ' _TypeSet picks which of the five type sets GetTypes reads and LoadSelectedTypes writes
         ' back. It must be set before GetTypes runs and must not change until the dialog returns.
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "1"
 
-        ' _TypeSelForm is one field shared by all five buttons. A second click while a dialog is
-        ' open replaces both it and _TypeSet, and the return handlers then act on the newest
-        ' dialog.
+        ' _TypeSelForm is one field shared by all five buttons. A dialog that is still open is
+        ' closed, which detaches its handlers, before a new one replaces it and _TypeSet.
         _TypeSelForm = New frmTypeSel
         _TypeSelForm.Data = GetTypes()
         AddHandler _TypeSelForm.DataReturned, AddressOf TypeSelFormReturn
@@ -191,6 +191,7 @@ Partial Public Class ucFAI730
     End Sub
 
     Private Sub qbtnTypeSel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qbtnTypeSel2.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "2"
 
         _TypeSelForm = New frmTypeSel
@@ -201,6 +202,7 @@ Partial Public Class ucFAI730
     End Sub
 
     Private Sub qbtnTypeSel3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qbtnTypeSel3.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "3"
 
         _TypeSelForm = New frmTypeSel
@@ -211,6 +213,7 @@ Partial Public Class ucFAI730
     End Sub
 
     Private Sub qbtnTypeSel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qbtnTypeSel4.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "4"
 
         _TypeSelForm = New frmTypeSel
@@ -221,6 +224,7 @@ Partial Public Class ucFAI730
     End Sub
 
     Private Sub qbtnTypeSel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qbtnTypeSel5.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "5"
 
         _TypeSelForm = New frmTypeSel
