@@ -19,6 +19,10 @@ Partial Public Class ucFAI730
 		qtxtSite10.Text = pstrData(9)
 	End Sub
 	Private Sub qbtnSetSel_Click(sender As Object, e As EventArgs) Handles qbtnInvSel.Click
+		' Only one picker is open at a time; closing the earlier one detaches its handlers.
+		If _InvSetSelForm IsNot Nothing AndAlso Not _InvSetSelForm.IsDisposed Then
+			_InvSetSelForm.Close()
+		End If
 		_InvSetSelForm = New frmInvSetSel
 		_InvSetSelForm.Data = GetSets()
 		AddHandler _InvSetSelForm.DataReturned, AddressOf SetSelFormReturn
