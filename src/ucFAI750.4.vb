@@ -51,6 +51,9 @@ Partial Public Class ucFAI750
     ''' </summary>
     Private Sub qbtnDispSel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles qbtnDispSel.Click
 
+        If _DispSelForm IsNot Nothing AndAlso Not _DispSelForm.IsDisposed Then
+            _DispSelForm.Close()
+        End If
         _DispSelForm = New frmDispSel
         _DispSelForm.Data = GetDisps()
         'The event handler will fire after the valid disposition is Selected using the Search Form
@@ -142,6 +145,9 @@ Partial Public Class ucFAI750
     ''' </summary>
     Private Sub qbtnSetSel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles qbtnInvSel.Click
 
+        If _InvSetSelForm IsNot Nothing AndAlso Not _InvSetSelForm.IsDisposed Then
+            _InvSetSelForm.Close()
+        End If
         _InvSetSelForm = New frmInvSetSel
         _InvSetSelForm.Data = GetSets()
         'The event handler will fire after the valid set is Selected using the Search Form
