@@ -269,6 +269,7 @@ Public Class ucFAS070
         With cboSiteTo
             'Site to
             .Clear()
+            .AddItem("", "")
             .DataSource = dv
             .ValueMember = "No"
             .DisplayMember = "Name"
@@ -314,6 +315,7 @@ Public Class ucFAS070
 
         With cboCategoryTo
             .Clear()
+            .AddItem("", "")
             .DataSource = dv2
             .ValueMember = "No"
             .DisplayMember = "Name"
