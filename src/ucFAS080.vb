@@ -72,7 +72,7 @@ Public Class ucFAS080
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
                 strTemp.Append(GetFixedLengthString("9999", 4, " "c, True))
             Else
-                strTemp.Append(GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                strTemp.Append(GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
             If .cmbBegCategory.SelectedValue Is Nothing OrElse .cmbBegCategory.SelectedValue.ToString = "" Then
                 strTemp.Append(GetFixedLengthString("00", 2, " "c, True))
