@@ -93,7 +93,7 @@ Public Class ucFAS100
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
                 sb.Append(GetFixedLengthString("9999", 4, " "c, True))
             Else
-                sb.Append(GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                sb.Append(GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
 
             ' Dates are six characters (MMDDYY), or six spaces when no date is set, so the field
