@@ -84,7 +84,7 @@ Public Class ucFAS105
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString() = "" Then
                 sbData.Append(CoreRoutines.GetFixedLengthString("9999", 4))
             Else
-                sbData.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                sbData.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
             If isZeroDate(.qdtpDateFrom.DateOnScreen) Then
                 ' An unset date goes out as six spaces, the same width as an MMDDYY date.
