@@ -95,7 +95,7 @@ Public Class ucFAS108
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
                 stBuilder.Append(CoreRoutines.GetFixedLengthString("9999", 4, " "c, True))
             Else
-                stBuilder.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                stBuilder.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
 
             ' An empty date goes out as six spaces so the fields after it keep their positions.
