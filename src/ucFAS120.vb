@@ -64,7 +64,7 @@ Public Class ucFAS120
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
                 txtSend.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString("9999", 4, " "c, True))
             Else
-                txtSend.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                txtSend.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
 
             ' Categories follow the same rule with two digits: blank sends "00" for the start and
