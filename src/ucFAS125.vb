@@ -60,7 +60,7 @@ Public Class ucFAS125
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
                 sBuilder.Append(CoreRoutines.GetFixedLengthString("9999", 4, " "c, True))
             Else
-                sBuilder.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                sBuilder.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
 
             ' Categories follow the same rule as locations, with "00" and "99" as the open bounds.
