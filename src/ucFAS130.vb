@@ -57,9 +57,9 @@ Public Class ucFAS130
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
                 sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString("9999", 4, " "c, True))
             Else
-                ' The end value is padded with '9' and the begin value with '0', so a short code
-                ' still bounds the range from the correct side.
-                sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                ' The end value is padded with '0' like the begin value, so a short code
+                ' keeps the value that was chosen.
+                sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
 
             sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qtxtBegBuilding.Text, 8, " "c, True))
