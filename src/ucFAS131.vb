@@ -68,7 +68,7 @@ Public Class ucFAS131
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString() = "" Then
                 strEndLocation = CoreRoutines.GetFixedLengthString("9999", 4, " "c, True)
             Else
-                strEndLocation = CoreRoutines.GetFixedLengthString(CStr(.cmbEndLocation.SelectedValue.ToString), 4, "9"c, False)
+                strEndLocation = CoreRoutines.GetFixedLengthString(CStr(.cmbEndLocation.SelectedValue.ToString), 4, "0"c, False)
             End If
             strBegBuilding = CoreRoutines.GetFixedLengthString(CStr(.qtxtBegBuilding.Text), 8, " "c, True)
             strEndBuilding = CoreRoutines.GetFixedLengthString(CStr(.qtxtEndBuilding.Text), 8, " "c, True)
