@@ -91,7 +91,7 @@ Public Class ucFAS140
                 ' open upward.
                 str.Append(CoreRoutines.GetFixedLengthString("9999", 4, " ", True))
             Else
-                str.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9", False))
+                str.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0", False))
             End If
 
             'category
