@@ -86,7 +86,7 @@ Public Class ucFAS150
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then                     ' Ending Location
                 sb.Append(GetFixedLengthString("9999", 4, " "c, True))
             Else
-                sb.Append(GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                sb.Append(GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
 
             ' Blank categories work the same way, with "00" and "99" as the bounds.
