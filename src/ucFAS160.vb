@@ -82,7 +82,7 @@ Public Class ucFAS160
                 If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
                     sb.Append(CoreRoutines.GetFixedLengthString("9999", 4, " "c, True))
                 Else
-                    sb.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "9"c, False))
+                    sb.Append(CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
                 End If
                 'Begin Category  pos 47 - 48
                 If .cmbBegCategory.SelectedValue Is Nothing OrElse .cmbBegCategory.SelectedValue.ToString = "" Then
