@@ -71,7 +71,7 @@ Partial Public Class ucFAS200
             For i As Integer = 1 To 5
                 cmb = .grpGroupBox.Controls("cmbCategory" & i.ToString)
                 ' The category value is space-padded on the right to two characters.
-                sbRequestData.Append(cmb.SelectedValue.ToString.PadRight(2, " "c))
+                sbRequestData.Append(Convert.ToString(cmb.SelectedValue).PadRight(2, " "c))
                 For j As Integer = 1 To 10
 
                     ' Control names carry the category digit and a two-digit row, e.g. category 2,
