@@ -34,6 +34,7 @@ Public Class ucSorts
 
 
         frmSortSelect.BalSheetOnly = Me._BalSheetOnly
+        RemoveHandler frmSortSelect.ValuesOutReady, AddressOf UpdateSortValues
         AddHandler frmSortSelect.ValuesOutReady, AddressOf UpdateSortValues
 
         ' Only the first two characters, the mnemonic, are passed. The rest of the box text is the
@@ -322,9 +323,9 @@ Public Class ucSorts
                 ' written.
                 fieldsortnum = GetFieldPosition(key) - 1
                 testValue = CType(Me.GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", Val(lint + 1))), TELTANORComboBox).Text
-                ' The blank " " item trims to nothing and stays unpadded, so it ends up as "00"
+                ' The blank " " item trims to nothing and is stored empty, so it ends up as "00"
                 ' below.
-                If Trim(testValue) <> "" Then testValue = ZeroPad(testValue, 2)
+                If Trim(testValue) <> "" Then testValue = ZeroPad(testValue, 2) Else testValue = ""
                 tempsort(fieldsortnum) = testValue
             Catch ex As Exception
                 'do nothing
