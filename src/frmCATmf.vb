@@ -142,7 +142,7 @@ Public Class frmCATmf
 
       'Handles StatusStrip fields
       tslDate.Text = Now.ToShortDateString
-      tslTime.Text = DateTime.Now.ToLongTimeString.ToString(dtfi)
+      tslTime.Text = DateTime.Now.ToString("T", dtfi)
       ' This builds "Yr: <year> Dist: <district> Site: <site>" from the current user settings.
       Dim strCompany As String = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
       tslInfo.Text = strCompany

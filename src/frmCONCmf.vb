@@ -148,7 +148,7 @@ Public Class frmCONCmf
 
         'Setup the Date and Time Updates on the Toolstrip 
         tslDate.Text = Now.ToShortDateString
-        tslTime.Text = Date.Now.ToLongTimeString.ToString(myDateFormatInfo)
+        tslTime.Text = Date.Now.ToString("T", myDateFormatInfo)
 
         ' This is rebuilt on every tick, so a change to the user's year, district or site shows
         ' within one tick.

@@ -97,7 +97,7 @@ Public Class frmDISTmf
         Dim dfi As DateTimeFormatInfo = New System.Globalization.CultureInfo("en-US", False).DateTimeFormat
 
         tslDate.Text = Now.ToShortDateString
-        tslTime.Text = Date.Now.ToLongTimeString.ToString(dfi)
+        tslTime.Text = Date.Now.ToString("T", dfi)
         strMisc = "Yr: " & getFullYear(UserYear) & " Dist: " & UserDiNo & " Site: " & ProcessSiteNumber(UserSite)
         tslInfo.Text = strMisc
     End Sub

@@ -151,7 +151,7 @@ Public Class frmROOMmf
         Dim Temp As String
 
         tslDate.Text = Now.ToShortDateString
-        tslTime.Text = Date.Now.ToLongTimeString.ToString(DTFormat)
+        tslTime.Text = Date.Now.ToString("T", DTFormat)
         Temp = "Yr: " & getFullYear(UserYear) & " Dist: " & UserDiNo & " Site: " & ProcessSiteNumber(UserSite)
         tslInfo.Text = Temp
 
