@@ -72,14 +72,18 @@ Friend MustInherit Class frmCodeSel
         Next
     End Sub
 
-    ''' <summary>As in frmSiteSel, every activation reloads the slots from Data.</summary>
+    ''' <summary>As in frmSiteSel, the first activation fills the slots from Data.</summary>
     Private Sub frmCodeSel_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
-        ClearBoxes()
-        For i As Integer = 0 To 9
-            Dim code As String = Trim(_Data(i))
-            If _Codes.ContainsKey(code) Then Box(i).Text = code & " - " & _Codes(code)
-        Next
-        ReorderBoxes()
+        Static slotsLoaded As Boolean
+        If Not slotsLoaded Then
+            ClearBoxes()
+            For i As Integer = 0 To 9
+                Dim code As String = Trim(_Data(i))
+                If _Codes.ContainsKey(code) Then Box(i).Text = code & " - " & _Codes(code)
+            Next
+            ReorderBoxes()
+            slotsLoaded = True
+        End If
         lstData.Focus()
     End Sub
 

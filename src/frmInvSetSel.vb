@@ -95,11 +95,15 @@ Public Class frmInvSetSel
     End Sub
 
     ''' <summary>
-    ''' Runs on every activation, not only the first show, so the boxes are rebuilt from Data each
-    ''' time the form regains focus.
+    ''' Runs on every activation, not only the first show, so the boxes are filled from Data only
+    ''' the first time and keep what the user picked when the form regains focus.
     ''' </summary>
     Private Sub frmInvSetSel_Activated(sender As System.Object, e As System.EventArgs) Handles Me.Activated
-        LoadTextBoxesFromArray()
+        Static slotsLoaded As Boolean
+        If Not slotsLoaded Then
+            LoadTextBoxesFromArray()
+            slotsLoaded = True
+        End If
         lstData.Focus()
     End Sub
 

@@ -79,11 +79,15 @@ Public Class frmSiteSel
 #End Region
 
     ''' <summary>
-    ''' Every activation reloads the boxes from Data, replacing whatever is shown. Data must hold at
-    ''' least ten entries by then.
+    ''' The first activation fills the boxes from Data; later ones keep what the user picked. Data
+    ''' must hold at least ten entries by then.
     ''' </summary>
     Private Sub frmSiteSel_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
-        LoadTextBoxesFromArray()
+        Static slotsLoaded As Boolean
+        If Not slotsLoaded Then
+            LoadTextBoxesFromArray()
+            slotsLoaded = True
+        End If
         lstData.Focus()
     End Sub
 
