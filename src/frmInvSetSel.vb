@@ -358,6 +358,7 @@ Public Class frmInvSetSel
     End Sub
 
     Private Sub DoClose()
+        _Canceled = True
         Me.Close()
     End Sub
 
