@@ -66,6 +66,7 @@ Public Class ucFAI091
     End Sub
 
     Private Sub qbtnInvSel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles qbtnInvSel.Click
+        If _InvSetSelForm IsNot Nothing AndAlso Not _InvSetSelForm.IsDisposed Then _InvSetSelForm.Close()
         _InvSetSelForm = New frmInvSetSel
         _InvSetSelForm.Data = GetSets()
         AddHandler _InvSetSelForm.DataReturned, AddressOf SetSelFormReturn

@@ -148,6 +148,7 @@ Partial Public Class ucFAI110
     ''' Works like the site picker, with ten building boxes in fixed order.
     ''' </summary>
     Private Sub qbtnBldgSel_Click(sender As Object, e As EventArgs) Handles qbtnBldgSel.Click
+        If _BldgSelForm IsNot Nothing AndAlso Not _BldgSelForm.IsDisposed Then _BldgSelForm.Close()
         _BldgSelForm = New frmBldgSel()
         _BldgSelForm.Data = GetBldgs()
         AddHandler _BldgSelForm.DataReturned, AddressOf BldgSelFormReturn
@@ -214,6 +215,7 @@ Partial Public Class ucFAI110
     ''' Works like the site picker, with ten room boxes in fixed order.
     ''' </summary>
     Private Sub qbtnRoomSel_Click(sender As Object, e As EventArgs) Handles qbtnRoomSel.Click
+        If _RoomSelForm IsNot Nothing AndAlso Not _RoomSelForm.IsDisposed Then _RoomSelForm.Close()
         _RoomSelForm = New frmRoomSel()
         _RoomSelForm.Data = GetRooms()
         AddHandler _RoomSelForm.DataReturned, AddressOf RoomSelFormReturn
@@ -279,6 +281,7 @@ Partial Public Class ucFAI110
     Private Sub qbtnTypeSel1_Click(sender As Object, e As EventArgs) Handles qbtnTypeSel1.Click
         ' _TypeSet must be set before GetTypes, because GetTypes and LoadSelectedTypes both use it
         ' to choose which of the five groups of ten boxes to read and fill.
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "1"
         _TypeSelForm = New frmTypeSel()
         _TypeSelForm.Data = GetTypes()
@@ -288,6 +291,7 @@ Partial Public Class ucFAI110
     End Sub
 
     Private Sub qbtnTypeSel2_Click(sender As Object, e As EventArgs) Handles qbtnTypeSel2.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "2"
         _TypeSelForm = New frmTypeSel()
         _TypeSelForm.Data = GetTypes()
@@ -297,6 +301,7 @@ Partial Public Class ucFAI110
     End Sub
 
     Private Sub qbtnTypeSel3_Click(sender As Object, e As EventArgs) Handles qbtnTypeSel3.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "3"
         _TypeSelForm = New frmTypeSel()
         _TypeSelForm.Data = GetTypes()
@@ -306,6 +311,7 @@ Partial Public Class ucFAI110
     End Sub
 
     Private Sub qbtnTypeSel4_Click(sender As Object, e As EventArgs) Handles qbtnTypeSel4.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "4"
         _TypeSelForm = New frmTypeSel()
         _TypeSelForm.Data = GetTypes()
@@ -315,6 +321,7 @@ Partial Public Class ucFAI110
     End Sub
 
     Private Sub qbtnTypeSel5_Click(sender As Object, e As EventArgs) Handles qbtnTypeSel5.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "5"
         _TypeSelForm = New frmTypeSel()
         _TypeSelForm.Data = GetTypes()

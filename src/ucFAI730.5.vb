@@ -383,6 +383,7 @@ Partial Public Class ucFAI730
     Private Sub qbtnDispSel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qbtnDispSel.Click
         ' Follows the same open, return and close pattern as the type buttons. There is only one
         ' disposal set, so no selector field is needed.
+        If _DispSelForm IsNot Nothing AndAlso Not _DispSelForm.IsDisposed Then _DispSelForm.Close()
         _DispSelForm = New frmDispSel
         _DispSelForm.Data = GetDisps()
         AddHandler _DispSelForm.DataReturned, AddressOf DispSelFormReturn
@@ -438,8 +439,9 @@ Partial Public Class ucFAI730
     End Sub
 
     Private Sub qbtnSiteSel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qbtnSiteSel.Click
-        ' Reuses the single _SiteSelForm field, so opening it again while a site dialog is open
-        ' replaces the reference the handlers use.
+        ' Reuses the single _SiteSelForm field, so a site dialog that is still open is closed,
+        ' which detaches its handlers, before the field points to the new one.
+        If _SiteSelForm IsNot Nothing AndAlso Not _SiteSelForm.IsDisposed Then _SiteSelForm.Close()
         _SiteSelForm = New frmSiteSel
         _SiteSelForm.Data = GetSites()
         AddHandler _SiteSelForm.DataReturned, AddressOf SiteSelFormReturn

@@ -296,9 +296,10 @@ Partial Public Class ucFAI750
     Private Sub qbtnTypeSel1_Click(sender As System.Object, e As System.EventArgs) Handles qbtnTypeSel1.Click
         ' GetTypes and LoadSelectedTypes both read _TypeSet. It has to be set before GetTypes runs
         ' and must hold until the picker returns.
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "1"
-        ' Only one type picker is tracked. Opening another replaces _TypeSelForm and _TypeSet, and
-        ' the return handler reads whichever was set last.
+        ' Only one type picker is tracked. One that is still open is closed, which detaches its
+        ' handlers, before _TypeSelForm and _TypeSet are replaced.
         _TypeSelForm = New frmTypeSel
         _TypeSelForm.Data = GetTypes()
         AddHandler _TypeSelForm.DataReturned, AddressOf TypeSelFormReturn
@@ -310,6 +311,7 @@ Partial Public Class ucFAI750
     End Sub
 
     Private Sub qbtnTypeSel2_Click(sender As System.Object, e As System.EventArgs) Handles qbtnTypeSel2.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "2"
         _TypeSelForm = New frmTypeSel
         _TypeSelForm.Data = GetTypes()
@@ -320,6 +322,7 @@ Partial Public Class ucFAI750
     End Sub
 
     Private Sub qbtnTypeSel3_Click(sender As System.Object, e As System.EventArgs) Handles qbtnTypeSel3.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "3"
         _TypeSelForm = New frmTypeSel
         _TypeSelForm.Data = GetTypes()
@@ -330,6 +333,7 @@ Partial Public Class ucFAI750
     End Sub
 
     Private Sub qbtnTypeSel4_Click(sender As System.Object, e As System.EventArgs) Handles qbtnTypeSel4.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "4"
         _TypeSelForm = New frmTypeSel
         _TypeSelForm.Data = GetTypes()
@@ -340,6 +344,7 @@ Partial Public Class ucFAI750
     End Sub
 
     Private Sub qbtnTypeSel5_Click(sender As System.Object, e As System.EventArgs) Handles qbtnTypeSel5.Click
+        If _TypeSelForm IsNot Nothing AndAlso Not _TypeSelForm.IsDisposed Then _TypeSelForm.Close()
         _TypeSet = "5"
         _TypeSelForm = New frmTypeSel
         _TypeSelForm.Data = GetTypes()
@@ -516,6 +521,7 @@ Partial Public Class ucFAI750
     Private Sub qbtnSiteSel_Click(sender As System.Object, e As System.EventArgs) Handles qbtnSiteSel.Click
 
         ' Follows the same modeless pattern as the type pickers, with one shared form field.
+        If _SiteSelForm IsNot Nothing AndAlso Not _SiteSelForm.IsDisposed Then _SiteSelForm.Close()
         _SiteSelForm = New frmSiteSel
         _SiteSelForm.Data = GetSites()
         AddHandler _SiteSelForm.DataReturned, AddressOf SiteSelFormReturn

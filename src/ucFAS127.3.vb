@@ -374,6 +374,7 @@ Partial Public Class ucFAS127
     '-----------------------------------------   Location Selections ------------------------------------
     Private Sub btnLocationSelections_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLocationSelections.Click
         ' A new selection form is made on every click, and the field then points to it.
+        If _mfSelForm IsNot Nothing AndAlso Not _mfSelForm.IsDisposed Then _mfSelForm.Close()
         _mfSelForm = New frmMasterFileSelect
         _mfSelForm.Data = GetLocation()
         _mfSelForm.MasterFileID = "location"
@@ -457,6 +458,7 @@ Partial Public Class ucFAS127
 
     '-----------------------------------------   Category Selections ------------------------------------
     Private Sub btnCategorySelections_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCategorySelections.Click
+        If _mfSelForm IsNot Nothing AndAlso Not _mfSelForm.IsDisposed Then _mfSelForm.Close()
         _mfSelForm = New frmMasterFileSelect
         _mfSelForm.Data = GetCategory()
         _mfSelForm.MasterFileID = "category"
