@@ -40,6 +40,7 @@ Public Class Fas070127200Tests
         ' Two sorts chosen in the sort selection (object first, then fund); break on fund.
         ShowTab(uc, 1)
         uc.UcSorts1.qbttnSorts.PerformClick()
+        uc.UcSorts1.qbttnSorts.PerformClick() ' a second click while it is open adds no second handler
         Dim sorts As frmSortSelect = Application.OpenForms.OfType(Of frmSortSelect).Single()
         Pick(sorts.lstFields, "OB", sorts.btnAdd)
         Pick(sorts.lstFields, "FD", sorts.btnAdd)
@@ -74,6 +75,7 @@ Public Class Fas070127200Tests
         form.tlStrpBttnClear.PerformClick()
         SubmitReport(form)
         Assert.Equal(Space(20), LastBody().Substring(42, 20)) ' cleared dates go out blank
+        Assert.Equal(Space(12), LastBody().Substring(30, 12)) ' and so do the site and category ranges
         form.tlStrpBttnRetrieve.PerformClick()
         SubmitReport(form)
         Assert.Equal(body, LastBody())

@@ -48,6 +48,14 @@ Public Class PickListTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The list loses the focus to another window and gets it back (WM_ACTIVATE inactive, then active).</summary>
+    Private Shared Sub Reactivate(ByVal f As Form)
+        For Each state As Integer In {0, 1}
+            GetType(Control).GetMethod("WndProc", Hidden).Invoke(f, New Object() {Message.Create(f.Handle, &H6, New IntPtr(state), IntPtr.Zero)})
+        Next
+        Application.DoEvents()
+    End Sub
+
     Private Shared Sub Press(ByVal f As Form, ByVal keys As Keys)
         Dim msg As Message = Message.Create(f.Handle, &H100, New IntPtr(keys And Keys.KeyCode), IntPtr.Zero)
         GetType(Form).GetMethod("ProcessCmdKey", Hidden).Invoke(f, New Object() {msg, keys})
@@ -74,6 +82,7 @@ Public Class PickListTests
         For Each entry As String In {e2, e3, e1, e1}
             AddEntry(f, entry)
         Next
+        Reactivate(f) ' the picks stay
         Assert.Equal({e1, e2, e3, ""}, Slots(f).Take(4))
 
         CType(Find(f, "qtxtData1"), Control).Focus()
@@ -87,8 +96,11 @@ Public Class PickListTests
 
         f = OpenList(panel, button)
         Assert.Equal({e1, e3, ""}, Slots(f).Take(3))
-        CType(Find(f, "tlStrpBttnClear"), ToolStripItem).PerformClick()
-        Assert.Equal(Blanks(10), Slots(f))
+        ' A second click while the list is open closes it and opens a new one.
+        Dim again As Form = OpenList(panel, button)
+        Assert.True(f.IsDisposed)
+        CType(Find(again, "tlStrpBttnClear"), ToolStripItem).PerformClick()
+        Assert.Equal(Blanks(10), Slots(again))
     End Sub
 
     ''' <summary>The range pick list of FAS127: sorts, keeps slots in place, clears and closes.</summary>
