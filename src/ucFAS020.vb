@@ -21,8 +21,8 @@ Public Class ucFAS020
 
     ''' <summary>
     ''' Shared, so it reads from the frmReport.FAS020 instance rather than Me, and that instance
-    ''' must exist first. The message is the transaction text, 8 spaces, district, site, year, 26
-    ''' characters of strTrans2, the length header, then the data.
+    ''' must exist first. The message is the program id, 8 spaces, district, site, year, the
+    ''' 26-character credentials, the 4-digit data length, then the data.
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
 
@@ -31,19 +31,19 @@ Public Class ucFAS020
         Dim DiNo As String = UserDiNo.PadLeft(2, "0"c)
         Dim strYear As String = UserYear.PadLeft(2, "0"c)
         Dim strSite As String = UserSite.PadLeft(4, "0"c)
-        Dim strTrans1 As String = "FAS020" & ".!P" & "JFAS" & ".!P" & "ACT           "
-        Dim strTrans2 As String = "USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP"
-        Dim MMData As String = frmReport.FAS020.GetData
-        Dim MMHDR As String = CoreRoutines.GetFixedLengthString(MMData.Length, 4, "0"c, False)
+        Dim strProgramId As String = "FAS020" & ".!P" & "JFAS" & ".!P" & "ACT           "
+        Dim strCredentials As String = "USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP"
+        Dim strData As String = frmReport.FAS020.GetData
+        Dim strDataLength As String = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
 
-        msgSend = strTrans1 _
+        msgSend = strProgramId _
                 & Space(8) _
                 & DiNo _
                 & strSite _
                 & strYear _
-                & strTrans2 _
-                & MMHDR _
-                & MMData
+                & strCredentials _
+                & strDataLength _
+                & strData
 
     End Sub
 

@@ -36,15 +36,15 @@ Public Class ucFAS070
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
         'FAS070 - REPORT FORMAT
-        Dim UCmGrp As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
-        Dim UCmYr As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim UCmLoc As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim strHeader As String = "FAS070" & ".!P" & "JFAS" & ".!P" & "ACT" & "           " 'Required for program security
-        Dim strSecure As String = "USER" & "NAME" & "PASS" & "WORD" & "ACCO" & "UNT1" & "PP" 'Required for Program Security
+        Dim strDistrict As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim strYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim strSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
+        Dim strProgramId As String = "FAS070" & ".!P" & "JFAS" & ".!P" & "ACT" & "           " 'Required for program security
+        Dim strCredentials As String = "USER" & "NAME" & "PASS" & "WORD" & "ACCO" & "UNT1" & "PP" 'Required for Program Security
         Dim strBody As String = frmReport.FAS070.GetData()
-        Dim LMsgLen As String = CoreRoutines.GetFixedLengthString(strBody.Length, 4, "0"c, False) '4
+        Dim strBodyLength As String = CoreRoutines.GetFixedLengthString(strBody.Length, 4, "0"c, False) '4
 
-        msgSend = strHeader & Space(8) & UCmGrp & UCmLoc & UCmYr & strSecure & LMsgLen & strBody
+        msgSend = strProgramId & Space(8) & strDistrict & strSite & strYear & strCredentials & strBodyLength & strBody
     End Sub
 
     Private Function GetData() As String
@@ -257,12 +257,12 @@ Public Class ucFAS070
         ' Copy gives the To list its own table, so it does not share a binding position with the
         ' From list and the two selections stay independent. A copy does not keep the source
         ' view's sort, so the sort is set again below.
-        Dim dv As DataTable = EntryPoint._dtFassetSite.Copy
+        Dim sitesCopy As DataTable = EntryPoint._dtFassetSite.Copy
         Col = "Name"
         Ord = " ASC"
         fmt = "{0} {1}"
         Try
-            dv.DefaultView.Sort = String.Format(fmt, Col, Ord)
+            sitesCopy.DefaultView.Sort = String.Format(fmt, Col, Ord)
         Catch ex As Exception
         End Try
 
@@ -270,7 +270,7 @@ Public Class ucFAS070
             'Site to
             .Clear()
             .AddItem("", "")
-            .DataSource = dv
+            .DataSource = sitesCopy
             .ValueMember = "No"
             .DisplayMember = "Name"
 
@@ -304,19 +304,19 @@ Public Class ucFAS070
             End Try
         End With
 
-        Dim dv2 As DataTable = EntryPoint._dtFassetCategory.Copy
+        Dim categoriesCopy As DataTable = EntryPoint._dtFassetCategory.Copy
         Col = "Name"
         Ord = " ASC"
         fmt = "{0} {1}"
         Try
-            dv2.DefaultView.Sort = String.Format(fmt, Col, Ord)
+            categoriesCopy.DefaultView.Sort = String.Format(fmt, Col, Ord)
         Catch ex As Exception
         End Try
 
         With cboCategoryTo
             .Clear()
             .AddItem("", "")
-            .DataSource = dv2
+            .DataSource = categoriesCopy
             .ValueMember = "No"
             .DisplayMember = "Name"
             Try

@@ -26,14 +26,13 @@ Public Class ucFAS080
 
     Public Shared Sub Send(ByRef msgSend As String)
         'Builds the request message from the screen data
-        Dim strTemp As String
         Dim strDINo As String
         Dim strYear As String
         Dim strSite As String
         Dim strPgmName As String
-        Dim strUserName As String
+        Dim strCredentials As String
         Dim strData As String
-        Dim iLen As String
+        Dim strDataLength As String
 
         ' PadLeft only widens, so a value longer than its width is kept whole and shifts every
         ' later field.
@@ -42,66 +41,64 @@ Public Class ucFAS080
         strSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         ' The trailing spaces belong to this fixed-width field.
         strPgmName = "FAS080.!PJFAS.!PACT           "
-        strUserName = "USERNAMEPASSWORDACCOUNT1PP"
+        strCredentials = "USERNAMEPASSWORDACCOUNT1PP"
 
         ' Send is shared and reads the form's FAS080 instance, not the caller's.
         strData = frmReport.FAS080.GetData()
 
         ' The length counts only the payload. With a blank cutoff date the requested widths are
         ' 30+4+4+2+2+6+1, giving "0049".
-        iLen = GetFixedLengthString(strData.Length, 4, "0"c, False)
-        ' Header order is program name, eight spaces, DI number, site, year, user block, payload
+        strDataLength = GetFixedLengthString(strData.Length, 4, "0"c, False)
+        ' Header order is program name, eight spaces, DI number, site, year, credentials, payload
         ' length, payload. Site comes before year even though year is read first.
-        strTemp = strPgmName & Space(8) & strDINo & strSite & strYear & strUserName & iLen & strData
-
-        msgSend = strTemp
+        msgSend = strPgmName & Space(8) & strDINo & strSite & strYear & strCredentials & strDataLength & strData
     End Sub
 
     Private Function GetData() As String
-        Dim strTemp As New StringBuilder(2000)
+        Dim sbData As New StringBuilder(2000)
         With frmReport.FAS080
 
-            strTemp.Append(GetFixedLengthString(.qtxtReportName.Text, 30, " "c, True))
+            sbData.Append(GetFixedLengthString(.qtxtReportName.Text, 30, " "c, True))
             ' No selection or an empty value means the full range, sent as "0000" to "9999" for
             ' locations and "00" to "99" for categories.
             If .cmbBegLocation.SelectedValue Is Nothing OrElse .cmbBegLocation.SelectedValue.ToString = "" Then
-                strTemp.Append(GetFixedLengthString("0000", 4, " "c, True))
+                sbData.Append(GetFixedLengthString("0000", 4, " "c, True))
             Else
-                strTemp.Append(GetFixedLengthString(.cmbBegLocation.SelectedValue.ToString, 4, "0"c, False))
+                sbData.Append(GetFixedLengthString(.cmbBegLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
-                strTemp.Append(GetFixedLengthString("9999", 4, " "c, True))
+                sbData.Append(GetFixedLengthString("9999", 4, " "c, True))
             Else
-                strTemp.Append(GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
+                sbData.Append(GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
             End If
             If .cmbBegCategory.SelectedValue Is Nothing OrElse .cmbBegCategory.SelectedValue.ToString = "" Then
-                strTemp.Append(GetFixedLengthString("00", 2, " "c, True))
+                sbData.Append(GetFixedLengthString("00", 2, " "c, True))
             Else
-                strTemp.Append(GetFixedLengthString(.cmbBegCategory.SelectedValue.ToString, 2, "0"c, False))
+                sbData.Append(GetFixedLengthString(.cmbBegCategory.SelectedValue.ToString, 2, "0"c, False))
             End If
             If .cmbEndCategory.SelectedValue Is Nothing OrElse .cmbEndCategory.SelectedValue.ToString = "" Then
-                strTemp.Append(GetFixedLengthString("99", 2, " "c, True))
+                sbData.Append(GetFixedLengthString("99", 2, " "c, True))
             Else
-                strTemp.Append(GetFixedLengthString(.cmbEndCategory.SelectedValue.ToString, 2, "0"c, False))
+                sbData.Append(GetFixedLengthString(.cmbEndCategory.SelectedValue.ToString, 2, "0"c, False))
             End If
 
 
             ' An unset date is sent as six spaces so the payload keeps its width.
             If isZeroDate(.qdtpCutoffDate.DateOnScreen) Then
-                strTemp.Append(Space(6))
+                sbData.Append(Space(6))
             Else
-                strTemp.Append(getMMDDYYDateFromDate(.qdtpCutoffDate.DateOnScreen))
+                sbData.Append(getMMDDYYDateFromDate(.qdtpCutoffDate.DateOnScreen))
             End If
 
             ' The last payload character flags the on-or-after cutoff filter.
             If .qchkCutoff.Checked Then
-                strTemp.Append("1")
+                sbData.Append("1")
             Else
-                strTemp.Append("0")
+                sbData.Append("0")
             End If
         End With
 
-        Return strTemp.ToString
+        Return sbData.ToString
 
     End Function
     Private Sub NumericKeyPressCheck(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)

@@ -28,10 +28,10 @@ Public Class ucFAS090
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
         Const PROGRAM_ID As String = "FAS090.!PJFAS.!PACT           "
-        Const MESSAGE_START As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Const CREDENTIALS As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' PadLeft only pads, so these values must already fit 2, 2 and 4 characters or every later
         ' field shifts.
-        Dim sDept As String = UserDiNo.PadLeft(2, "0"c)
+        Dim sDistrict As String = UserDiNo.PadLeft(2, "0"c)
         Dim sYear As String = UserYear.PadLeft(2, "0"c)
         Dim sSite As String = UserSite.PadLeft(4, "0"c)
         Dim strTranData As String = frmReport.FAS090.GetData
@@ -39,10 +39,10 @@ Public Class ucFAS090
         ' reads "0054".
         Dim strTranDataLn As String = GetFixedLengthString(strTranData.Length, 4, "0"c, False)
 
-        ' Layout: program ID, 8 blanks, dept (2), site (4), year (2), then the fixed header, a
+        ' Layout: program ID, 8 blanks, district (2), site (4), year (2), then the credentials, a
         ' 4-digit data length and the data. Site comes before year here, unlike the order the
         ' values are built above.
-        msgSend = PROGRAM_ID & Space(8) & sDept & sSite & sYear & MESSAGE_START & strTranDataLn & strTranData
+        msgSend = PROGRAM_ID & Space(8) & sDistrict & sSite & sYear & CREDENTIALS & strTranDataLn & strTranData
     End Sub
 
     Private Function GetData() As String

@@ -37,22 +37,22 @@ Public Class ucFAS100
     ''' <remarks>Implicit Use by I_BaseForm Interface - BO_FrmReports</remarks>
     Public Shared Sub Send(ByRef msgSend As String)
 
-        Dim GroupCode As String = TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
-        Dim YearDigit As String = TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim DistrictNo As String = TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim YearNo As String = TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim SiteNo As String = TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim MsgID As String = "FAS100.!PJFAS.!PACT           "
+        Dim ProgramId As String = "FAS100.!PJFAS.!PACT           "
         ''Actual Commands Sent to STRUCT on the Mainframe
-        Dim Account1 As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim Credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' Send is Shared, so the data is read from the frmReport.FAS100 instance, not from any
         ' other ucFAS100.
         Dim Data As String = frmReport.FAS100.GetData
         ' Four digits of length, so the data fits only while it stays under 10000 characters; with
         ' every field filled it is 75.
         Dim dataLen As String = TELTANORNetBase.CoreRoutines.GetFixedLengthString(Data.Length, 4, "0"c, False)
-        ' Header order is message id, 8 spaces, group code, site, year, account, 4-digit data
+        ' Header order is program id, 8 spaces, district, site, year, credentials, 4-digit data
         ' length, then the data. Site comes before year here, unlike the order the parts are built
         ' in.
-        msgSend = MsgID & Space(8) & GroupCode & SiteNo & YearDigit & Account1 & dataLen & Data
+        msgSend = ProgramId & Space(8) & DistrictNo & SiteNo & YearNo & Credentials & dataLen & Data
     End Sub
     ''' <summary>Returns a string representing the parameter(s) typed on screen below the heading section</summary>
     ''' <returns>String Data </returns>
@@ -182,7 +182,6 @@ Public Class ucFAS100
         sortCmd = "{0} {1}"
         Try : EntryPoint._dtFassetSite.DefaultView.Sort = String.Format(sortCmd, sortFld, sortType) : Catch ex As Exception : End Try
 
-        Dim temp1 As DataTable
         With cmbBegLocation
             .Clear()
 
@@ -199,15 +198,15 @@ Public Class ucFAS100
         End With
 
         ' ENDING LOCATION
-        temp1 = EntryPoint._dtFassetSite.Copy
+        Dim sitesCopy As DataTable = EntryPoint._dtFassetSite.Copy
         sortFld = "Name"
         sortType = " ASC"
         sortCmd = "{0} {1}"
-        Try : temp1.DefaultView.Sort = String.Format(sortCmd, sortFld, sortType) : Catch ex As Exception : End Try
+        Try : sitesCopy.DefaultView.Sort = String.Format(sortCmd, sortFld, sortType) : Catch ex As Exception : End Try
         With cmbEndLocation
             .Clear()
 
-            .DataSource = temp1
+            .DataSource = sitesCopy
             .ValueMember = "No"
             .DisplayMember = "Name"
             Try
@@ -233,15 +232,15 @@ Public Class ucFAS100
         End With
 
         ' ENDING CATEGORY
-        temp1 = EntryPoint._dtFassetCategory.Copy
+        Dim categoriesCopy As DataTable = EntryPoint._dtFassetCategory.Copy
         sortFld = "Name"
         sortType = " ASC"
         sortCmd = "{0} {1}"
-        Try : temp1.DefaultView.Sort = String.Format(sortCmd, sortFld, sortType) : Catch ex As Exception : End Try
+        Try : categoriesCopy.DefaultView.Sort = String.Format(sortCmd, sortFld, sortType) : Catch ex As Exception : End Try
         With cboCategoryTo
             .Clear()
 
-            .DataSource = temp1
+            .DataSource = categoriesCopy
             .ValueMember = "No"
             .DisplayMember = "Name"
             Try : .SelectedIndex = 0 : Catch ex As Exception : End Try

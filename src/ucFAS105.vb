@@ -162,7 +162,7 @@ Public Class ucFAS105
         Dim sField As String = ""
         Dim sSort As String = ""
         Dim sFormat As String = ""
-        Dim rslt1 As DataTable
+        Dim sitesCopy As DataTable
         sField = "Name"
         sSort = " ASC"    'ASC or DESC
         sFormat = "{0} {1}"
@@ -188,19 +188,19 @@ Public Class ucFAS105
         End With
 
         'Ending Location
-        rslt1 = EntryPoint._dtFassetSite.Copy()
+        sitesCopy = EntryPoint._dtFassetSite.Copy()
         sField = "Name"
         sSort = " ASC"    'ASC or DESC
         sFormat = "{0} {1}"
         Try
-            rslt1.DefaultView.Sort = String.Format(sFormat, sField, sSort)
+            sitesCopy.DefaultView.Sort = String.Format(sFormat, sField, sSort)
         Catch ex As Exception
 
         End Try
 
         With Me.cmbEndLocation
             .Clear()
-            .DataSource = rslt1
+            .DataSource = sitesCopy
             .ValueMember = "No"
             .DisplayMember = "Name"
             Try
@@ -232,19 +232,19 @@ Public Class ucFAS105
         End With
 
         'Ending Category
-        Dim rslt3 As DataTable = EntryPoint._dtFassetCategory.Copy()
+        Dim categoriesCopy As DataTable = EntryPoint._dtFassetCategory.Copy()
         sField = "Name"
         sSort = " ASC"    'ASC or DESC
         sFormat = "{0} {1}"
         Try
-            rslt3.DefaultView.Sort = String.Format(sFormat, sField, sSort)
+            categoriesCopy.DefaultView.Sort = String.Format(sFormat, sField, sSort)
         Catch ex As Exception
 
         End Try
 
         With Me.cboCategoryTo
             .Clear()
-            .DataSource = rslt3
+            .DataSource = categoriesCopy
             .ValueMember = "No"
             .DisplayMember = "Name"
             Try

@@ -35,13 +35,13 @@ Public Class ucFAS108
     End Sub
     Public Shared Sub Send(ByRef msgSend As String)
 
-        ' PadLeft only pads and never truncates, so a user number longer than 2 characters widens
-        ' the field and shifts every later header field.
-        Dim userID As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        ' PadLeft only pads and never truncates, so a district number longer than 2 characters
+        ' widens the field and shifts every later header field.
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
 
-        Dim fileName As String = "FAS108.!PJFAS.!PACT           "
+        Dim programId As String = "FAS108.!PJFAS.!PACT           "
         Dim security As String = "USERNAME" & "PASSWORD" & "ACCOUNT1PP"
 
 
@@ -52,10 +52,10 @@ Public Class ucFAS108
         ' characters, sent as "0097".
         Dim dataLen As String = CoreRoutines.GetFixedLengthString(data.Length, 4, "0"c, False)
 
-        ' Header layout is fileName (30) + 8 spaces + userID (2) + site (4) + year (2) + security
+        ' Header layout is programId (30) + 8 spaces + district (2) + site (4) + year (2) + security
         ' (26) + dataLen (4), so data starts at offset 76. Site comes before year here, unlike the
         ' order they are read above.
-        msgSend = fileName & Space(8) & userID & site & year & security & dataLen & data
+        msgSend = programId & Space(8) & district & site & year & security & dataLen & data
 
     End Sub
 

@@ -29,42 +29,22 @@ Public Class ucFAS110
     End Sub
 
     Public Shared Sub Send(ByRef msgSend As String)
-
-#Region "Variable Declaration"
-        Dim _SiteNo As String = ""
-        Dim _DINo As String = ""
-        Dim _YearNo As String = ""
-        Dim _msgHD As String = ""
-        Dim _msgFixData As String = ""
-        Dim _msgData As String = ""
-        Dim _serverName As String = ""
-        Dim _serverPrograme As String = ""
-
-#End Region
-
-        _DINo = TELTANORClass.UserDiNo
-        _DINo = _DINo.PadLeft(2, "0")
-        _YearNo = TELTANORClass.UserYear
-        _YearNo = _YearNo.PadLeft(2, "0")
-        _SiteNo = TELTANORClass.UserSite
-        _SiteNo = _SiteNo.PadLeft(4, "0")
-
-        'Create header 
-        _serverName = "FAS110."
-        _serverPrograme = "!PJFAS."
-        _msgHD = "!PACT           "
-        _msgFixData = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
+        Dim programId As String = "FAS110.!PJFAS.!PACT           "
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
         ' Send is Shared, so it reads the instance held by frmReport.FAS110; that panel must be
         ' loaded before Send is called.
-        _msgData = frmReport.FAS110.GetData()
+        Dim data As String = frmReport.FAS110.GetData()
 
         ' The length counts only the data part, as four characters padded with 0.
-        Dim strLength As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(_msgData.Length, 4, "0"c, False)
+        Dim strLength As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(data.Length, 4, "0"c, False)
 
-        ' The request is laid out as server name, program, header, eight spaces, division (2),
-        ' site (4), year (2), fixed data, a four-character length of the data part, then the data.
-        msgSend = _serverName & _serverPrograme & _msgHD & Space(8) & _DINo & _SiteNo & _YearNo & _msgFixData & strLength & _msgData
+        ' The request is laid out as the program id, eight spaces, district (2), site (4), year (2),
+        ' credentials, a four-character length of the data part, then the data.
+        msgSend = programId & Space(8) & district & site & year & credentials & strLength & data
     End Sub
 
 #End Region
@@ -75,55 +55,55 @@ Public Class ucFAS110
     ''' every later field in the message.
     ''' </summary>
     Private Function GetData() As String
-        Dim _msgData As New Text.StringBuilder(2000)
+        Dim sb As New Text.StringBuilder(2000)
 
         With frmReport.FAS110
 
-            _msgData.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qtxtReportName.Text, 30, " "c, True))
+            sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qtxtReportName.Text, 30, " "c, True))
             If .qtxtBegProject.Text.Length = 0 Then
-                _msgData.Append(Space(8))
+                sb.Append(Space(8))
             Else
-                _msgData.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qtxtBegProject.Text, 8, " "c, False))
+                sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qtxtBegProject.Text, 8, " "c, False))
             End If
 
             If .qtxtEndProject.Text.Length = 0 Then
-                _msgData.Append(Space(8))
+                sb.Append(Space(8))
             Else
-                _msgData.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qtxtEndProject.Text, 8, " "c, False))
+                sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.qtxtEndProject.Text, 8, " "c, False))
             End If
 
             ' An empty beginning location is sent as 0000 and an empty ending one as 9999, so the
             ' range stays open at that end.
             If .cmbBegLocation.SelectedValue Is Nothing OrElse .cmbBegLocation.SelectedValue.ToString = "" Then
-                _msgData.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString("0000", 4, " "c, True))
+                sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString("0000", 4, " "c, True))
             Else
-                _msgData.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.cmbBegLocation.SelectedValue.ToString, 4, "0"c, False))
+                sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.cmbBegLocation.SelectedValue.ToString, 4, "0"c, False))
 
             End If
 
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString = "" Then
-                _msgData.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString("9999", 4, " "c, True))
+                sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString("9999", 4, " "c, True))
             Else
                 ' Short ending codes are padded with 0, as the beginning ones are.
-                _msgData.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
+                sb.Append(TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False))
 
             End If
 
             ' A cleared date is sent as six spaces in place of the MMDDYY value.
             If isZeroDate(.qdtpDateFrom.DateOnScreen) Then
-                _msgData.Append(Space(6))
+                sb.Append(Space(6))
             Else
-                _msgData.Append(getMMDDYYDateFromDate(.qdtpDateFrom.DateOnScreen))
+                sb.Append(getMMDDYYDateFromDate(.qdtpDateFrom.DateOnScreen))
             End If
 
             If isZeroDate(.qdtpDateTo.DateOnScreen) Then
-                _msgData.Append(Space(6))
+                sb.Append(Space(6))
             Else
-                _msgData.Append(getMMDDYYDateFromDate(.qdtpDateTo.DateOnScreen))
+                sb.Append(getMMDDYYDateFromDate(.qdtpDateTo.DateOnScreen))
             End If
 
         End With
-        Return _msgData.ToString
+        Return sb.ToString
     End Function
 
     Private Sub NumericKeyPressCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -206,26 +186,26 @@ Public Class ucFAS110
     ''' Returns Nothing when no visible, non-label control has the tag R.
     ''' </summary>
     Friend Function GetRequiredFields() As Control()
-        Dim TragetArray() As Control = Nothing
+        Dim requiredFields() As Control = Nothing
         Dim Counter As Integer = 0
         For Each ctl As Control In grpGroupBox.Controls
             If ctl.Tag IsNot Nothing AndAlso ctl.GetType IsNot GetType(TELTANORSystem.GUI.Controls.TELTANORLabel) AndAlso ctl.Visible Then
                 If ctl.Tag.GetType Is GetType(String) Then ' Include Tag (R or N)
                     If Trim(ctl.Tag) = "R" Then
-                        ReDim Preserve TragetArray(Counter)
-                        TragetArray(Counter) = ctl
+                        ReDim Preserve requiredFields(Counter)
+                        requiredFields(Counter) = ctl
                         Counter += 1
                     End If
                 End If
             End If
         Next
-        Return TragetArray
+        Return requiredFields
     End Function
 
     Private Sub TextBox_Enter(sender As Object, e As EventArgs)
 
         Dim txtBox As TELTANORSystem.GUI.Controls.TELTANORTextBox = TryCast(sender, TELTANORSystem.GUI.Controls.TELTANORTextBox)
-        If txtBox Is Nothing = False Then
+        If txtBox IsNot Nothing Then
             txtBox.SelectAll()
         End If
     End Sub

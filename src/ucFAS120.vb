@@ -20,18 +20,18 @@ Public Class ucFAS120
 
     Public Shared Sub Send(ByRef msgSend As String)
 
-        Dim conam As String
-        Dim coNo As String
+        Dim districtNo As String
+        Dim yearNo As String
         Dim sitNo As String
 
         ' PadLeft only pads, it never truncates, so a value longer than its width shifts every
         ' later field of the fixed-width message.
-        conam = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
-        coNo = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
+        districtNo = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        yearNo = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         sitNo = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 
-        Dim header As String = "FAS120.!PJFAS.!PACT           "
-        Dim reportID As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim programId As String = "FAS120.!PJFAS.!PACT           "
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         Dim reportData As String
         Dim reportDataLen As String
 
@@ -42,7 +42,7 @@ Public Class ucFAS120
 
         ' The field order here is the message layout; reordering or resizing any part moves every
         ' field after it.
-        msgSend = header + Space(8) + conam + sitNo + coNo + reportID + reportDataLen + reportData
+        msgSend = programId + Space(8) + districtNo + sitNo + yearNo + credentials + reportDataLen + reportData
 
     End Sub
 

@@ -27,23 +27,23 @@ Public Class ucFAS131
 
 #Region "Public Shared Methods"
     Public Shared Sub Send(ByRef msgSend As String)
-        Dim Length As String
+        Dim strDataLength As String
         Dim strData As String
         ' PadLeft only widens a value and never truncates it, so a longer value would shift every
         ' later field in the message.
-        Dim strDiv As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim strDistrict As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim strYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim strSiteCode As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim Program As String = ("FAS131.!PJFAS.!PACT           ")
+        Dim strProgramId As String = "FAS131.!PJFAS.!PACT           "
         Dim Security As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' Send is Shared, so it reads the criteria from the panel instance held in
         ' frmReport.FAS131, not from any other instance.
         strData = frmReport.FAS131.GetData
-        Length = CoreRoutines.GetFixedLengthString(CInt(strData.Length), 4, "0"c, False)
-        ' Message layout: 30-character program name, 8 spaces, division (2), site (4), year (2),
+        strDataLength = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
+        ' Message layout: 30-character program name, 8 spaces, district (2), site (4), year (2),
         ' the 26-character security block, the 4-character data length, then the data. The data
         ' fields are requested at widths 30, 4, 4, 8 and 8, so the length field counts 54.
-        msgSend = Program & Space(8) & strDiv & strSiteCode & strYear & Security & Length & strData
+        msgSend = strProgramId & Space(8) & strDistrict & strSiteCode & strYear & Security & strDataLength & strData
     End Sub
 
 #End Region
@@ -55,34 +55,34 @@ Public Class ucFAS131
         Dim strBegBuilding As String
         Dim strEndBuilding As String
 
-        Dim MsgSend As New Text.StringBuilder(2000)
-        With CType(frmReport.FAS131, ucFAS131)
-            strReportName = CoreRoutines.GetFixedLengthString(CStr(.qtxtReportName.Text), 30, " "c, True)
+        Dim sb As New Text.StringBuilder(2000)
+        With frmReport.FAS131
+            strReportName = CoreRoutines.GetFixedLengthString(.qtxtReportName.Text, 30, " "c, True)
             ' No location selected means the lowest bound, "0000".
             If .cmbBegLocation.SelectedValue Is Nothing OrElse .cmbBegLocation.SelectedValue.ToString() = "" Then
                 strBegLocation = CoreRoutines.GetFixedLengthString("0000", 4, " "c, True)
             Else
-                strBegLocation = CoreRoutines.GetFixedLengthString(CStr(.cmbBegLocation.SelectedValue.ToString), 4, "0"c, False)
+                strBegLocation = CoreRoutines.GetFixedLengthString(.cmbBegLocation.SelectedValue.ToString, 4, "0"c, False)
             End If
             ' No location selected means the highest bound, "9999".
             If .cmbEndLocation.SelectedValue Is Nothing OrElse .cmbEndLocation.SelectedValue.ToString() = "" Then
                 strEndLocation = CoreRoutines.GetFixedLengthString("9999", 4, " "c, True)
             Else
-                strEndLocation = CoreRoutines.GetFixedLengthString(CStr(.cmbEndLocation.SelectedValue.ToString), 4, "0"c, False)
+                strEndLocation = CoreRoutines.GetFixedLengthString(.cmbEndLocation.SelectedValue.ToString, 4, "0"c, False)
             End If
-            strBegBuilding = CoreRoutines.GetFixedLengthString(CStr(.qtxtBegBuilding.Text), 8, " "c, True)
-            strEndBuilding = CoreRoutines.GetFixedLengthString(CStr(.qtxtEndBuilding.Text), 8, " "c, True)
+            strBegBuilding = CoreRoutines.GetFixedLengthString(.qtxtBegBuilding.Text, 8, " "c, True)
+            strEndBuilding = CoreRoutines.GetFixedLengthString(.qtxtEndBuilding.Text, 8, " "c, True)
 
 
-            MsgSend.Append(strReportName)
-            MsgSend.Append(strBegLocation)
-            MsgSend.Append(strEndLocation)
-            MsgSend.Append(strBegBuilding)
-            MsgSend.Append(strEndBuilding)
+            sb.Append(strReportName)
+            sb.Append(strBegLocation)
+            sb.Append(strEndLocation)
+            sb.Append(strBegBuilding)
+            sb.Append(strEndBuilding)
 
         End With
 
-        Return MsgSend.ToString
+        Return sb.ToString
 
     End Function
 
@@ -162,18 +162,18 @@ Public Class ucFAS131
     ''' Returns Nothing, not an empty array, when no visible control is tagged "R".
     ''' </summary>
     Friend Function GetRequiredFields() As Control()
-        Dim Controls As Control() = Nothing
+        Dim requiredFields As Control() = Nothing
         Dim Count As Integer = 0
         For Each ctl As Control In grpGroupBox.Controls
             If ctl.Tag IsNot Nothing AndAlso ctl.GetType IsNot GetType(TELTANORLabel) AndAlso ctl.Visible Then
                 If ctl.Tag.GetType Is GetType(String) AndAlso Trim(DirectCast(ctl.Tag, String)) = "R" Then
-                    ReDim Preserve Controls(Count)
-                    Controls(Count) = ctl
+                    ReDim Preserve requiredFields(Count)
+                    requiredFields(Count) = ctl
                     Count += 1
                 End If
             End If
         Next
-        Return Controls
+        Return requiredFields
     End Function
     Private Sub TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim textBox As TELTANORTextBox = TryCast(sender, TELTANORTextBox)
