@@ -18,7 +18,7 @@ Public Class ucFAS030
 
     ''' <summary>
     ''' Shared, so it reads from the frmReport.FAS030 instance rather than Me, and that instance
-    ''' must exist first. The message is the program id, 8 spaces, district, site, year, the
+    ''' must exist first. The message is the job file name, 8 spaces, district, site, year, the
     ''' 26-character credentials, the 4-digit data length, then the data.
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
@@ -28,19 +28,19 @@ Public Class ucFAS030
         Dim DiNo As String = UserDiNo.PadLeft(2, "0"c)
         Dim strYear As String = UserYear.PadLeft(2, "0"c)
         Dim strSite As String = UserSite.PadLeft(4, "0"c)
-        Dim strProgramId As String = "FAS030" & ".!P" & "JFAS" & ".!P" & "ACT           "
-        Dim strCredentials As String = "USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP"
-        Dim strData As String = frmReport.FAS030.GetData
-        Dim strDataLength As String = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
+        Dim jobFile As String = "FAS030" & ".!P" & "JFAS" & ".!P" & "ACT           "
+        Dim credentials As String = "USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP"
+        Dim data As String = frmReport.FAS030.GetData
+        Dim dataLength As String = CoreRoutines.GetFixedLengthString(data.Length, 4, "0"c, False)
 
-        msgSend = strProgramId _
+        msgSend = jobFile _
                 & Space(8) _
                 & DiNo _
                 & strSite _
                 & strYear _
-                & strCredentials _
-                & strDataLength _
-                & strData
+                & credentials _
+                & dataLength _
+                & data
 
     End Sub
 

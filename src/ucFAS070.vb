@@ -36,15 +36,15 @@ Public Class ucFAS070
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
         'FAS070 - REPORT FORMAT
-        Dim strDistrict As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
-        Dim strYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim strSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim strProgramId As String = "FAS070" & ".!P" & "JFAS" & ".!P" & "ACT" & "           " 'Required for program security
-        Dim strCredentials As String = "USER" & "NAME" & "PASS" & "WORD" & "ACCO" & "UNT1" & "PP" 'Required for Program Security
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim yearCode As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
+        Dim jobFile As String = "FAS070" & ".!P" & "JFAS" & ".!P" & "ACT" & "           " 'Required for program security
+        Dim credentials As String = "USER" & "NAME" & "PASS" & "WORD" & "ACCO" & "UNT1" & "PP" 'Required for Program Security
         Dim strBody As String = frmReport.FAS070.GetData()
-        Dim strBodyLength As String = CoreRoutines.GetFixedLengthString(strBody.Length, 4, "0"c, False) '4
+        Dim dataLength As String = CoreRoutines.GetFixedLengthString(strBody.Length, 4, "0"c, False) '4
 
-        msgSend = strProgramId & Space(8) & strDistrict & strSite & strYear & strCredentials & strBodyLength & strBody
+        msgSend = jobFile & Space(8) & district & site & yearCode & credentials & dataLength & strBody
     End Sub
 
     Private Function GetData() As String

@@ -30,9 +30,9 @@ Public Class ucFAS080
         Dim strYear As String
         Dim strSite As String
         Dim strPgmName As String
-        Dim strCredentials As String
+        Dim credentials As String
         Dim strData As String
-        Dim strDataLength As String
+        Dim dataLength As String
 
         ' PadLeft only widens, so a value longer than its width is kept whole and shifts every
         ' later field.
@@ -41,17 +41,17 @@ Public Class ucFAS080
         strSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
         ' The trailing spaces belong to this fixed-width field.
         strPgmName = "FAS080.!PJFAS.!PACT           "
-        strCredentials = "USERNAMEPASSWORDACCOUNT1PP"
+        credentials = "USERNAMEPASSWORDACCOUNT1PP"
 
         ' Send is shared and reads the form's FAS080 instance, not the caller's.
         strData = frmReport.FAS080.GetData()
 
         ' The length counts only the payload. With a blank cutoff date the requested widths are
         ' 30+4+4+2+2+6+1, giving "0049".
-        strDataLength = GetFixedLengthString(strData.Length, 4, "0"c, False)
+        dataLength = GetFixedLengthString(strData.Length, 4, "0"c, False)
         ' Header order is program name, eight spaces, DI number, site, year, credentials, payload
         ' length, payload. Site comes before year even though year is read first.
-        msgSend = strPgmName & Space(8) & strDINo & strSite & strYear & strCredentials & strDataLength & strData
+        msgSend = strPgmName & Space(8) & strDINo & strSite & strYear & credentials & dataLength & strData
     End Sub
 
     Private Function GetData() As String

@@ -31,7 +31,7 @@ Public Class ucFAS090
         Const CREDENTIALS As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' PadLeft only pads, so these values must already fit 2, 2 and 4 characters or every later
         ' field shifts.
-        Dim sDistrict As String = UserDiNo.PadLeft(2, "0"c)
+        Dim district As String = UserDiNo.PadLeft(2, "0"c)
         Dim sYear As String = UserYear.PadLeft(2, "0"c)
         Dim sSite As String = UserSite.PadLeft(4, "0"c)
         Dim strTranData As String = frmReport.FAS090.GetData
@@ -42,7 +42,7 @@ Public Class ucFAS090
         ' Layout: program ID, 8 blanks, district (2), site (4), year (2), then the credentials, a
         ' 4-digit data length and the data. Site comes before year here, unlike the order the
         ' values are built above.
-        msgSend = PROGRAM_ID & Space(8) & sDistrict & sSite & sYear & CREDENTIALS & strTranDataLn & strTranData
+        msgSend = PROGRAM_ID & Space(8) & district & sSite & sYear & CREDENTIALS & strTranDataLn & strTranData
     End Sub
 
     Private Function GetData() As String

@@ -37,22 +37,22 @@ Public Class ucFAS100
     ''' <remarks>Implicit Use by I_BaseForm Interface - BO_FrmReports</remarks>
     Public Shared Sub Send(ByRef msgSend As String)
 
-        Dim DistrictNo As String = TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
-        Dim YearNo As String = TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim district As String = TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim yearCode As String = TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim SiteNo As String = TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim ProgramId As String = "FAS100.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS100.!PJFAS.!PACT           "
         ''Actual Commands Sent to STRUCT on the Mainframe
-        Dim Credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' Send is Shared, so the data is read from the frmReport.FAS100 instance, not from any
         ' other ucFAS100.
         Dim Data As String = frmReport.FAS100.GetData
         ' Four digits of length, so the data fits only while it stays under 10000 characters; with
         ' every field filled it is 75.
         Dim dataLen As String = TELTANORNetBase.CoreRoutines.GetFixedLengthString(Data.Length, 4, "0"c, False)
-        ' Header order is program id, 8 spaces, district, site, year, credentials, 4-digit data
+        ' Header order is job file name, 8 spaces, district, site, year, credentials, 4-digit data
         ' length, then the data. Site comes before year here, unlike the order the parts are built
         ' in.
-        msgSend = ProgramId & Space(8) & DistrictNo & SiteNo & YearNo & Credentials & dataLen & Data
+        msgSend = jobFile & Space(8) & district & SiteNo & yearCode & credentials & dataLen & Data
     End Sub
     ''' <summary>Returns a string representing the parameter(s) typed on screen below the heading section</summary>
     ''' <returns>String Data </returns>

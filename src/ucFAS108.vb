@@ -41,7 +41,7 @@ Public Class ucFAS108
         Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
 
-        Dim programId As String = "FAS108.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS108.!PJFAS.!PACT           "
         Dim security As String = "USERNAME" & "PASSWORD" & "ACCOUNT1PP"
 
 
@@ -52,10 +52,10 @@ Public Class ucFAS108
         ' characters, sent as "0097".
         Dim dataLen As String = CoreRoutines.GetFixedLengthString(data.Length, 4, "0"c, False)
 
-        ' Header layout is programId (30) + 8 spaces + district (2) + site (4) + year (2) + security
+        ' Header layout is jobFile (30) + 8 spaces + district (2) + site (4) + year (2) + security
         ' (26) + dataLen (4), so data starts at offset 76. Site comes before year here, unlike the
         ' order they are read above.
-        msgSend = programId & Space(8) & district & site & year & security & dataLen & data
+        msgSend = jobFile & Space(8) & district & site & year & security & dataLen & data
 
     End Sub
 

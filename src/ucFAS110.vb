@@ -30,9 +30,9 @@ Public Class ucFAS110
 
     Public Shared Sub Send(ByRef msgSend As String)
         Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
-        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim yearCode As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim programId As String = "FAS110.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS110.!PJFAS.!PACT           "
         Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
         ' Send is Shared, so it reads the instance held by frmReport.FAS110; that panel must be
@@ -42,9 +42,9 @@ Public Class ucFAS110
         ' The length counts only the data part, as four characters padded with 0.
         Dim strLength As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(data.Length, 4, "0"c, False)
 
-        ' The request is laid out as the program id, eight spaces, district (2), site (4), year (2),
+        ' The request is laid out as the job file, eight spaces, district (2), site (4), year (2),
         ' credentials, a four-character length of the data part, then the data.
-        msgSend = programId & Space(8) & district & site & year & credentials & strLength & data
+        msgSend = jobFile & Space(8) & district & site & yearCode & credentials & strLength & data
     End Sub
 
 #End Region

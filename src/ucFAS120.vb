@@ -20,17 +20,17 @@ Public Class ucFAS120
 
     Public Shared Sub Send(ByRef msgSend As String)
 
-        Dim districtNo As String
-        Dim yearNo As String
+        Dim district As String
+        Dim yearCode As String
         Dim sitNo As String
 
         ' PadLeft only pads, it never truncates, so a value longer than its width shifts every
         ' later field of the fixed-width message.
-        districtNo = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
-        yearNo = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
+        district = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        yearCode = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         sitNo = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 
-        Dim programId As String = "FAS120.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS120.!PJFAS.!PACT           "
         Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         Dim reportData As String
         Dim reportDataLen As String
@@ -42,7 +42,7 @@ Public Class ucFAS120
 
         ' The field order here is the message layout; reordering or resizing any part moves every
         ' field after it.
-        msgSend = programId + Space(8) + districtNo + sitNo + yearNo + credentials + reportDataLen + reportData
+        msgSend = jobFile + Space(8) + district + sitNo + yearCode + credentials + reportDataLen + reportData
 
     End Sub
 

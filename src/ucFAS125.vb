@@ -27,9 +27,9 @@ Public Class ucFAS125
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
         Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
-        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim yearCode As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim programId As String = "FAS125.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS125.!PJFAS.!PACT           "
         Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
         Dim msgData As String
@@ -39,9 +39,9 @@ Public Class ucFAS125
         ' length field would read "0056".
         msgLength = CoreRoutines.GetFixedLengthString(msgData.Length, 4, "0"c, False)
         ' Fields are joined by position with no separators, so their order and widths must match
-        ' what the back end expects. The layout is the program ID, 8 spaces, district (2), site (4),
+        ' what the back end expects. The layout is the job file, 8 spaces, district (2), site (4),
         ' year (2), credentials, data length (4), then the data.
-        msgSend = programId & Space(8) & district & site & year & credentials & msgLength & msgData
+        msgSend = jobFile & Space(8) & district & site & yearCode & credentials & msgLength & msgData
 
 
     End Sub

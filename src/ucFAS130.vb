@@ -28,17 +28,17 @@ Public Class ucFAS130
         sYear = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         sSite = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 
-        Dim ProgramId, Credentials, PostYear, DataLength, sData As String
+        Dim jobFile, credentials, PostYear, DataLength, sData As String
 
-        ProgramId = frmReport.ReportSelection + ".!PJFAS.!PACT           "
-        Credentials = "USERNAMEPASSWORDACCOUNT1PP"
+        jobFile = frmReport.ReportSelection + ".!PJFAS.!PACT           "
+        credentials = "USERNAMEPASSWORDACCOUNT1PP"
         sData = frmReport.FAS130.GetData()
         ' GetData asks for widths 30+4+4+8+8, so a full request gives 54 and is sent as "0054".
         DataLength = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(sData.Length, 4, "0"c, False)
 
-        ' Layout is program id, 8 spaces, district (2), site (4), year (2), credentials, data
+        ' Layout is job file name, 8 spaces, district (2), site (4), year (2), credentials, data
         ' length (4), then the data. Changing any width or the order shifts every later field.
-        msgSend = ProgramId + Space(8) + sDiNo + sSite + sYear + Credentials + DataLength + sData
+        msgSend = jobFile + Space(8) + sDiNo + sSite + sYear + credentials + DataLength + sData
     End Sub
 
     Private Function GetData() As String

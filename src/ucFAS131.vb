@@ -27,23 +27,23 @@ Public Class ucFAS131
 
 #Region "Public Shared Methods"
     Public Shared Sub Send(ByRef msgSend As String)
-        Dim strDataLength As String
+        Dim dataLength As String
         Dim strData As String
         ' PadLeft only widens a value and never truncates it, so a longer value would shift every
         ' later field in the message.
-        Dim strDistrict As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim strYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim strSiteCode As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim strProgramId As String = "FAS131.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS131.!PJFAS.!PACT           "
         Dim Security As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' Send is Shared, so it reads the criteria from the panel instance held in
         ' frmReport.FAS131, not from any other instance.
         strData = frmReport.FAS131.GetData
-        strDataLength = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
-        ' Message layout: 30-character program name, 8 spaces, district (2), site (4), year (2),
+        dataLength = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
+        ' Message layout: 30-character job file name, 8 spaces, district (2), site (4), year (2),
         ' the 26-character security block, the 4-character data length, then the data. The data
         ' fields are requested at widths 30, 4, 4, 8 and 8, so the length field counts 54.
-        msgSend = strProgramId & Space(8) & strDistrict & strSiteCode & strYear & Security & strDataLength & strData
+        msgSend = jobFile & Space(8) & district & strSiteCode & strYear & Security & dataLength & strData
     End Sub
 
 #End Region
