@@ -126,7 +126,6 @@ Public Class ucFAS070
 
             ' Account Selection
             ' Satisfied values are appended here
-            Dim sTemp As String
             Dim intIndex As Integer
 
             ' Looks up controls named qacct01 to qacct10. If a control is missing or is not an
@@ -134,8 +133,7 @@ Public Class ucFAS070
             ' so every later field shifts left.
             For intIndex = 1 To 10
                 Try
-                    sTemp = CoreRoutines.GetFixedLengthString(DirectCast(Me.UcAccountSelection1.grpAcctSelect.Controls.Item("qacct" & String.Format("{0:00}", Val(intIndex))), TELTANORSystem.GUI.Controls.TELTANORAccountClass).ClipText, 40, " "c, True)
-                    .Append(sTemp)
+                    .Append(CoreRoutines.GetFixedLengthString(DirectCast(Me.UcAccountSelection1.grpAcctSelect.Controls.Item("qacct" & String.Format("{0:00}", Val(intIndex))), TELTANORSystem.GUI.Controls.TELTANORAccountClass).ClipText, 40, " "c, True))
                 Catch ex As Exception
 
                 End Try
