@@ -27,41 +27,41 @@ Public Class ucFAI610
         Dim year_no As String = QSSNetBase.QSSClass.UserYear.PadLeft(2, "0"c)
         Dim sitecd As String = QSSNetBase.QSSClass.UserSite.PadLeft(4, "0"c)
         Dim prog_name As String = "FAI610.!PJFAS.!PACT           "
-        Dim ldata As String = ("USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP")
-        Dim serror1 As String
-        serror1 = frmReport.FAI610.GetData
+        Dim credentials As String = ("USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP")
+        Dim data As String
+        data = frmReport.FAI610.GetData
         ' The payload is 30 + 6 + 6 + 1 = 43 characters, so this field carries 43 in 4 characters.
-        Dim ldatalength As String = QSSNetBase.CoreRoutines.GetFixedLengthString _
-                                (serror1.Length, 4, "0"c, False)
+        Dim dataLength As String = QSSNetBase.CoreRoutines.GetFixedLengthString _
+                                (data.Length, 4, "0"c, False)
         ' Field order and widths are fixed: a 30-character program name, 8 blanks, 2-digit dino,
-        ' 4-digit site, 2-digit year, 26-character ldata, a 4-character length, then the payload.
-        ' PadLeft only widens, so a longer value shifts every later field.
-        msgSend = (prog_name & Space(8) & dino & sitecd & year_no & ldata & ldatalength & serror1)
+        ' 4-digit site, 2-digit year, 26-character credentials, a 4-character length, then the
+        ' payload. PadLeft only widens, so a longer value shifts every later field.
+        msgSend = (prog_name & Space(8) & dino & sitecd & year_no & credentials & dataLength & data)
     End Sub
     Private Function GetData() As String
         Dim retrieveStr As New StringBuilder(2000)
-        Dim eacDataTemp As String
+        Dim formattedDate As String
         With retrieveStr
             'Report title
             .Append(QSSNetBase.CoreRoutines.GetFixedLengthString _
                     (frmReport.FAI610.qtxtReportName.Text, 30, " "c, True))
             'Date range
-            eacDataTemp = Trim(QSSNetBase.CoreRoutines.GetFixedLengthString _
+            formattedDate = Trim(QSSNetBase.CoreRoutines.GetFixedLengthString _
                     (Format(frmReport.FAI610.qdatFromDate.DateOnScreen.Date, "MMddyy"), 6, " "c, True))
             ' A cleared date is sent as six blanks instead of a formatted date.
             If modGlobal.isZeroDate(frmReport.FAI610.qdatFromDate.DateOnScreen) Then
                 .Append(Space(6))
             Else
                 .Append(QSSNetBase.CoreRoutines.GetFixedLengthString _
-                        (eacDataTemp, 6, " "c, True))
+                        (formattedDate, 6, " "c, True))
             End If
-            eacDataTemp = Trim(QSSNetBase.CoreRoutines.GetFixedLengthString _
+            formattedDate = Trim(QSSNetBase.CoreRoutines.GetFixedLengthString _
                     (Format(frmReport.FAI610.qdatToDate.DateOnScreen.Date, "MMddyy"), 6, " "c, True))
             If modGlobal.isZeroDate(frmReport.FAI610.qdatToDate.DateOnScreen) Then
                 .Append(Space(6))
             Else
                 .Append(QSSNetBase.CoreRoutines.GetFixedLengthString _
-                        (eacDataTemp, 6, " "c, True))
+                        (formattedDate, 6, " "c, True))
             End If
             'Update mode
             If frmReport.FAI610.qcboUpMode.Text <> "" Then

@@ -64,7 +64,7 @@ Partial Public Class ucFAS127
         Dim userDiNo As String
         Dim userYear As String
         Dim userSite As String
-        Dim msgAccount As String
+        Dim msgCredentials As String
         Dim msgData As String
         Dim msgLength As String
 
@@ -74,15 +74,15 @@ Partial Public Class ucFAS127
         userYear = QSSSystem.QSSNetBase.QSSClass.UserYear.PadLeft(2, "0"c)
         userSite = QSSSystem.QSSNetBase.QSSClass.UserSite.PadLeft(4, "0"c)
         msgHeader = "FAS127.!PJFAS.!PACT           "
-        msgAccount = "USERNAMEPASSWORDACCOUNT1PP"
+        msgCredentials = "USERNAMEPASSWORDACCOUNT1PP"
 
         msgData = My.Forms.frmReport.FAS127.GetData()
-        ' Counts only msgData, not the header, user or account blocks. A data length of 37 gives
-        ' "0037".
+        ' Counts only msgData, not the header, user or credentials blocks. A data length of 37
+        ' gives "0037".
         msgLength = CoreRoutines.GetFixedLengthString(msgData.Length, 4, "0"c, False)
         ' The order of concatenation is the fixed-width layout: header, 8 spaces, district, site,
-        ' year, account block, length, data.
-        msgSend = msgHeader & Space(8) & userDiNo & userSite & userYear & msgAccount & msgLength & msgData
+        ' year, credentials block, length, data.
+        msgSend = msgHeader & Space(8) & userDiNo & userSite & userYear & msgCredentials & msgLength & msgData
 
     End Sub
 

@@ -37,11 +37,11 @@ Public Class ucFAS140
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
 
-        Dim UserDiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
-        Dim UserYear As String = TELTANORClass.UserYear.PadLeft(2, "0")
-        Dim UserSite As String = TELTANORClass.UserSite.PadLeft(4, "0")
-        Dim fixedName As String = "FAS140.!PJFAS.!PACT           "
-        Dim resUserName As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
+        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0")
+        Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0")
+        Dim programId As String = "FAS140.!PJFAS.!PACT           "
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         Dim strData As String
 
         'append to msg send
@@ -49,8 +49,8 @@ Public Class ucFAS140
 
         ' The payload fields are 30+4+4+4+4+2+2 = 50 characters wide, so this prefix is normally
         ' "0050".
-        Dim _dataString As String = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0", False)
-        msgSend = fixedName + Space(8) + UserDiNo + UserSite + UserYear + resUserName + _dataString + strData
+        Dim dataLength As String = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0", False)
+        msgSend = programId + Space(8) + district + site + year + credentials + dataLength + strData
 
 
 

@@ -23,27 +23,27 @@ Public Class ucFAS160
     End Sub
 
     ''' <summary>
-    ''' Builds the host request: a 30-character file name, 8 spaces, district number (2), site (4),
+    ''' Builds the host request: a 30-character program id, 8 spaces, district number (2), site (4),
     ''' year (2), a fixed 26-character block, the data length (4) and the data. The method is
     ''' Shared, so it reads the panel held by frmReport.FAS160, not an instance of its own.
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
         ' PadLeft only widens a value and never cuts it, so a longer value would push every later
         ' field along.
-        Dim libCode As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
 
-        Dim YYP As String = TELTANORClass.UserYear.PadLeft(2, "0")
-        Dim sitecode As String = TELTANORClass.UserSite.PadLeft(4, "0")
+        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0")
+        Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0")
 
-        Dim DBFile As String = "FAS160.!PJFAS.!PACT           "
-        Dim Key As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim programId As String = "FAS160.!PJFAS.!PACT           "
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
         Dim Data As String = LANDERIO.frmReport.FAS160.GetData()
         ' GetData always returns 50 characters, so this comes out as "0050".
         Dim DataLength As String = CoreRoutines.GetFixedLengthString(Data.Length, 4, "0"c, False)
 
 
-        msgSend = DBFile & Space(8) & libCode & sitecode & YYP & Key & DataLength & Data
+        msgSend = programId & Space(8) & district & site & year & credentials & DataLength & Data
 
     End Sub
 

@@ -23,16 +23,16 @@ Partial Public Class ucFAS270
         ' whole and pushes every later field right.
         Dim DINO As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim yr As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim PlantCode As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim msgbegin As String = "FAS270.!PJFAS.!PACT           "
-        Dim TypeNAccount As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
+        Dim programId As String = "FAS270.!PJFAS.!PACT           "
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         Dim msgdata As String = frmReport.FAS270.GetData()
         ' Derived from the finished msgdata, so it must stay after GetData for the count to cover
         ' the whole body.
-        Dim lenst As String = CoreRoutines.GetFixedLengthString(msgdata.Length, 4, "0"c, False)
+        Dim dataLength As String = CoreRoutines.GetFixedLengthString(msgdata.Length, 4, "0"c, False)
         ' The order of the pieces is the message layout. Reordering or resizing any piece shifts
         ' every field after it.
-        msgSend = msgbegin & Space(8) & DINO & PlantCode & yr & TypeNAccount & lenst & msgdata
+        msgSend = programId & Space(8) & DINO & site & yr & credentials & dataLength & msgdata
     End Sub
 
     Private Function GetData() As String

@@ -34,17 +34,17 @@ Public Class ucFAS500
     Public Shared Sub Send(ByRef msgSend As String)
         Dim msgStart As String
         msgStart = "FAS500.!PJFAS.!PACT           "
-        Dim acct As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim district As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim year As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim Site As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim sLine As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
         ' Data comes from the frmReport.FAS500 instance, not from a control passed in.
         Dim msgData As String = frmReport.FAS500.GetData()
         ' Four-digit length prefix; a 212-character body gives "0212".
-        Dim sNumCharsOfData As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(msgData.Length, 4, "0"c, False)
+        Dim dataLength As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(msgData.Length, 4, "0"c, False)
 
-        msgSend = msgStart & Space(8) & acct & Site & year & sLine & sNumCharsOfData & msgData
+        msgSend = msgStart & Space(8) & district & Site & year & credentials & dataLength & msgData
     End Sub
 
     ''' <summary>
