@@ -353,7 +353,7 @@ Partial Public Class ucAccountSelection
                 .FldLen(I) = CurrentDistRecord.AcFieldLen(I)
                 ' Only the first character of the delimiter text is used.
                 .FldDelimiter(I) = CChar(CurrentDistRecord.AcFieldDelim(I))
-                .FldDefaultFillChar(I) = CChar("?")
+                .FldDefaultFillChar(I) = "?"c
                 ' Type "A", in either case, makes a field alphanumeric. Any other type code makes
                 ' it numeric.
                 If UCase(CurrentDistRecord.AcFieldType(I)) = "A" Then
@@ -368,7 +368,7 @@ Partial Public Class ucAccountSelection
         strTemp = ""
         ' Gives one "?" per account position, so AcctclassLen = 10 gives "??????????". A negative
         ' length makes PadRight throw.
-        strTemp = strTemp.PadRight(CurrentDistRecord.AcctclassLen, CChar("?"))
+        strTemp = strTemp.PadRight(CurrentDistRecord.AcctclassLen, "?"c)
         theCombo.FldPresetAllFields = strTemp
         ' Setup runs last so it sees the field layout and the preset set above.
         theCombo.Setup()

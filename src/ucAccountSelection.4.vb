@@ -9,7 +9,7 @@ Partial Public Class ucAccountSelection
     Private Sub cboFieldName9_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboFieldName9.SelectedIndexChanged
 
         'if field name has been selected
-        If CStr(cboFieldName9.Text) <> "" Then
+        If cboFieldName9.Text <> "" Then
 
             'get the maximum number of characters
             Dim intMaxLength As Integer = GetFieldSize(Strings.Left(cboFieldName9.Text, 2))
@@ -50,7 +50,7 @@ Partial Public Class ucAccountSelection
     Private Sub cboFieldName10_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboFieldName10.SelectedIndexChanged
 
         'if field name has been selected
-        If CStr(cboFieldName10.Text) <> "" Then
+        If cboFieldName10.Text <> "" Then
 
             'get the maximum number of characters
             Dim intMaxLength As Integer = GetFieldSize(Strings.Left(cboFieldName10.Text, 2))
@@ -84,7 +84,7 @@ Partial Public Class ucAccountSelection
     Private Sub cboFieldName11_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboFieldName11.SelectedIndexChanged
 
         'if field name has been selected
-        If CStr(cboFieldName11.Text) <> "" Then
+        If cboFieldName11.Text <> "" Then
 
             'get the maximum number of characters
             Dim intMaxLength As Integer = GetFieldSize(Strings.Left(cboFieldName11.Text, 2))
@@ -118,7 +118,7 @@ Partial Public Class ucAccountSelection
     Private Sub cboFieldName12_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboFieldName12.SelectedIndexChanged
 
         'if field name has been selected
-        If CStr(cboFieldName12.Text) <> "" Then
+        If cboFieldName12.Text <> "" Then
 
             'get the maximum number of characters
             Dim intMaxLength As Integer = GetFieldSize(Strings.Left(cboFieldName12.Text, 2))

@@ -42,7 +42,7 @@ Public Class ucFAS290
     Private Function GetData() As String
         Dim SB As New StringBuilder(2000)
         ' Pads the title with spaces to 30 characters, matching the box's MaxLength of 30.
-        SB.Append(QSSSystem.QSSNetBase.CoreRoutines.GetFixedLengthString(My.Forms.frmReport.FAS290.qtxtReportName.Text, 30, CChar(" "), True))
+        SB.Append(QSSSystem.QSSNetBase.CoreRoutines.GetFixedLengthString(My.Forms.frmReport.FAS290.qtxtReportName.Text, 30, " "c, True))
         Return SB.ToString
 
     End Function
