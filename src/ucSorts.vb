@@ -77,7 +77,7 @@ Public Class ucSorts
             Try
                 ' Controls are found by name ("qtxtSort" plus two digits), so renaming a designer
                 ' control silently stops this check through the catch.
-                If CType(Me.GroupBox1.Controls("qtxtSort" & String.Format("{0:00}", Val(i))), TELTANORTextBox).Text <> "" Then
+                If CType(Me.GroupBox1.Controls("qtxtSort" & String.Format("{0:00}", i)), TELTANORTextBox).Text <> "" Then
                     If i = 1 And Me._HasFundAsDef = True Then
                         If Me.qtxtSort01.Text = fundcombine Then
                             'skip this one.
@@ -90,7 +90,7 @@ Public Class ucSorts
                         Exit For
                     End If
                 End If
-                If CType(Me.GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", Val(i))), TELTANORComboBox).Text <> "" Then
+                If CType(Me.GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", i)), TELTANORComboBox).Text <> "" Then
                     bRet = True
                     Exit For
                 End If
@@ -116,23 +116,23 @@ Public Class ucSorts
         ' The click handler adds this handler again on every click. Removing it here keeps
         ' handlers from piling up.
         RemoveHandler frmSortSelect.ValuesOutReady, AddressOf UpdateSortValues
-        Dim tvarray() As String = frmSortSelect.ValuesOut
-        Me.qtxtSort01.Text = tvarray(0)
-        Me.qtxtSort02.Text = tvarray(1)
-        Me.qtxtSort03.Text = tvarray(2)
-        Me.qtxtSort04.Text = tvarray(3)
-        Me.qtxtSort05.Text = tvarray(4)
-        Me.qtxtSort06.Text = tvarray(5)
-        Me.qtxtSort07.Text = tvarray(6)
-        Me.qtxtSort08.Text = tvarray(7)
-        Me.qtxtSort09.Text = tvarray(8)
-        Me.qtxtSort10.Text = tvarray(9)
-        Me.qtxtSort11.Text = tvarray(10)
-        Me.qtxtSort12.Text = tvarray(11)
-        Me.qtxtSort13.Text = tvarray(12)
-        Me.qtxtSort14.Text = tvarray(13)
-        Me.qtxtSort15.Text = tvarray(14)
-        Me.qtxtSort16.Text = tvarray(15)
+        Dim sortValues() As String = frmSortSelect.ValuesOut
+        Me.qtxtSort01.Text = sortValues(0)
+        Me.qtxtSort02.Text = sortValues(1)
+        Me.qtxtSort03.Text = sortValues(2)
+        Me.qtxtSort04.Text = sortValues(3)
+        Me.qtxtSort05.Text = sortValues(4)
+        Me.qtxtSort06.Text = sortValues(5)
+        Me.qtxtSort07.Text = sortValues(6)
+        Me.qtxtSort08.Text = sortValues(7)
+        Me.qtxtSort09.Text = sortValues(8)
+        Me.qtxtSort10.Text = sortValues(9)
+        Me.qtxtSort11.Text = sortValues(10)
+        Me.qtxtSort12.Text = sortValues(11)
+        Me.qtxtSort13.Text = sortValues(12)
+        Me.qtxtSort14.Text = sortValues(13)
+        Me.qtxtSort15.Text = sortValues(14)
+        Me.qtxtSort16.Text = sortValues(15)
 
         ' The break list is rebuilt from only the fields now chosen for sorting. The old choice is
         ' kept only if its exact text is still offered; otherwise it falls back to "* None".
@@ -143,7 +143,7 @@ Public Class ucSorts
             ' mnemonics.
             .AddItem("* None", "  ")
             .SelectedIndex = 0
-            For Each item As String In tvarray
+            For Each item As String In sortValues
                 If item <> Nothing Then
                     'get the designated value
                     pdict = _SortDictionary.GetEnumerator
@@ -153,8 +153,8 @@ Public Class ucSorts
                                 Case item
                                     ' The mnemonic is padded to two characters so the value and
                                     ' the text agree with the two-character codes used elsewhere.
-                                    Me.qcbBreak.AddItem(CType(.Value, M_FIELD_MASTER).FieldMnemonic.ToString.PadRight(2, " ") & " - " & CType(.Value, M_FIELD_MASTER).FieldName, CType(.Value, M_FIELD_MASTER).FieldMnemonic.ToString.PadRight(2, " "))
-                                    If tvText = CType(.Value, M_FIELD_MASTER).FieldMnemonic.ToString.PadRight(2, " ") & " - " & CType(.Value, M_FIELD_MASTER).FieldName Then
+                                    Me.qcbBreak.AddItem(CType(.Value, M_FIELD_MASTER).FieldMnemonic.PadRight(2, " ") & " - " & CType(.Value, M_FIELD_MASTER).FieldName, CType(.Value, M_FIELD_MASTER).FieldMnemonic.PadRight(2, " "))
+                                    If tvText = CType(.Value, M_FIELD_MASTER).FieldMnemonic.PadRight(2, " ") & " - " & CType(.Value, M_FIELD_MASTER).FieldName Then
                                         Me.qcbBreak.SelectedIndex = Me.qcbBreak.FindStringExact(tvText)
                                     End If
                                     Exit Do
@@ -190,11 +190,11 @@ Public Class ucSorts
         For i = 1 To 16
             Try
                 If i <= fieldcount Then
-                    CType(GroupBox1.Controls("qtxtSort" & String.Format("{0:00}", Val(i))), TELTANORTextBox).Visible = True
-                    CType(GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", Val(i))), TELTANORComboBox).Visible = _ShowRollups
+                    CType(GroupBox1.Controls("qtxtSort" & String.Format("{0:00}", i)), TELTANORTextBox).Visible = True
+                    CType(GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", i)), TELTANORComboBox).Visible = _ShowRollups
                 Else
-                    CType(GroupBox1.Controls("qtxtSort" & String.Format("{0:00}", Val(i))), TELTANORTextBox).Visible = False
-                    CType(GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", Val(i))), TELTANORComboBox).Visible = False
+                    CType(GroupBox1.Controls("qtxtSort" & String.Format("{0:00}", i)), TELTANORTextBox).Visible = False
+                    CType(GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", i)), TELTANORComboBox).Visible = False
                 End If
             Catch ex As Exception
 
@@ -203,9 +203,8 @@ Public Class ucSorts
     End Sub
 
     Friend Function GetSortData() As String
-        Dim sret As String
         Dim sortarr(16) As String
-        Dim statusstring As String = ""
+        Dim sortString As String = ""
         'sorts are saved as the positions in sort order.
         Try
             ' Each slot is keyed by the field's position (1-based, hence -1) and holds the sort
@@ -293,15 +292,14 @@ Public Class ucSorts
         End Try
         ' Always 32 characters, 16 two-character slots in field-position order, with "00" for a
         ' field that is not sorted on. Only indexes 0 to 15 are read.
-        For lint = 0 To 15
-            If sortarr(lint) = "" Then
-                statusstring = String.Concat(statusstring, "00")
+        For i = 0 To 15
+            If sortarr(i) = "" Then
+                sortString = String.Concat(sortString, "00")
             Else
-                statusstring = String.Concat(statusstring, sortarr(lint))
+                sortString = String.Concat(sortString, sortarr(i))
             End If
         Next
-        sret = statusstring
-        Return sret
+        Return sortString
     End Function
 
     ''' <summary>
@@ -309,20 +307,18 @@ Public Class ucSorts
     ''' Each slot holds the roll-up level padded to two digits, or "00".
     ''' </summary>
     Friend Function GetRollupData() As String
-        Dim sret As String
-        Dim statusstring As String = ""
+        Dim rollupString As String = ""
         Dim tempsort(16) As String
-        Dim lint As Integer = 0
         'sorting had to be done first. Now roll-up.
-        For lint = 0 To 15
+        For i = 0 To 15
             Dim testValue As String = ""
             Dim fieldsortnum As Integer
-            Dim key As String = Strings.Left(CType(Me.GroupBox1.Controls("qtxtSort" & String.Format("{0:00}", Val(lint + 1))), TELTANORTextBox).Text, 2)
+            Dim key As String = Strings.Left(CType(Me.GroupBox1.Controls("qtxtSort" & String.Format("{0:00}", i + 1)), TELTANORTextBox).Text, 2)
             Try
                 ' A box with no field throws here, and the catch skips it, so its roll-up is never
                 ' written.
                 fieldsortnum = GetFieldPosition(key) - 1
-                testValue = CType(Me.GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", Val(lint + 1))), TELTANORComboBox).Text
+                testValue = CType(Me.GroupBox1.Controls("qcboRollup" & String.Format("{0:00}", i + 1)), TELTANORComboBox).Text
                 ' The blank " " item trims to nothing and is stored empty, so it ends up as "00"
                 ' below.
                 If Trim(testValue) <> "" Then testValue = ZeroPad(testValue, 2) Else testValue = ""
@@ -331,15 +327,14 @@ Public Class ucSorts
                 'do nothing
             End Try
         Next
-        For lint = 0 To 15
-            If tempsort(lint) = "" Then
-                statusstring = String.Concat(statusstring, "00")
+        For i = 0 To 15
+            If tempsort(i) = "" Then
+                rollupString = String.Concat(rollupString, "00")
             Else
-                statusstring = String.Concat(statusstring, tempsort(lint))
+                rollupString = String.Concat(rollupString, tempsort(i))
             End If
         Next
-        sret = statusstring
-        Return sret
+        Return rollupString
     End Function
 
     ''' <summary>
