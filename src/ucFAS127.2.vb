@@ -64,7 +64,7 @@ Partial Public Class ucFAS127
         Dim userDiNo As String
         Dim userYear As String
         Dim userSite As String
-        Dim msgCredentials As String
+        Dim credentials As String
         Dim msgData As String
         Dim msgLength As String
 
@@ -74,7 +74,7 @@ Partial Public Class ucFAS127
         userYear = QSSSystem.QSSNetBase.QSSClass.UserYear.PadLeft(2, "0"c)
         userSite = QSSSystem.QSSNetBase.QSSClass.UserSite.PadLeft(4, "0"c)
         msgHeader = "FAS127.!PJFAS.!PACT           "
-        msgCredentials = "USERNAMEPASSWORDACCOUNT1PP"
+        credentials = "USERNAMEPASSWORDACCOUNT1PP"
 
         msgData = My.Forms.frmReport.FAS127.GetData()
         ' Counts only msgData, not the header, user or credentials blocks. A data length of 37
@@ -82,7 +82,7 @@ Partial Public Class ucFAS127
         msgLength = CoreRoutines.GetFixedLengthString(msgData.Length, 4, "0"c, False)
         ' The order of concatenation is the fixed-width layout: header, 8 spaces, district, site,
         ' year, credentials block, length, data.
-        msgSend = msgHeader & Space(8) & userDiNo & userSite & userYear & msgCredentials & msgLength & msgData
+        msgSend = msgHeader & Space(8) & userDiNo & userSite & userYear & credentials & msgLength & msgData
 
     End Sub
 

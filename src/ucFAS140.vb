@@ -38,9 +38,9 @@ Public Class ucFAS140
     Public Shared Sub Send(ByRef msgSend As String)
 
         Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
-        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0")
+        Dim yearCode As String = TELTANORClass.UserYear.PadLeft(2, "0")
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0")
-        Dim programId As String = "FAS140.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS140.!PJFAS.!PACT           "
         Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         Dim strData As String
 
@@ -50,7 +50,7 @@ Public Class ucFAS140
         ' The payload fields are 30+4+4+4+4+2+2 = 50 characters wide, so this prefix is normally
         ' "0050".
         Dim dataLength As String = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0", False)
-        msgSend = programId + Space(8) + district + site + year + credentials + dataLength + strData
+        msgSend = jobFile + Space(8) + district + site + yearCode + credentials + dataLength + strData
 
 
 

@@ -39,23 +39,23 @@ Public Class ucFAS150
 
         ' Define the fixed portions of the message to be sent
 
-        Dim strDistrict As String = QSSClass.UserDiNo.PadLeft(2, "0"c)
+        Dim district As String = QSSClass.UserDiNo.PadLeft(2, "0"c)
         Dim strYear As String = QSSClass.UserYear.PadLeft(2, "0"c)
         Dim strSite As String = QSSClass.UserSite.PadLeft(4, "0"c)
 
-        Dim strProgramId As String = "FAS150.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS150.!PJFAS.!PACT           "
         Dim strSecurity As String = "USERNAMEPASSWORDACCOUNT1PP"
 
         ' Send is Shared, so it reads the FAS150 panel on frmReport rather than any particular
         ' instance.
         Dim strScreenData As String = frmReport.FAS150.GetData()
         ' Length of the screen data, written as a four-character field padded with "0".
-        Dim strDataLength As String = GetFixedLengthString(strScreenData.Length, 4, "0"c, False)
+        Dim dataLength As String = GetFixedLengthString(strScreenData.Length, 4, "0"c, False)
 
-        ' Layout: program id, eight spaces, district, site, year, security block, four-character
+        ' Layout: job file, eight spaces, district, site, year, security block, four-character
         ' length, then the screen data. PadLeft only pads and never truncates, so a longer
         ' district, site or year value widens the message and shifts every later field.
-        msgSend = strProgramId & Space(8) & strDistrict & strSite & strYear & strSecurity & strDataLength & strScreenData
+        msgSend = jobFile & Space(8) & district & strSite & strYear & strSecurity & dataLength & strScreenData
 
     End Sub
     Private Function GetData() As String

@@ -23,7 +23,7 @@ Public Class ucFAS160
     End Sub
 
     ''' <summary>
-    ''' Builds the host request: a 30-character program id, 8 spaces, district number (2), site (4),
+    ''' Builds the host request: a 30-character file name, 8 spaces, district number (2), site (4),
     ''' year (2), a fixed 26-character block, the data length (4) and the data. The method is
     ''' Shared, so it reads the panel held by frmReport.FAS160, not an instance of its own.
     ''' </summary>
@@ -32,10 +32,10 @@ Public Class ucFAS160
         ' field along.
         Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
 
-        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0")
-        Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0")
+        Dim yearCode As String = TELTANORClass.UserYear.PadLeft(2, "0")
+        Dim sitecode As String = TELTANORClass.UserSite.PadLeft(4, "0")
 
-        Dim programId As String = "FAS160.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS160.!PJFAS.!PACT           "
         Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
         Dim Data As String = LANDERIO.frmReport.FAS160.GetData()
@@ -43,7 +43,7 @@ Public Class ucFAS160
         Dim DataLength As String = CoreRoutines.GetFixedLengthString(Data.Length, 4, "0"c, False)
 
 
-        msgSend = programId & Space(8) & district & site & year & credentials & DataLength & Data
+        msgSend = jobFile & Space(8) & district & sitecode & yearCode & credentials & DataLength & Data
 
     End Sub
 

@@ -35,23 +35,23 @@ Partial Public Class ucFAS200
         sSite = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 
 
-        Dim sProgramId As String
-        sProgramId = "FAS200.!PJFAS.!PACT           "
-        Dim sCredentials As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim jobFile As String
+        jobFile = "FAS200.!PJFAS.!PACT           "
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
 
         ' Get the Raw Input
-        Dim sData As String
-        sData = frmReport.FAS200.GetData()
+        Dim data As String
+        data = frmReport.FAS200.GetData()
 
         ' Get the raw input length
         Dim sLength As String
         ' The body length goes in a four-character field ahead of the body, e.g. 0460 when every
         ' entry fits its width.
-        sLength = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(sData.Length, 4, "0"c, False)
+        sLength = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(data.Length, 4, "0"c, False)
 
         ' build the message
-        msgSend = sProgramId & Space(8) & sDiNo & sSite & sYear & sCredentials & sLength & sData
+        msgSend = jobFile & Space(8) & sDiNo & sSite & sYear & credentials & sLength & data
 
     End Sub
 

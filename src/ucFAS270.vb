@@ -24,7 +24,7 @@ Partial Public Class ucFAS270
         Dim DINO As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         Dim yr As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        Dim programId As String = "FAS270.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAS270.!PJFAS.!PACT           "
         Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         Dim msgdata As String = frmReport.FAS270.GetData()
         ' Derived from the finished msgdata, so it must stay after GetData for the count to cover
@@ -32,7 +32,7 @@ Partial Public Class ucFAS270
         Dim dataLength As String = CoreRoutines.GetFixedLengthString(msgdata.Length, 4, "0"c, False)
         ' The order of the pieces is the message layout. Reordering or resizing any piece shifts
         ' every field after it.
-        msgSend = programId & Space(8) & DINO & site & yr & credentials & dataLength & msgdata
+        msgSend = jobFile & Space(8) & DINO & site & yr & credentials & dataLength & msgdata
     End Sub
 
     Private Function GetData() As String

@@ -29,14 +29,14 @@ Public Class ucFAS290
         ' PadLeft only widens; a longer value passes through whole and pushes later fields along.
         Dim UDino As String = QSSSystem.QSSNetBase.QSSClass.UserDiNo.PadLeft(2, "0"c)
         Dim UYear As String = QSSSystem.QSSNetBase.QSSClass.UserYear.PadLeft(2, "0"c)
-        Dim UserSite As String = QSSSystem.QSSNetBase.QSSClass.UserSite.PadLeft(4, "0"c)
+        Dim site As String = QSSSystem.QSSNetBase.QSSClass.UserSite.PadLeft(4, "0"c)
         Dim JobName As String = "FAS290.!PJFAS.!PACT           "
         Dim Account As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' Send is Shared, so the data always comes from the frmReport default instance's panel.
         Dim FASdata As String = My.Forms.frmReport.FAS290.GetData
         ' With the title fixed at 30 characters this is expected to read 0030.
         Dim FASdatalen As String = QSSSystem.QSSNetBase.CoreRoutines.GetFixedLengthString(FASdata.Length, 4, "0"c, False)
-        msgSend = JobName & Space(8) & UDino & UserSite & UYear & Account & FASdatalen & FASdata
+        msgSend = JobName & Space(8) & UDino & site & UYear & Account & FASdatalen & FASdata
 
     End Sub
     Private Function GetData() As String
