@@ -52,7 +52,7 @@ Partial Public Class ucAccountSelection
                 ' Account controls are found by zero-padded name, so i = 7 gives "qacct07". If no
                 ' control has that name, the lookup gives Nothing, the ClipText call throws, and
                 ' the empty Catch treats that slot as unchanged.
-                AcctClass = "qacct" & String.Format("{0:00}", Val(i))
+                AcctClass = "qacct" & String.Format("{0:00}", i)
                 accttxt = CType(grpAcctSelect.Controls(AcctClass), TELTANORSystem.GUI.Controls.TELTANORAccountClass).ClipText
                 ' A mask made only of "?" and spaces, such as "????", counts as the default. Any
                 ' other character marks a change.
@@ -79,7 +79,7 @@ Partial Public Class ucAccountSelection
 
             End Try
             Try
-                tbox = "txtRangeFrom" & String.Format("{0:00}", Val(i))
+                tbox = "txtRangeFrom" & String.Format("{0:00}", i)
                 If CType(grpRangeSelect.Controls(tbox), TELTANORSystem.GUI.Controls.TELTANORTextBox).Text <> "" Then
                     ChangedDefaults = True
                     Exit For
@@ -88,7 +88,7 @@ Partial Public Class ucAccountSelection
 
             End Try
             Try
-                tbox = "txtRangeTo" & String.Format("{0:00}", Val(i))
+                tbox = "txtRangeTo" & String.Format("{0:00}", i)
                 If CType(grpRangeSelect.Controls(tbox), TELTANORSystem.GUI.Controls.TELTANORTextBox).Text <> "" Then
                     ChangedDefaults = True
                     Exit For

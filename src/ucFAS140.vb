@@ -251,7 +251,7 @@ Public Class ucFAS140
                 Continue For
             End If
 
-            If childControl.Tag.GetType Is GetType(String) AndAlso CStr(Trim(CStr(childControl.Tag))) = "R" Then
+            If childControl.Tag.GetType Is GetType(String) AndAlso Trim(CStr(childControl.Tag)) = "R" Then
                 ReDim Preserve _requiredField(_count)
                 _requiredField(_count) = childControl
                 _count += 1
