@@ -39,11 +39,11 @@ Public Class ucSorts
 
         ' Only the first two characters, the mnemonic, are passed. The rest of the box text is the
         ' description.
-        Dim statusdata As String() = {Strings.Left(Me.qtxtSort01.Text, 2), Strings.Left(Me.qtxtSort02.Text, 2), Strings.Left(Me.qtxtSort03.Text, 2), Strings.Left(Me.qtxtSort04.Text, 2),
+        Dim sortMnemonics As String() = {Strings.Left(Me.qtxtSort01.Text, 2), Strings.Left(Me.qtxtSort02.Text, 2), Strings.Left(Me.qtxtSort03.Text, 2), Strings.Left(Me.qtxtSort04.Text, 2),
             Strings.Left(Me.qtxtSort05.Text, 2), Strings.Left(Me.qtxtSort06.Text, 2), Strings.Left(Me.qtxtSort07.Text, 2), Strings.Left(Me.qtxtSort08.Text, 2),
             Strings.Left(Me.qtxtSort09.Text, 2), Strings.Left(Me.qtxtSort10.Text, 2), Strings.Left(Me.qtxtSort11.Text, 2), Strings.Left(Me.qtxtSort12.Text, 2),
             Strings.Left(Me.qtxtSort13.Text, 2), Strings.Left(Me.qtxtSort14.Text, 2), Strings.Left(Me.qtxtSort15.Text, 2), Strings.Left(Me.qtxtSort16.Text, 2)}
-        frmSortSelect.ValuesIn = statusdata
+        frmSortSelect.ValuesIn = sortMnemonics
         frmSortSelect.ReportTitle = _ReportTitle
         frmSortSelect.Show()
 
@@ -309,6 +309,7 @@ Public Class ucSorts
     Friend Function GetRollupData() As String
         Dim rollupString As String = ""
         Dim tempsort(16) As String
+        Dim i As Integer = 0
         'sorting had to be done first. Now roll-up.
         For i = 0 To 15
             Dim testValue As String = ""
