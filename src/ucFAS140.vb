@@ -37,11 +37,11 @@ Public Class ucFAS140
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
 
-        Dim UserDiNo As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
-        Dim UserYear As String = TELTANORClass.UserYear.PadLeft(2, "0")
-        Dim UserSite As String = TELTANORClass.UserSite.PadLeft(4, "0")
-        Dim fixedName As String = "FAS140.!PJFAS.!PACT           "
-        Dim resUserName As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
+        Dim yearCode As String = TELTANORClass.UserYear.PadLeft(2, "0")
+        Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0")
+        Dim jobFile As String = "FAS140.!PJFAS.!PACT           "
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         Dim strData As String
 
         'append to msg send
@@ -49,8 +49,8 @@ Public Class ucFAS140
 
         ' The payload fields are 30+4+4+4+4+2+2 = 50 characters wide, so this prefix is normally
         ' "0050".
-        Dim _dataString As String = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0", False)
-        msgSend = fixedName + Space(8) + UserDiNo + UserSite + UserYear + resUserName + _dataString + strData
+        Dim dataLength As String = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0", False)
+        msgSend = jobFile + Space(8) + district + site + yearCode + credentials + dataLength + strData
 
 
 
@@ -251,7 +251,7 @@ Public Class ucFAS140
                 Continue For
             End If
 
-            If childControl.Tag.GetType Is GetType(String) AndAlso CStr(Trim(CStr(childControl.Tag))) = "R" Then
+            If childControl.Tag.GetType Is GetType(String) AndAlso Trim(CStr(childControl.Tag)) = "R" Then
                 ReDim Preserve _requiredField(_count)
                 _requiredField(_count) = childControl
                 _count += 1

@@ -30,20 +30,20 @@ Public Class ucFAS160
     Public Shared Sub Send(ByRef msgSend As String)
         ' PadLeft only widens a value and never cuts it, so a longer value would push every later
         ' field along.
-        Dim libCode As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0")
 
-        Dim YYP As String = TELTANORClass.UserYear.PadLeft(2, "0")
+        Dim yearCode As String = TELTANORClass.UserYear.PadLeft(2, "0")
         Dim sitecode As String = TELTANORClass.UserSite.PadLeft(4, "0")
 
-        Dim DBFile As String = "FAS160.!PJFAS.!PACT           "
-        Dim Key As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim jobFile As String = "FAS160.!PJFAS.!PACT           "
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
         Dim Data As String = LANDERIO.frmReport.FAS160.GetData()
         ' GetData always returns 50 characters, so this comes out as "0050".
         Dim DataLength As String = CoreRoutines.GetFixedLengthString(Data.Length, 4, "0"c, False)
 
 
-        msgSend = DBFile & Space(8) & libCode & sitecode & YYP & Key & DataLength & Data
+        msgSend = jobFile & Space(8) & district & sitecode & yearCode & credentials & DataLength & Data
 
     End Sub
 
