@@ -13,14 +13,13 @@ Public Class ucFAI710
     End Property
 
     Public Shared Sub Send(ByRef msgSend As String)
-        Dim DBIFile As String = "FAI710.!PJFAS.!PACT           " ' .!P<library>.!P<Account file>
+        Dim programId As String = "FAI710.!PJFAS.!PACT           " ' .!P<library>.!P<Account file>
 
-        'Diskette Number Updates
-        Dim UserDiskNumber As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         ' PadLeft widens but never cuts. A year of "7" becomes "07", but a value longer than its
         ' width pushes every later field right.
-        Dim UserYear As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
-        Dim UserSite As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
+        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
 
         ' Reads the panel held by frmReport.FAI710, so values come from that instance and not from
         ' any other ucFAI710.
@@ -33,9 +32,9 @@ Public Class ucFAI710
         ' "0095".
         Dim ParamLength As String = CoreRoutines.GetFixedLengthString(ReportData.Length, 4, "0"c, False)
 
-        ' The order is disk number, site, then year, which differs from the order they are
+        ' The order is district, site, then year, which differs from the order they are
         ' declared in. Each field's position depends on the widths of all the fields before it.
-        msgSend = DBIFile & Space(8) & UserDiskNumber & UserSite & UserYear & Security & ParamLength & ReportData
+        msgSend = programId & Space(8) & district & site & year & Security & ParamLength & ReportData
 
     End Sub
 
