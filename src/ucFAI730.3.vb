@@ -21,7 +21,7 @@ Partial Public Class ucFAI730
         Dim strYear As String
         Dim strSite As String
         Dim strHead As String
-        Dim dMagic As String
+        Dim credentials As String
         Dim strData As String
         Dim strDLen As String
 
@@ -37,7 +37,7 @@ Partial Public Class ucFAI730
         strHead = "FAI730" & "." & "!P" & "JFAS" & "." & "!P" & "ACT           "
 
         ' This block is 8 + 8 + 8 + 2 = 26 characters, and the host reads it at a fixed width.
-        dMagic = "USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP"
+        credentials = "USERNAME" & "PASSWORD" & "ACCOUNT1" & "PP"
 
         strData = frmReport.FAI730.GetData()
         ' The length is taken from String.Length, so it counts characters, not bytes. For example,
@@ -46,7 +46,7 @@ Partial Public Class ucFAI730
 
         ' Division comes before site and site before year here, unlike the order of the variables
         ' above.
-        msgSend = strHead & Space(8) & strDiNo & strSite & strYear & dMagic & strDLen & strData
+        msgSend = strHead & Space(8) & strDiNo & strSite & strYear & credentials & strDLen & strData
 
     End Sub
 
