@@ -116,7 +116,7 @@ Partial Public Class ucFAI110
     Public Shared Sub Send(ByRef msgSend As String)
         ' PadLeft only adds zeros and never cuts a value down. A district "7" becomes "07", but a
         ' value longer than 2 characters goes in whole and moves the later fields.
-        Dim sDipGpNos As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
+        Dim district As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         ' Year is padded to 2 characters, so "5" becomes "05". A longer value goes in whole, like
         ' the district.
         Dim sFYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
@@ -129,7 +129,7 @@ Partial Public Class ucFAI110
         Dim pgmid As String = "FAI110.!PJFAS.!PACT           "
         ' This is a fixed-length literal placed between the year and the length field. Its length
         ' is part of the header layout.
-        Dim msgUUA As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' GetData runs on the default frmReport instance. Accessing My.Forms.frmReport creates
         ' that form if it does not exist yet, so the body comes from that instance's controls, not
         ' from any other ucFAI110.
@@ -143,6 +143,6 @@ Partial Public Class ucFAI110
         ' The header fields are concatenated with no separators, so the host can only find each
         ' one by its position: program id, 8 spaces, district, site, year, account block, length,
         ' then body. Changing the width of any piece moves every field after it.
-        msgSend = pgmid & Space(8) & sDipGpNos & sSiteNo & sFYear & msgUUA & sLen & sMsg
+        msgSend = pgmid & Space(8) & district & sSiteNo & sFYear & credentials & sLen & sMsg
     End Sub
 End Class
