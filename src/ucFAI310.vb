@@ -39,11 +39,10 @@ Public Class ucFAI310
     Public Shared Sub Send(ByRef msgSend As String)
 
         Dim szData As String
-        Dim szMsg As String
-        ' The transaction field is 30 characters: the code plus trailing spaces.
-        Dim szTran As String = "FAI310.!PJFAS.!PACT           "
+        ' The program id field is 30 characters: the id plus trailing spaces.
+        Dim programId As String = "FAI310.!PJFAS.!PACT           "
         Dim szDataLen As String
-        Dim szUserInfo As String = "USERNAMEPASSWORDACCOUNT1PP"
+        Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
 
 
@@ -58,11 +57,9 @@ Public Class ucFAI310
         szDataLen = TELTANORNetBase.CoreRoutines.GetFixedLengthString(szData.Length, 4, "0"c, False)
 
 
-        ' Field order is fixed for the host: transaction, 8 spaces, division, site, year, user
-        ' info, data length, data.
-        szMsg = szTran & Space(8) & szDiNo & szSite & szYear & szUserInfo & szDataLen & szData
-
-        msgSend = szMsg
+        ' Field order is fixed for the host: program id, 8 spaces, division, site, year,
+        ' credentials, data length, data.
+        msgSend = programId & Space(8) & szDiNo & szSite & szYear & credentials & szDataLen & szData
 
     End Sub
     Private Function GetData() As String
