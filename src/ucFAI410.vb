@@ -34,17 +34,17 @@ Public Class ucFAI410
         Dim sYear As String = TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim sSite As String = TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 
-        Dim vHeadMsg As String = "FAI410" & ".!PJFAS.!PACT           "
+        Dim programId As String = "FAI410.!PJFAS.!PACT           "
 
         Dim vBody As String = My.Forms.frmReport.FAI410.GetData
         ' Zero-padded to 4 digits. The body is always 73 characters (30+6+6+30+1), so this gives
         ' "0073".
         Dim vLen As String = TELTANORNetBase.CoreRoutines.GetFixedLengthString(vBody.Length, 4, "0"c, False)
 
-        ' Layout is header, 8 blanks, district (2), site (4), year (2), a fixed 24-character
+        ' Layout is program id, 8 blanks, district (2), site (4), year (2), a fixed 24-character
         ' literal, "PP", body length (4), body. Pad widths must stay as they are because the
         ' receiver reads by position.
-        msgSend = vHeadMsg & Space(8) & sDI & sSite & sYear & "USERNAMEPASSWORDACCOUNT1" & "PP" & vLen & vBody
+        msgSend = programId & Space(8) & sDI & sSite & sYear & "USERNAMEPASSWORDACCOUNT1" & "PP" & vLen & vBody
 
     End Sub
 
@@ -58,7 +58,7 @@ Public Class ucFAI410
 
         With sBuilder
             ' Title padded or cut to 30 characters to match the report name's MaxLength.
-            .Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(My.Forms.frmReport.FAI410.qtxtReportName.Text, 30, CChar(" "), True))
+            .Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(My.Forms.frmReport.FAI410.qtxtReportName.Text, 30, " "c, True))
             If My.Forms.frmReport.FAI410.qcboInvSet.Text <> "" Then
                 ' Entries are "Key - Desc", so the first 6 characters are taken as the inventory
                 ' set key.
@@ -70,7 +70,7 @@ Public Class ucFAI410
                 .Append(Microsoft.VisualBasic.Left(My.Forms.frmReport.FAI410.qcboDispCode.Text, 6))
                 ' Skips the 6-character code and " - " of the "Code - Name" entry. The name field is
                 ' then fixed at 30 characters.
-                .Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(My.Forms.frmReport.FAI410.qcboDispCode.Text.Substring(9), 30, CChar(" "), True))
+                .Append(TELTANORNetBase.CoreRoutines.GetFixedLengthString(My.Forms.frmReport.FAI410.qcboDispCode.Text.Substring(9), 30, " "c, True))
             Else
                 ' Blank 6-character code plus 30-character name keeps later fields at their
                 ' offsets.
