@@ -26,8 +26,8 @@ Public Class ucFAI510
         Dim stDiNo As String
         Dim stYear As String
         Dim stSite As String
-        Dim strCommand As String
-        Dim strLogin As String
+        Dim programId As String
+        Dim credentials As String
         Dim strData As String
         Dim strLength As String
 
@@ -35,15 +35,15 @@ Public Class ucFAI510
         stDiNo = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         stYear = TELTANORClass.UserYear.PadLeft(2, "0"c)
         stSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        strCommand = "FAI510.!PJFAS.!PACT           "
-        strLogin = "USERNAMEPASSWORDACCOUNT1PP"
+        programId = "FAI510.!PJFAS.!PACT           "
+        credentials = "USERNAMEPASSWORDACCOUNT1PP"
         ' Send is Shared, so it reads the form's FAI510 instance rather than Me.
         strData = My.Forms.frmReport.FAI510.GetData()
         ' Data length is zero-padded to 4 digits; for example, 37 characters become "0037".
         strLength = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
 
         'format message
-        msgSend = strCommand + Space(8) + stDiNo + stSite + stYear + strLogin + strLength + strData
+        msgSend = programId + Space(8) + stDiNo + stSite + stYear + credentials + strLength + strData
     End Sub
 
     Private Function GetData() As String
