@@ -24,17 +24,17 @@ Partial Public Class ucFAI750
 		Dim strYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
 		Dim strSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 		' The trailing spaces belong to the fixed-width field and must not be trimmed.
-		Dim strOption As String = "FAI750.!PJFAS.!PACT           "
-		Dim strSign As String = "USERNAMEPASSWORDACCOUNT1PP"
+		Dim programId As String = "FAI750.!PJFAS.!PACT           "
+		Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 		' Send is Shared, so it reads the FAI750 panel on the default frmReport instance, not the
 		' instance this method is called on.
 		Dim strData As String = My.Forms.frmReport.FAI750.GetData()
 		' The data length goes into a four-character field filled with "0" and sits directly ahead
 		' of the data.
-		Dim strLen As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(strData.Length, 4, CChar("0"), False)
+		Dim strLen As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
 		' The fields have no separators, so their order and the width of each fix where every
 		' later field starts. The eight blanks are one of those fixed-width fields.
-		msgSend = strOption + Space(8) + strDiNo + strSite + strYear + strSign + strLen + strData
+		msgSend = programId + Space(8) + strDiNo + strSite + strYear + credentials + strLen + strData
 	End Sub
 #End Region
 
