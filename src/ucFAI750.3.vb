@@ -14,7 +14,7 @@ Partial Public Class ucFAI750
         ' rebuilt on every call from the cached _Categories.
         If _GotCats = False Then
             'get categories
-            If modGlobal._FASSETCategoryDictionary Is Nothing = False Then
+            If modGlobal._FASSETCategoryDictionary IsNot Nothing Then
                 Dim objFileRec As Databases.FASSET.CATEGORY = Nothing
                 ' If the dictionary is empty, _GotCats stays False and the next call tries the
                 ' read again.
@@ -189,7 +189,7 @@ Partial Public Class ucFAI750
         Dim TB As TELTANORTextBox
         TB = DirectCast(sender, TELTANORTextBox)
         ' Only the last character of the name is read, so "qtxtSet7" gives 7.
-        _CurrentTextBox = Microsoft.VisualBasic.Right(TB.Name.ToString, 1)
+        _CurrentTextBox = Microsoft.VisualBasic.Right(TB.Name, 1)
         ' The focused box is tinted. ClearBoxes restores the light yellow.
         TB.BackColor = Color.FromArgb(240, 248, 255) 'Alice Blue
     End Sub
