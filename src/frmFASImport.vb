@@ -423,16 +423,13 @@ Public Class frmFASImport
 
     Private Function SaveFormat001() As Boolean
         Dim i As Integer
-        Dim strRecord As String
         Dim intNumRecs As Integer
         Dim intBegPtr As Integer
-        Dim intEndPtr As Integer
         Dim lngFileRecs As Integer
         Dim intRecs As Integer
-        Dim intIndex As Integer
         Dim strFormat As String = ""
         Dim strAction As String = ""
-        Dim BooMoreRecordsToSend As Boolean
+        Dim isFirstBatch As Boolean
         Dim intMod As Integer
 
         ' Field-level layout always uses version "001". Only the action code differs between
@@ -481,19 +478,19 @@ Public Class frmFASImport
 
         End If
 
-        BooMoreRecordsToSend = True
+        isFirstBatch = True
         intRecs = 0
         intBegPtr = 0
         While intBegPtr < grdMain.RowCount
 
-            Dim Parm1 As New StringBuilder
+            Dim batchRecords As New StringBuilder
 
             ' Fills a batch with up to 4 qualifying rows. Skipped rows still advance intBegPtr, so
             ' a batch can cover more than 4 grid rows.
             While intRecs < 4 AndAlso intBegPtr < grdMain.RowCount
 
                 If booAddFile OrElse grdMain(0, intBegPtr).Value.ToString.Trim = "Verified" Then
-                    Parm1.Append(BuildRecordForServer(intBegPtr, strFormat))
+                    batchRecords.Append(BuildRecordForServer(intBegPtr, strFormat))
                     intRecs = intRecs + 1
 
                 End If
@@ -512,15 +509,15 @@ Public Class frmFASImport
             SendString.Append(intRecs.ToString.PadLeft(2, "0"c))
             ' Only the first batch sent gets "N". The flag is cleared right away, so every later
             ' batch gets "Y".
-            If BooMoreRecordsToSend Then
+            If isFirstBatch Then
                 SendString.Append("N")
-                BooMoreRecordsToSend = False
+                isFirstBatch = False
             Else
                 SendString.Append("Y")
             End If
             SendString.Append(strAction)
             SendString.Append(Space(20))
-            SendString.Append(Parm1.ToString)
+            SendString.Append(batchRecords.ToString)
             _BooServerVerify = False
             CallServerForRecords(SendString.ToString)
             intRecs = 0
@@ -576,11 +573,6 @@ Public Class frmFASImport
     ''' the server can slice the record by position.
     ''' </summary>
     Private Function BuildRecordForServer(intRowIndex As Integer, strFormat As String) As String
-        Dim intEndPtr As Integer
-        Dim lngFileRecs As Integer
-        Dim intRecs As Integer
-        Dim intIndex As Integer
-
         Dim outputstring As New StringBuilder
 
         If ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then
@@ -595,41 +587,35 @@ Public Class frmFASImport
                                 If ifd.FieldID = .VersionMembership(i).FieldID(j) Then
                                     If ifd.IsEnabled OrElse ifd.isRequired Then
                                         Select Case ifd.FieldType.Trim
-                                            Case "N"
+                                            Case ImportColumnManager.TypeNumeric
                                                 ' Numeric fields are zero-filled on the left, e.g.
                                                 ' "42" with length 6 becomes "000042".
-                                                outputstring.Append(CType(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim, String).PadLeft(ifd.FieldLength, "0"c))
-                                            Case "A"
+                                                outputstring.Append(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim.PadLeft(ifd.FieldLength, "0"c))
+                                            Case ImportColumnManager.TypeAlphabetic
                                                 Select Case ifd.FieldID
                                                     ' Fields 001 and 002 are alphanumeric but
                                                     ' zero-filled on the left. A blank value becomes all
                                                     ' zeros rather than spaces.
-                                                    Case "001"
-                                                        If Trim(CType(grdMain(ifd.FieldID, intRowIndex).Value.ToString, String)) = "" Then
-                                                            outputstring.Append(CType("0", String).Trim.PadLeft(ifd.FieldLength, "0"c))
+                                                    Case "001", "002"
+                                                        If Trim(grdMain(ifd.FieldID, intRowIndex).Value.ToString) = "" Then
+                                                            outputstring.Append("0".PadLeft(ifd.FieldLength, "0"c))
                                                         Else
-                                                            outputstring.Append(CType(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim, String).PadLeft(ifd.FieldLength, "0"c))
-                                                        End If
-                                                    Case "002"
-                                                        If Trim(CType(grdMain(ifd.FieldID, intRowIndex).Value.ToString, String)) = "" Then
-                                                            outputstring.Append(CType("0", String).Trim.PadLeft(ifd.FieldLength, "0"c))
-                                                        Else
-                                                            outputstring.Append(CType(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim, String).PadLeft(ifd.FieldLength, "0"c))
+                                                            outputstring.Append(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim.PadLeft(ifd.FieldLength, "0"c))
                                                         End If
                                                     Case Else
                                                         ' Other alphanumeric fields are space-filled on the
                                                         ' right, so the text stays left-aligned.
-                                                        outputstring.Append(CType(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim, String).PadRight(ifd.FieldLength, " "c))
+                                                        outputstring.Append(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim.PadRight(ifd.FieldLength, " "c))
                                                 End Select
-                                            Case "D"
+                                            Case ImportColumnManager.TypeDate
                                                 ' Made an exception for assigning a blank value to a DateTime column.
                                                 If IsDate(grdMain(ifd.FieldID, intRowIndex).Value.ToString) Then
                                                     outputstring.Append(FormatTELTANORDateString(CDate(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim), False))
                                                 Else
-                                                    If Trim(CType(grdMain(ifd.FieldID, intRowIndex).Value.ToString, String)) = "" Then
-                                                        outputstring.Append(CType(" ", String).Trim.PadLeft(ifd.FieldLength, " "c))
+                                                    If Trim(grdMain(ifd.FieldID, intRowIndex).Value.ToString) = "" Then
+                                                        outputstring.Append(Space(ifd.FieldLength))
                                                     Else
-                                                        outputstring.Append(CType(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim, String).PadLeft(ifd.FieldLength, "0"c))
+                                                        outputstring.Append(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim.PadLeft(ifd.FieldLength, "0"c))
                                                     End If
                                                 End If
 
@@ -639,10 +625,10 @@ Public Class frmFASImport
                                         ' its full width: zeros for numeric, spaces for alpha and
                                         ' date. This keeps later fields at their fixed positions.
                                         Select Case ifd.FieldType.Trim
-                                            Case "N"
-                                                outputstring.Append(CType("0", String).Trim.PadLeft(ifd.FieldLength, "0"c))
-                                            Case "A", "D"
-                                                outputstring.Append(CType(" ", String).Trim.PadLeft(ifd.FieldLength, " "c))
+                                            Case ImportColumnManager.TypeNumeric
+                                                outputstring.Append("0".PadLeft(ifd.FieldLength, "0"c))
+                                            Case ImportColumnManager.TypeAlphabetic, ImportColumnManager.TypeDate
+                                                outputstring.Append(Space(ifd.FieldLength))
                                         End Select
 
 
@@ -700,56 +686,56 @@ Public Class frmFASImport
 
         ' This is a ceiling division into batches of intMod rows. For 10 rows and intMod 4 it
         ' gives 3 batches of 4, 4 and 2.
-        Dim intNumRecs As Integer = CInt(Math.Floor(grdMain.RowCount / intMod))
+        Dim batchCount As Integer = CInt(Math.Floor(grdMain.RowCount / intMod))
         If grdMain.RowCount Mod intMod > 0 Then
-            intNumRecs += 1
+            batchCount += 1
         End If
 
         Dim intTotalRecs As Integer = 0
-        Dim intEndPtr As Integer = 0
+        Dim batchRowCount As Integer = 0
 
-        For i As Integer = 0 To intNumRecs - 1
-            Dim Parm1 As New StringBuilder
+        For i As Integer = 0 To batchCount - 1
+            Dim batchMessage As New StringBuilder
 
-            Parm1.Append(TELTANORClass.UserDiNo.PadLeft(3, "0"c))              ' Dino
-            Parm1.Append(getFullYear(TELTANORClass.UserYear))
-            Parm1.Append(strFormat)
-            ' intEndPtr is the row count of this batch. All batches are full except possibly the
-            ' last, which takes RowCount Mod intMod rows when that is non-zero.
-            If i < intNumRecs - 1 Then
-                intEndPtr = intMod
+            batchMessage.Append(TELTANORClass.UserDiNo.PadLeft(3, "0"c))              ' Dino
+            batchMessage.Append(getFullYear(TELTANORClass.UserYear))
+            batchMessage.Append(strFormat)
+            ' batchRowCount is the row count of this batch. All batches are full except possibly
+            ' the last, which takes RowCount Mod intMod rows when that is non-zero.
+            If i < batchCount - 1 Then
+                batchRowCount = intMod
             Else
                 If grdMain.RowCount Mod intMod = 0 Then
-                    intEndPtr = intMod
+                    batchRowCount = intMod
                 Else
-                    intEndPtr = grdMain.RowCount Mod intMod
+                    batchRowCount = grdMain.RowCount Mod intMod
                 End If
             End If
 
             ' Two-digit detail count, e.g. 4 becomes "04". Header layout: 3-digit district, full
             ' year, format code, count, continuation flag, action code, 20 spaces, then the
             ' records.
-            Parm1.Append(intEndPtr.ToString.PadLeft(2, "0"c))         ' Number of detail records
+            batchMessage.Append(batchRowCount.ToString.PadLeft(2, "0"c))         ' Number of detail records
 
             ' "N" marks the first batch of a run and "Y" every later batch, so the server can tell
             ' a new run from a continuation.
             If i = 0 Then
-                Parm1.Append(CType("N", String))
+                batchMessage.Append("N")
             Else
-                Parm1.Append(CType("Y", String))
+                batchMessage.Append("Y")
             End If
 
             ' "V" asks the server to validate only. Saves send "A", "U" or "D" in this position
             ' instead.
-            Parm1.Append(CType("V", String))
-            Parm1.Append(Space(20))
+            batchMessage.Append("V")
+            batchMessage.Append(Space(20))
 
-            For j As Integer = 0 To intEndPtr - 1
-                Parm1.Append(BuildRecordForServer(intTotalRecs, strFormat))
+            For j As Integer = 0 To batchRowCount - 1
+                batchMessage.Append(BuildRecordForServer(intTotalRecs, strFormat))
                 intTotalRecs = intTotalRecs + 1
             Next
             _BooServerVerify = True
-            CallServerForRecords(Parm1.ToString)
+            CallServerForRecords(batchMessage.ToString)
 
         Next
 
@@ -757,7 +743,7 @@ Public Class frmFASImport
             ' Skips the empty placeholder in slot 0.
             If em IsNot Nothing Then
                 With grdMain
-                    If em.EditText.ToString <> "Verified" Then
+                    If em.EditText <> "Verified" Then
                         intErrorCount = intErrorCount + 1
                     End If
                     ' TransactionNumber is a 1-based row number across the whole grid, hence the
@@ -815,8 +801,7 @@ Public Class frmFASImport
     Private Sub BulkImportFormat001()
         If Not IsNothing(ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo) Then
 
-            Dim intIndex As Integer = -1
-            Dim ifdarray(), ifdarraysorted() As ImportColumnManager.ImportColumnFieldDef
+            Dim enabledFieldDefs(), sortedFieldDefs() As ImportColumnManager.ImportColumnFieldDef
 
             ' Find the index of the format version
             For i As Integer = 0 To UBound(ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.VersionRecord)
@@ -840,12 +825,12 @@ Public Class frmFASImport
                 End If
             Next
 
-            ifdarray = ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.EnabledFieldDefs
-            ReDim ifdarraysorted(ifdarray.Length - 1)
-            Array.Copy(ifdarray, ifdarraysorted, ifdarray.Length)
+            enabledFieldDefs = ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.EnabledFieldDefs
+            ReDim sortedFieldDefs(enabledFieldDefs.Length - 1)
+            Array.Copy(enabledFieldDefs, sortedFieldDefs, enabledFieldDefs.Length)
             ' Sorting uses the definitions' own comparison. A copy is sorted so that
             ' EnabledFieldDefs keeps its original order.
-            Array.Sort(ifdarraysorted)
+            Array.Sort(sortedFieldDefs)
 
             Dim importcolumn As Integer = -1
 
@@ -856,18 +841,18 @@ Public Class frmFASImport
                 .ImportColumns = enabledCount
                 .ImportReturnFixedLengthFileRow = True
                 Dim Position As Integer = 1
-                For Each ifd As ImportColumnManager.ImportColumnFieldDef In ifdarraysorted
+                For Each ifd As ImportColumnManager.ImportColumnFieldDef In sortedFieldDefs
                     ' The status field "AAA" is not read from the file.
                     If ifd.FieldID = "AAA" Then Continue For
                     importcolumn += 1
                     Dim columndataname = "Column" + importcolumn.ToString
                     .ImportColumnDataName(importcolumn) = columndataname
                     Select Case ifd.FieldType.Trim
-                        Case "A"
+                        Case ImportColumnManager.TypeAlphabetic
                             .ImportColumnType(importcolumn) = Global.TELTANORSystem.GUI.Controls.TELTANORGridNET.ColumnImportType.AlphaOrDecimal
-                        Case "D"
+                        Case ImportColumnManager.TypeDate
                             .ImportColumnType(importcolumn) = Global.TELTANORSystem.GUI.Controls.TELTANORGridNET.ColumnImportType.AlphaOrDecimal
-                        Case "N"
+                        Case ImportColumnManager.TypeNumeric
                             .ImportColumnType(importcolumn) = Global.TELTANORSystem.GUI.Controls.TELTANORGridNET.ColumnImportType.AlphaOrDecimal
                         Case Else
                             .ImportColumnType(importcolumn) = Global.TELTANORSystem.GUI.Controls.TELTANORGridNET.ColumnImportType.AlphaOrDecimal
@@ -1106,21 +1091,21 @@ Public Class frmFASImport
         Dim colHeader As DataGridViewColumn
         Dim colIndex As Integer
 
-        Dim dict = ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo
+        Dim fieldsInfo = ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo
 
         Dim PermanentFieldDefinitions() As ImportColumnManager.ImportColumnFieldDef
         Dim EnabledFieldDefinitions() As ImportColumnManager.ImportColumnFieldDef
         Dim UnusedAdditionalFieldDefinitions() As ImportColumnManager.ImportColumnFieldDef
 
-        PermanentFieldDefinitions = dict.PermanentFieldDefs
-        EnabledFieldDefinitions = dict.EnabledFieldDefs
-        UnusedAdditionalFieldDefinitions = dict.UnusedAdditionalFieldDefs
+        PermanentFieldDefinitions = fieldsInfo.PermanentFieldDefs
+        EnabledFieldDefinitions = fieldsInfo.EnabledFieldDefs
+        UnusedAdditionalFieldDefinitions = fieldsInfo.UnusedAdditionalFieldDefs
 
-        Dim sortedifdarray(), ifdarraysorted() As ImportColumnManager.ImportColumnFieldDef
+        Dim sortedFieldDefs() As ImportColumnManager.ImportColumnFieldDef
 
-        ReDim ifdarraysorted(EnabledFieldDefinitions.Length - 1)
-        Array.Copy(EnabledFieldDefinitions, ifdarraysorted, EnabledFieldDefinitions.Length)
-        Array.Sort(ifdarraysorted)
+        ReDim sortedFieldDefs(EnabledFieldDefinitions.Length - 1)
+        Array.Copy(EnabledFieldDefinitions, sortedFieldDefs, EnabledFieldDefinitions.Length)
+        Array.Sort(sortedFieldDefs)
 
         Try
             grdMain.ClearGrid()
@@ -1137,13 +1122,13 @@ Public Class frmFASImport
             If ifd.IsAdditionalField OrElse ifd.isRequired Then
                 Dim columnkey As String = ifd.FieldID
                 If Not grdMain.Columns.Contains(columnkey) Then grdMain.Columns.Add(columnkey, ifd.FieldNameShort)
-                intInsertPos = Array.IndexOf(ifdarraysorted, ifd)
+                intInsertPos = Array.IndexOf(sortedFieldDefs, ifd)
                 colHeader = grdMain.Columns(columnkey)
             Else
                 Dim columnkey As String = ifd.FieldID
                 If Not grdMain.Columns.Contains(columnkey) Then grdMain.Columns.Add(columnkey, ifd.FieldNameShort)
                 colIndex = Array.IndexOf(PermanentFieldDefinitions, ifd)
-                intInsertPos = Array.IndexOf(ifdarraysorted, ifd)
+                intInsertPos = Array.IndexOf(sortedFieldDefs, ifd)
                 colHeader = grdMain.Columns(columnkey)
             End If
 
@@ -1151,7 +1136,7 @@ Public Class frmFASImport
 
                 If ifd.IsAdditionalField OrElse ifd.isRequired Then
 
-                    If ifd.FieldType = "N" Then
+                    If ifd.FieldType = ImportColumnManager.TypeNumeric Then
                         .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     Else
                         .DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
