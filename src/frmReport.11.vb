@@ -147,9 +147,9 @@ Partial Public Class frmReport
     End Sub
 
     Private Sub RetrieveFAS070()
-        Dim lstr As String = ""
-        Dim lsort As String
-        Dim lint As Integer
+        Dim savedBreak As String = ""
+        Dim sortMnemonic As String
+        Dim slot As Integer
 
         With FAS070
             ' This report reads its preset under the fixed name "FAS070" whatever _ReportSelection
@@ -176,32 +176,32 @@ Partial Public Class frmReport
                 Catch ex As Exception
                 End Try
 
-                lstr = Preset.BulkTagsValue("Break", "")
+                savedBreak = Preset.BulkTagsValue("Break", "")
 
-                ' Sort slots 1-16 map key "Sort01" to control "qtxtSort01". Format(lint, "00")
+                ' Sort slots 1-16 map key "Sort01" to control "qtxtSort01". Format(slot, "00")
                 ' pads the number, so 7 gives "07".
-                For lint = 1 To 16
+                For slot = 1 To 16
                     ' One Try per slot, so a missing control or a failed read skips only that slot
                     ' and the other sorts still load.
                     Try
-                        lsort = Preset.BulkTagsValue("Sort" & Format(lint, "00"), "")
-                        .UcSorts1.GroupBox1.Controls.Item("qtxtSort" & Format(Val(lint), "00")).Text = lsort
-                        If lsort.Length > 0 Then
+                        sortMnemonic = Preset.BulkTagsValue("Sort" & Format(slot, "00"), "")
+                        .UcSorts1.GroupBox1.Controls.Item("qtxtSort" & Format(slot, "00")).Text = sortMnemonic
+                        If sortMnemonic.Length > 0 Then
                             ' Each non-empty sort mnemonic that matches a field in _SortDictionary
                             ' also becomes a break option. The item text is the mnemonic padded to
                             ' two characters, then " - ", then the field name; the item value is
                             ' the padded mnemonic. For example, "A" with field name Cost gives
                             ' text "A  - Cost" and value "A ".
-                            For Each ldict As KeyValuePair(Of String, IMasterfileRetriever) In EntryPoint._SortDictionary
+                            For Each entry As KeyValuePair(Of String, IMasterfileRetriever) In EntryPoint._SortDictionary
                                 ' Every dictionary value must be an M_FIELD_MASTER. Any other type
                                 ' throws here, and the slot's Try then skips the remaining
                                 ' dictionary entries for that sort.
-                                Dim lmast As M_FIELD_MASTER = ldict.Value
-                                Dim lstr2 As String = lmast.FieldMnemonic
-                                If lstr2 = lsort Then
-                                    .UcSorts1.qcbBreak.AddItem(lstr2.ToString.PadRight(2, Chr(32)) & " - " & lmast.FieldName, lstr2.ToString.PadRight(2, Chr(32)))
-                                    If lstr = lstr2.ToString.PadRight(2, Chr(32)) & " - " & lmast.FieldName Then
-                                        .UcSorts1.qcbBreak.SelectedIndex = .UcSorts1.qcbBreak.FindStringExact(lstr)
+                                Dim field As M_FIELD_MASTER = entry.Value
+                                Dim mnemonic As String = field.FieldMnemonic
+                                If mnemonic = sortMnemonic Then
+                                    .UcSorts1.qcbBreak.AddItem(mnemonic.PadRight(2) & " - " & field.FieldName, mnemonic.PadRight(2))
+                                    If savedBreak = mnemonic.PadRight(2) & " - " & field.FieldName Then
+                                        .UcSorts1.qcbBreak.SelectedIndex = .UcSorts1.qcbBreak.FindStringExact(savedBreak)
                                     End If
                                 End If
                             Next
@@ -210,10 +210,10 @@ Partial Public Class frmReport
                     End Try
                 Next
 
-                For lint = 1 To 10
+                For slot = 1 To 10
                     Try
                         ' Account slots 1-10 map key "Acct01" to control "qacct01".
-                        .UcAccountSelection1.grpAcctSelect.Controls.Item("qacct" & Format(Val(lint), "00")).Text = Preset.BulkTagsValue("Acct" & Format(lint, "00"), "")
+                        .UcAccountSelection1.grpAcctSelect.Controls.Item("qacct" & Format(slot, "00")).Text = Preset.BulkTagsValue("Acct" & Format(slot, "00"), "")
                     Catch ex As Exception
                     End Try
                 Next
@@ -221,9 +221,9 @@ Partial Public Class frmReport
                 ' Field names use unpadded keys and control names ("FldNam1", "cboFieldName1").
                 ' The range loops below use two-digit ones ("RangF01", "txtRangeFrom01"). Both
                 ' forms must stay as they are to match the saved preset and the control names.
-                For lint = 1 To 12
+                For slot = 1 To 12
                     Try
-                        CType(.UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & lint.ToString), TELTANORComboBox).SelectedIndex = CType(.UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & lint.ToString), TELTANORComboBox).FindString(Preset.BulkTagsValue("FldNam" & lint.ToString, ""))
+                        CType(.UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & slot.ToString), TELTANORComboBox).SelectedIndex = CType(.UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & slot.ToString), TELTANORComboBox).FindString(Preset.BulkTagsValue("FldNam" & slot.ToString, ""))
                     Catch ex As Exception
                     End Try
                 Next
@@ -231,18 +231,18 @@ Partial Public Class frmReport
                 ' Must run after the field-name loop. A range row is restored only when its
                 ' field-name combo already shows text, so rows without a field keep their range
                 ' boxes as they were.
-                For lint = 1 To 12
+                For slot = 1 To 12
                     Try
-                        If .UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & lint.ToString).Text.Length > 0 Then
-                            .UcAccountSelection1.grpRangeSelect.Controls.Item("txtRangeFrom" & Format(Val(lint), "00")).Text = Preset.BulkTagsValue("RangF" & Format(lint, "00"), "")
+                        If .UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & slot.ToString).Text.Length > 0 Then
+                            .UcAccountSelection1.grpRangeSelect.Controls.Item("txtRangeFrom" & Format(slot, "00")).Text = Preset.BulkTagsValue("RangF" & Format(slot, "00"), "")
                         End If
                     Catch ex As Exception
                     End Try
                 Next
-                For lint = 1 To 12
+                For slot = 1 To 12
                     Try
-                        If .UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & lint.ToString).Text.Length > 0 Then
-                            .UcAccountSelection1.grpRangeSelect.Controls.Item("txtRangeTo" & Format(Val(lint), "00")).Text = Preset.BulkTagsValue("RangT" & Format(lint, "00"), "")
+                        If .UcAccountSelection1.grpRangeSelect.Controls.Item("cboFieldName" & slot.ToString).Text.Length > 0 Then
+                            .UcAccountSelection1.grpRangeSelect.Controls.Item("txtRangeTo" & Format(slot, "00")).Text = Preset.BulkTagsValue("RangT" & Format(slot, "00"), "")
                         End If
                     Catch ex As Exception
                     End Try
