@@ -275,48 +275,43 @@ Partial Public Class frmReport
                 Preset.AddBulkTagValue("Email", .txtEmail.Text)
                 Preset.AddBulkTagValue("Disp", .txtDisp.Text)
 
-                Dim X As Integer
                 Dim Waste As TELTANORSystem.GUI.Controls.TELTANORTextBox
-                For X = 1 To 5
+                For i As Integer = 1 To 5
                     ' Waste controls are looked up in grpGroupBox; the RC, Resc, Site and Cat
                     ' loops below look in GroupBox1 instead.
-                    Waste = CType(.grpGroupBox.Controls("txtWaste" & X.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
-                    Preset.AddBulkTagValue("Waste" & X.ToString, Waste.Text)
+                    Waste = CType(.grpGroupBox.Controls("txtWaste" & i.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
+                    Preset.AddBulkTagValue("Waste" & i.ToString, Waste.Text)
                 Next
 
 
-                Dim X1 As Integer
                 Dim Resp As TELTANORSystem.GUI.Controls.TELTANORTextBox
-                For X1 = 1 To 10
+                For i As Integer = 1 To 10
                     ' Suffixes here are not padded, so the tenth control must be named "txtRC10"
                     ' and its tag is "RC10", unlike the two-digit suffixes in SaveFAS200.
-                    Resp = CType(.GroupBox1.Controls("txtRC" & X1.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
-                    Preset.AddBulkTagValue("RC" & X1.ToString, Resp.Text)
+                    Resp = CType(.GroupBox1.Controls("txtRC" & i.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
+                    Preset.AddBulkTagValue("RC" & i.ToString, Resp.Text)
                 Next
 
-                Dim XX As Integer
                 Dim Resc As TELTANORSystem.GUI.Controls.TELTANORTextBox
-                For XX = 1 To 10
-                    Resc = CType(.GroupBox1.Controls("txtResc" & XX.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
-                    Preset.AddBulkTagValue("Resc" & XX.ToString, Resc.Text)
+                For i As Integer = 1 To 10
+                    Resc = CType(.GroupBox1.Controls("txtResc" & i.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
+                    Preset.AddBulkTagValue("Resc" & i.ToString, Resc.Text)
                 Next
 
 
-                Dim XXX As Integer
                 Dim Site As TELTANORSystem.GUI.Controls.TELTANORTextBox
-                For XXX = 1 To 10
-                    Site = CType(.GroupBox1.Controls("txtSite" & XXX.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
-                    Preset.AddBulkTagValue("Site" & XXX.ToString, Site.Text)
+                For i As Integer = 1 To 10
+                    Site = CType(.GroupBox1.Controls("txtSite" & i.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
+                    Preset.AddBulkTagValue("Site" & i.ToString, Site.Text)
                 Next
 
-                Dim XXXX As Integer
                 Dim Cat As TELTANORSystem.GUI.Controls.TELTANORTextBox
-                For XXXX = 1 To 10
-                    Cat = CType(.GroupBox1.Controls("txtCat" & XXXX.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
+                For i As Integer = 1 To 10
+                    Cat = CType(.GroupBox1.Controls("txtCat" & i.ToString), TELTANORSystem.GUI.Controls.TELTANORTextBox)
                     ' This "Cat" tag holds free text from a text box, while SaveFAS200 stores a
                     ' combo box's SelectedValue under "Cat" tags; the two are kept apart only by
                     ' the report key.
-                    Preset.AddBulkTagValue("Cat" & XXXX.ToString, Cat.Text)
+                    Preset.AddBulkTagValue("Cat" & i.ToString, Cat.Text)
                 Next
 
                 Preset.SaveBulkTags(PresetSystem, _ReportSelection.ToUpper, "00", "0001")
