@@ -180,24 +180,18 @@ Partial Public Class frmReport
         'Specified length of the title.
         Dim intTitleSpecLength As Integer
 
-        Dim String1 As String
-        Dim String2 As String
-        Dim String3 As String
+        Dim systemName As String
+        Dim yearAndDistrict As String
         Dim strBlanks As String
 
         Dim LoopCntr As Long
 
-        'Set String 1.
-        String1 = strTitle
+        systemName = "TELTANOR/OASIS"
 
-        'Set String 2.
-        String2 = "TELTANOR/OASIS"
-
-        'Set String 3.
-        String3 = "Year: " & TELTANORClass.UserYear & " Dist: " & TELTANORClass.UserDiNo & " - " & RTrim(TELTANORClass.UserDiName)
+        yearAndDistrict = "Year: " & TELTANORClass.UserYear & " Dist: " & TELTANORClass.UserDiNo & " - " & RTrim(TELTANORClass.UserDiName)
 
         'Get the length of all three title strings.
-        intTitleLength = Len(String1) + Len(String2) + Len(String3)
+        intTitleLength = Len(strTitle) + Len(systemName) + Len(yearAndDistrict)
 
         'Determine the number of spaces between each string so that the string is centered.
         'Set the specified length of the title based on a 15 inch screen.
@@ -216,51 +210,52 @@ Partial Public Class frmReport
         Next
 
         'Set the title
-        Me.Text = String1 & strBlanks & String3 & strBlanks & String2
+        Me.Text = strTitle & strBlanks & yearAndDistrict & strBlanks & systemName
 
     End Sub
 
     ''' <summary>
     ''' Only FAI reports keep presets, and any other selection is ignored without saving. The array
-    ''' is kept by reference, so later changes the caller makes to x also show in the shared field.
+    ''' is kept by reference, so later changes the caller makes to values also show in the shared
+    ''' field.
     ''' Each preset is stored under the option ID of the report form's current link node, which must
     ''' be set.
     ''' </summary>
-    Public Shared Sub SaveData(ByVal x() As String)
+    Public Shared Sub SaveData(ByVal values() As String)
 
         Select Case _ReportSelection
             Case "FAI004"
-                dataFAI004 = x
+                dataFAI004 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI004)
             Case "FAI091"
-                dataFAI091 = x
+                dataFAI091 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI091)
             Case "FAI110"
-                dataFAI110 = x
+                dataFAI110 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI110)
             Case "FAI210"
-                dataFAI210 = x
+                dataFAI210 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI210)
             Case "FAI310"
-                dataFAI310 = x
+                dataFAI310 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI310)
             Case "FAI410"
-                dataFAI410 = x
+                dataFAI410 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI410)
             Case "FAI510"
-                dataFAI510 = x
+                dataFAI510 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI510)
             Case "FAI610"
-                dataFAI610 = x
+                dataFAI610 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI610)
             Case "FAI710"
-                dataFAI710 = x
+                dataFAI710 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI710)
             Case "FAI730"
-                dataFAI730 = x
+                dataFAI730 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI730)
             Case "FAI750"
-                dataFAI750 = x
+                dataFAI750 = values
                 SaveUserPreset(EntryPoint._ReportForm.MyLinkNode.OptionID, dataFAI750)
         End Select
 
