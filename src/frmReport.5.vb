@@ -695,17 +695,14 @@ Partial Public Class frmReport
 
     End Sub
 
-    Private Function getJobScriptLine(ByVal s1 As String) As String
-        Dim sRet As String = ""
+    Private Function getJobScriptLine(ByVal piece As String) As String
         ' The comparison uses the untrimmed piece, so only a piece that is exactly "PACT" gets the
         ' " !" prefix. That line gets no newline, so the next line follows on the same text line.
         ' Every other piece is trimmed, gets a leading space and ends with a newline.
-        If s1 = "PACT" Then
-            sRet = sRet & " !" & s1.Trim
-        Else
-            sRet = sRet & " " & s1.Trim & System.Environment.NewLine
+        If piece = "PACT" Then
+            Return " !" & piece
         End If
-        Return sRet
+        Return " " & piece.Trim & System.Environment.NewLine
     End Function
 
 End Class
