@@ -557,7 +557,7 @@ Partial Public Class QuickPeekManager
     ''' Shows a message box instead of the grid when there are no records; the dialog is modal and
     ''' gets the caller as owner only when the caller is a Form.
     ''' </summary>
-    Public Shared Sub DisplayQuickPickDetails(ByVal caller As Object, ByVal theQuikPeek As QUICK_PEEK, ByVal qpd As QUICKPEEK_DETAIL, ByVal QPName As String, ByVal EmployeeName As String)
+    Public Shared Sub DisplayQuickPickDetails(ByVal caller As Object, ByVal quickPeek As QUICK_PEEK, ByVal qpd As QUICKPEEK_DETAIL, ByVal QPName As String, ByVal EmployeeName As String)
 
         If qpd.TwoDArrayOfRecords Is Nothing Then
             MsgBox("No " & QPName & " records found for " & EmployeeName, MsgBoxStyle.Exclamation, QPName & " for " & EmployeeName)
@@ -565,18 +565,18 @@ Partial Public Class QuickPeekManager
         End If
 
         Dim title As String = QPName & " for " & EmployeeName
-        Dim qfqPeeksGridView As New frmQuickPeeksGridView(theQuikPeek, qpd)
+        Dim gridForm As New frmQuickPeeksGridView(quickPeek, qpd)
 
         ' Data is loaded before ShowDialog, which does not return until the dialog is closed.
-        qfqPeeksGridView.DisplayQPDetail(qpd)
-        qfqPeeksGridView.Text = title
+        gridForm.DisplayQPDetail(qpd)
+        gridForm.Text = title
         Dim theForm As System.Windows.Forms.Form = TryCast(caller, System.Windows.Forms.Form)
         If theForm IsNot Nothing Then
-            qfqPeeksGridView.ShowDialog(theForm)
+            gridForm.ShowDialog(theForm)
         Else
-            qfqPeeksGridView.ShowDialog()
+            gridForm.ShowDialog()
         End If
-        qfqPeeksGridView.Dispose()
+        gridForm.Dispose()
 
     End Sub
 
