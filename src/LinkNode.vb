@@ -256,8 +256,8 @@ Public Class LinkNode
         ' would be set True after the handler cleared it, and the wait would never end.
         _IsSearching = True
         _SearchResults = Nothing
-        Dim x = New ServerTaskInfo("FA01", "FAIINIT", "GENERAL")
-        SearchSocket.SendCommand(x, New ServerCommandInfo(x, "10", "01", "00", "N", temp))
+        Dim taskInfo = New ServerTaskInfo("FA01", "FAIINIT", "GENERAL")
+        SearchSocket.SendCommand(taskInfo, New ServerCommandInfo(taskInfo, "10", "01", "00", "N", temp))
 
         ' Pumps messages until the reply or timeout handler clears _IsSearching, then until
         ' parsing ends.
@@ -273,19 +273,15 @@ Public Class LinkNode
     End Function
 
     Private Shared Sub HandleTimeout(sender As Object)
-        Dim dummy As Exception
-
         ' Each removal is tried on its own, so a failure in one still lets the other run and the
         ' flags be cleared.
         Try
             RemoveHandler EntryPoint._SCB.NotifyReceiveComplete, AddressOf ProcessLinkNodeRetrieval
         Catch ex As Exception
-            dummy = ex
         End Try
         Try
             RemoveHandler EntryPoint._SCB.NotifyServerTimeout, AddressOf HandleTimeout
         Catch ex As Exception
-            dummy = ex
         End Try
         _IsSearching = False
         _IsProcessing = False
@@ -335,10 +331,9 @@ Public Class LinkNode
     End Sub
 
     Private Shared Function SplitRecords(ByVal RecordBuffers() As String, ByVal RecordLen As Integer) As String()
-        Dim x As Integer = 0
+        Dim count As Integer = 0
         Dim buffers() As String = Nothing
         Dim i, position As Integer
-        Dim theBuffer As String
 
         For i = LBound(RecordBuffers) To UBound(RecordBuffers)
             position = 1
@@ -346,10 +341,9 @@ Public Class LinkNode
             For j As Integer = 0 To CInt(RecordBuffers(i).Length / RecordLen) - 1
                 ' A slot whose first character is a space or 0 is treated as empty and skipped.
                 If Mid(RecordBuffers(i), position, 1) <> " " AndAlso Mid(RecordBuffers(i), position, 1) <> "0" Then
-                    x += 1
-                    ReDim Preserve buffers(x - 1)
-                    theBuffer = Mid(RecordBuffers(i), position, RecordLen)
-                    buffers(x - 1) = Mid(RecordBuffers(i), position, RecordLen)
+                    count += 1
+                    ReDim Preserve buffers(count - 1)
+                    buffers(count - 1) = Mid(RecordBuffers(i), position, RecordLen)
                 End If
                 position += RecordLen
             Next j
