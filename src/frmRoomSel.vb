@@ -38,8 +38,8 @@ Friend Class frmRoomSel
     End Property
 
     Friend Function GetReturnArray() As String()
-        ' au(9) gives ten elements, one per slot, in slot order.
-        Dim au(9) As String
+        ' codes(9) gives ten elements, one per slot, in slot order.
+        Dim codes(9) As String
 
         Dim qtxt As TELTANORTextBox
         For i As Integer = 0 To 9
@@ -47,13 +47,13 @@ Friend Class frmRoomSel
             If Len(qtxt.Text) > 0 Then
                 ' Only the first 8 characters of the slot text are returned; empty slots come back
                 ' as "".
-                au(i) = Strings.Left(qtxt.Text, 8)
+                codes(i) = Strings.Left(qtxt.Text, 8)
             Else
-                au(i) = ""
+                codes(i) = ""
             End If
         Next
 
-        Return au
+        Return codes
     End Function
 
     Friend ReadOnly Property Canceled() As Boolean
