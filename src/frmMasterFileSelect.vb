@@ -418,8 +418,7 @@ Public Class frmMasterFileSelect
     Private Function GetBldg(ByVal BldgNum As String) As String
         ' The SortedDictionary indexer throws KeyNotFoundException when BldgNum was not loaded
         ' into _Bldgs.
-        Dim bldgstore As String = BldgNum & " - " & _Bldgs(BldgNum)
-        Return bldgstore
+        Return BldgNum & " - " & _Bldgs(BldgNum)
     End Function
 
 
@@ -605,9 +604,11 @@ Public Class frmMasterFileSelect
             End Select
             ' Substring throws if an item is shorter than the start point, and that stops
             ' Array.Sort.
-            If CStr(x).ToString().Substring(startpoint, CStr(x).ToString().Length - startpoint) < CStr(y).ToString().Substring(startpoint, CStr(y).ToString().Length - startpoint) Then
+            Dim xDescription As String = CStr(x).Substring(startpoint)
+            Dim yDescription As String = CStr(y).Substring(startpoint)
+            If xDescription < yDescription Then
                 Return -1
-            ElseIf CStr(x).ToString().Substring(startpoint, CStr(x).ToString().Length - startpoint) > CStr(y).ToString().Substring(startpoint, CStr(y).ToString().Length - startpoint) Then
+            ElseIf xDescription > yDescription Then
                 Return 1
             Else
                 Return 0
