@@ -265,7 +265,7 @@ Public Class MTransCtl
         With HRSocket
             .TaskInfo = New ServerTaskInfo("HRE", "HRCART", "GENERAL")
             .SendCommand(New ServerCommandInfo(HRSocket.TaskInfo,
-                                              "03", "04", "00", "N", CStr(SearchParms.ToString)))
+                                              "03", "04", "00", "N", SearchParms.ToString))
             While _IsGettingRecords : System.Windows.Forms.Application.DoEvents() : End While
             While _IsProcessing : System.Windows.Forms.Application.DoEvents() : End While
         End With
