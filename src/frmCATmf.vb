@@ -144,8 +144,8 @@ Public Class frmCATmf
       tslDate.Text = Now.ToShortDateString
       tslTime.Text = DateTime.Now.ToString("T", dtfi)
       ' This builds "Yr: <year> Dist: <district> Site: <site>" from the current user settings.
-      Dim strCompany As String = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
-      tslInfo.Text = strCompany
+      Dim statusInfo As String = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
+      tslInfo.Text = statusInfo
    End Sub
 
 #End Region
