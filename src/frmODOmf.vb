@@ -109,16 +109,15 @@ Public Class frmODOmf
     End Sub
     Private Sub UpdateDateTimeInfo()
 
-        Dim cultusUS As CultureInfo = New CultureInfo("en-US", False)
-        Dim dateinfo As DateTimeFormatInfo = cultusUS.DateTimeFormat
-        Dim ufi As String
+        Dim dateinfo As DateTimeFormatInfo = New CultureInfo("en-US", False).DateTimeFormat
+        Dim statusInfo As String
 
         tslDate.Text() = Now.ToShortDateString()
         tslTime.Text() = Date.Now.ToString("T", dateinfo)
 
-        ufi = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
+        statusInfo = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
 
-        tslInfo.Text() = ufi
+        tslInfo.Text() = statusInfo
 
     End Sub
     Private Sub FormHolding(ByVal onhold As Boolean)
