@@ -100,7 +100,7 @@ Public Class frmBLDGmf
     End Sub
 
     Private Sub UpdateDateTimeInfo()
-        Dim s As String
+        Dim statusInfo As String
         Dim dfi As DateTimeFormatInfo
 
         dfi = New CultureInfo("en-US", False).DateTimeFormat
@@ -109,8 +109,8 @@ Public Class frmBLDGmf
         tslTime.Text = System.DateTime.Now.ToString("T", dfi)
         ' Rebuilt on every tick, so changes to the user's year, district or site show up without
         ' reopening the form.
-        s = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
-        tslInfo.Text = s
+        statusInfo = "Yr: " & getFullYear(TELTANORClass.UserYear) & " Dist: " & TELTANORClass.UserDiNo & " Site: " & ProcessSiteNumber(TELTANORClass.UserSite)
+        tslInfo.Text = statusInfo
     End Sub
 
     ''' <summary>
@@ -146,11 +146,11 @@ Public Class frmBLDGmf
     ''' main form's ProgMode.
     ''' </summary>
     Private Sub SetFormMode()
-        Dim progTodo As Program_Modes
-        progTodo = EntryPoint._mainForm.ProgMode
+        Dim mode As Program_Modes
+        mode = EntryPoint._mainForm.ProgMode
 
         ' A mode not listed here leaves _MyMode and every button unchanged.
-        Select Case progTodo
+        Select Case mode
             Case Program_Modes.Inspect
                 _MyMode = TELTANOREnumerations.DATA_FORM_MODE.ReadOnlyMode
                 tsbSave.Enabled = False
