@@ -22,10 +22,10 @@ Partial Public Class AppServer
 
     ''' <summary>The version-001 record layout from the catalogue.</summary>
     Private Shared Function ImportLayout() As List(Of ImportField)
-        Dim cat = ReadLines(CatalogueFile).Select(Function(l) l.PadRight(CatalogueRecordSize)).ToList()
-        Dim defs = cat.Where(Function(l) l.StartsWith("FAID")).ToDictionary(Function(l) l.Substring(5, 3))
+        Dim catalogue = ReadLines(CatalogueFile).Select(Function(l) l.PadRight(CatalogueRecordSize)).ToList()
+        Dim defs = catalogue.Where(Function(l) l.StartsWith("FAID")).ToDictionary(Function(l) l.Substring(5, 3))
         Dim layout As New List(Of ImportField)
-        Dim members As String = cat.First(Function(l) l.StartsWith("FAVM 001")).Substring(12).TrimEnd()
+        Dim members As String = catalogue.First(Function(l) l.StartsWith("FAVM 001")).Substring(12).TrimEnd()
         Dim start As Integer = 0
         For i As Integer = 0 To members.Length - 4 Step 4
             Dim d As String = defs(members.Substring(i, 3))
@@ -72,23 +72,23 @@ Partial Public Class AppServer
             Dim rec As String = data.Substring(34 + r * recLen, recLen)
             _importTransaction += 1
             Dim number As String = rec.Substring(asset.Start, asset.Length).Trim
-            Dim at As Integer = store.FindIndex(Function(s) s.Substring(0, 2) = district AndAlso number <> "" AndAlso s.Substring(2 + asset.Start, asset.Length) = number)
-            Dim errors = CheckImportRecord(rec, action, district, layout, at >= 0)
+            Dim assetIndex As Integer = store.FindIndex(Function(s) s.Substring(0, 2) = district AndAlso number <> "" AndAlso s.Substring(2 + asset.Start, asset.Length) = number)
+            Dim errors = CheckImportRecord(rec, action, district, layout, assetIndex >= 0)
             If errors.Count = 0 Then
                 Select Case action
                     Case "A"
                         number = (store.Where(Function(s) s.Substring(0, 2) = district).Select(Function(s) CLng(Val(s.Substring(2 + asset.Start, asset.Length)))).DefaultIfEmpty(0).Max() + 1).ToString("D" & asset.Length)
                         store.Add(district & rec.Remove(asset.Start, asset.Length).Insert(asset.Start, number))
                     Case "U"
-                        Dim updated As String = store(at)
+                        Dim updated As String = store(assetIndex)
                         For i As Integer = 0 To layout.Count - 1
                             If layout(i).Id <> AssetField AndAlso IsImportFieldActive(i) Then
                                 updated = updated.Remove(2 + layout(i).Start, layout(i).Length).Insert(2 + layout(i).Start, rec.Substring(layout(i).Start, layout(i).Length))
                             End If
                         Next
-                        store(at) = updated
+                        store(assetIndex) = updated
                     Case "D"
-                        store.RemoveAt(at)
+                        store.RemoveAt(assetIndex)
                 End Select
             End If
             Dim reply As String = "030" & _importTransaction.ToString("00000") & Space(3) & number.PadRight(10) & Space(4) & ReplyEntrySize.ToString("000") & " "
