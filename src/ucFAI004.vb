@@ -20,22 +20,22 @@ Public Class ucFAI004
     End Sub
 
     ''' <summary>
-    ''' Builds the fixed-format request in this order: program id, 8 spaces, district (2), site (4),
-    ''' year (2), credentials, a 4-digit byte count, then the parameters. PadLeft only pads, so a
-    ''' longer value is not cut and shifts every later field.
+    ''' Builds the fixed-format request in this order: job file, 8 spaces, division (2), site (4), year
+    ''' (2), credentials, a 4-digit byte count, then the parameters. PadLeft only pads, so a longer
+    ''' value is not cut and shifts every later field.
     ''' </summary>
     Public Shared Sub Send(ByRef msgSend As String)
         Dim district As String = QSSSystem.QSSNetBase.QSSClass.UserDiNo.PadLeft(2, "0"c)
         Dim Year As String = QSSSystem.QSSNetBase.QSSClass.UserYear.PadLeft(2, "0"c)
         Dim Site As String = QSSSystem.QSSNetBase.QSSClass.UserSite.PadLeft(4, "0"c)
-        Dim programId As String = "FAI004.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAI004.!PJFAS.!PACT           "
         Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
         ' Reads through the default frmReport instance rather than Me.
         Dim ReportParameters As String = My.Forms.frmReport.FAI004.GetData
         ' The count is the parameter length zero-filled to 4 digits. For example, "2" gives
         ' "0001", and an empty selection gives "0000".
         Dim ByteCount As String = QSSSystem.QSSNetBase.CoreRoutines.GetFixedLengthString(ReportParameters.Length, 4, "0"c, False)  'must equal 4 byte length
-        msgSend = programId + Space(8) + district + Site + Year + credentials + ByteCount + ReportParameters
+        msgSend = jobFile + Space(8) + district + Site + Year + credentials + ByteCount + ReportParameters
     End Sub
 
     Private Function GetData() As String

@@ -39,8 +39,8 @@ Public Class ucFAI310
     Public Shared Sub Send(ByRef msgSend As String)
 
         Dim szData As String
-        ' The program id field is 30 characters: the id plus trailing spaces.
-        Dim programId As String = "FAI310.!PJFAS.!PACT           "
+        ' The job file field is 30 characters: the code plus trailing spaces.
+        Dim jobFile As String = "FAI310.!PJFAS.!PACT           "
         Dim szDataLen As String
         Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 
@@ -57,9 +57,9 @@ Public Class ucFAI310
         szDataLen = TELTANORNetBase.CoreRoutines.GetFixedLengthString(szData.Length, 4, "0"c, False)
 
 
-        ' Field order is fixed for the host: program id, 8 spaces, division, site, year,
+        ' Field order is fixed for the host: job file, 8 spaces, division, site, year,
         ' credentials, data length, data.
-        msgSend = programId & Space(8) & szDiNo & szSite & szYear & credentials & szDataLen & szData
+        msgSend = jobFile & Space(8) & szDiNo & szSite & szYear & credentials & szDataLen & szData
 
     End Sub
     Private Function GetData() As String

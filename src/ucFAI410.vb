@@ -34,17 +34,17 @@ Public Class ucFAI410
         Dim sYear As String = TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim sSite As String = TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 
-        Dim programId As String = "FAI410.!PJFAS.!PACT           "
+        Dim jobFile As String = "FAI410" & ".!PJFAS.!PACT           "
 
         Dim vBody As String = My.Forms.frmReport.FAI410.GetData
         ' Zero-padded to 4 digits. The body is always 73 characters (30+6+6+30+1), so this gives
         ' "0073".
         Dim vLen As String = TELTANORNetBase.CoreRoutines.GetFixedLengthString(vBody.Length, 4, "0"c, False)
 
-        ' Layout is program id, 8 blanks, district (2), site (4), year (2), a fixed 24-character
+        ' Layout is job file, 8 blanks, district (2), site (4), year (2), a fixed 24-character
         ' literal, "PP", body length (4), body. Pad widths must stay as they are because the
         ' receiver reads by position.
-        msgSend = programId & Space(8) & sDI & sSite & sYear & "USERNAMEPASSWORDACCOUNT1" & "PP" & vLen & vBody
+        msgSend = jobFile & Space(8) & sDI & sSite & sYear & "USERNAMEPASSWORDACCOUNT1" & "PP" & vLen & vBody
 
     End Sub
 

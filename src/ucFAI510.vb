@@ -26,7 +26,7 @@ Public Class ucFAI510
         Dim stDiNo As String
         Dim stYear As String
         Dim stSite As String
-        Dim programId As String
+        Dim jobFile As String
         Dim credentials As String
         Dim strData As String
         Dim strLength As String
@@ -35,7 +35,7 @@ Public Class ucFAI510
         stDiNo = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         stYear = TELTANORClass.UserYear.PadLeft(2, "0"c)
         stSite = TELTANORClass.UserSite.PadLeft(4, "0"c)
-        programId = "FAI510.!PJFAS.!PACT           "
+        jobFile = "FAI510.!PJFAS.!PACT           "
         credentials = "USERNAMEPASSWORDACCOUNT1PP"
         ' Send is Shared, so it reads the form's FAI510 instance rather than Me.
         strData = My.Forms.frmReport.FAI510.GetData()
@@ -43,7 +43,7 @@ Public Class ucFAI510
         strLength = CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
 
         'format message
-        msgSend = programId + Space(8) + stDiNo + stSite + stYear + credentials + strLength + strData
+        msgSend = jobFile + Space(8) + stDiNo + stSite + stYear + credentials + strLength + strData
     End Sub
 
     Private Function GetData() As String

@@ -13,12 +13,12 @@ Public Class ucFAI710
     End Property
 
     Public Shared Sub Send(ByRef msgSend As String)
-        Dim programId As String = "FAI710.!PJFAS.!PACT           " ' .!P<library>.!P<Account file>
+        Dim jobFile As String = "FAI710.!PJFAS.!PACT           " ' .!P<library>.!P<Account file>
 
         Dim district As String = TELTANORClass.UserDiNo.PadLeft(2, "0"c)
         ' PadLeft widens but never cuts. A year of "7" becomes "07", but a value longer than its
         ' width pushes every later field right.
-        Dim year As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
+        Dim yearCode As String = TELTANORClass.UserYear.PadLeft(2, "0"c)
         Dim site As String = TELTANORClass.UserSite.PadLeft(4, "0"c)
 
         ' Reads the panel held by frmReport.FAI710, so values come from that instance and not from
@@ -34,7 +34,7 @@ Public Class ucFAI710
 
         ' The order is district, site, then year, which differs from the order they are
         ' declared in. Each field's position depends on the widths of all the fields before it.
-        msgSend = programId & Space(8) & district & site & year & Security & ParamLength & ReportData
+        msgSend = jobFile & Space(8) & district & site & yearCode & Security & ParamLength & ReportData
 
     End Sub
 

@@ -24,7 +24,7 @@ Partial Public Class ucFAI750
 		Dim strYear As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserYear.PadLeft(2, "0"c)
 		Dim strSite As String = TELTANORSystem.TELTANORNetBase.TELTANORClass.UserSite.PadLeft(4, "0"c)
 		' The trailing spaces belong to the fixed-width field and must not be trimmed.
-		Dim programId As String = "FAI750.!PJFAS.!PACT           "
+		Dim jobFile As String = "FAI750.!PJFAS.!PACT           "
 		Dim credentials As String = "USERNAMEPASSWORDACCOUNT1PP"
 		' Send is Shared, so it reads the FAI750 panel on the default frmReport instance, not the
 		' instance this method is called on.
@@ -34,7 +34,7 @@ Partial Public Class ucFAI750
 		Dim strLen As String = TELTANORSystem.TELTANORNetBase.CoreRoutines.GetFixedLengthString(strData.Length, 4, "0"c, False)
 		' The fields have no separators, so their order and the width of each fix where every
 		' later field starts. The eight blanks are one of those fixed-width fields.
-		msgSend = programId + Space(8) + strDiNo + strSite + strYear + credentials + strLen + strData
+		msgSend = jobFile + Space(8) + strDiNo + strSite + strYear + credentials + strLen + strData
 	End Sub
 #End Region
 
