@@ -935,7 +935,7 @@ Public Class ImportColumnManager
             Catch ex As Exception
                 Return savedImportColumnFieldsInfo
             End Try
-            Dim strBytes() As Byte = System.Text.Encoding.GetEncoding("iso-8859-1").GetBytes(str)
+            Dim strBytes() As Byte = System.Text.Encoding.GetEncoding(28591).GetBytes(str)
             ' Write from our Byte Array
             Try
                 ss.Write(strBytes, 0, strBytes.Length)

@@ -423,10 +423,13 @@ Public Class frmFASImport
 
     Private Function SaveFormat001() As Boolean
         Dim i As Integer
+        Dim strRecord As String
         Dim intNumRecs As Integer
         Dim intBegPtr As Integer
+        Dim intEndPtr As Integer
         Dim lngFileRecs As Integer
         Dim intRecs As Integer
+        Dim intIndex As Integer
         Dim strFormat As String = ""
         Dim strAction As String = ""
         Dim isFirstBatch As Boolean
@@ -573,6 +576,11 @@ Public Class frmFASImport
     ''' the server can slice the record by position.
     ''' </summary>
     Private Function BuildRecordForServer(intRowIndex As Integer, strFormat As String) As String
+        Dim intEndPtr As Integer
+        Dim lngFileRecs As Integer
+        Dim intRecs As Integer
+        Dim intIndex As Integer
+
         Dim outputstring As New StringBuilder
 
         If ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then
@@ -596,9 +604,15 @@ Public Class frmFASImport
                                                     ' Fields 001 and 002 are alphanumeric but
                                                     ' zero-filled on the left. A blank value becomes all
                                                     ' zeros rather than spaces.
-                                                    Case "001", "002"
+                                                    Case "001"
                                                         If Trim(grdMain(ifd.FieldID, intRowIndex).Value.ToString) = "" Then
-                                                            outputstring.Append("0".PadLeft(ifd.FieldLength, "0"c))
+                                                            outputstring.Append("0".Trim.PadLeft(ifd.FieldLength, "0"c))
+                                                        Else
+                                                            outputstring.Append(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim.PadLeft(ifd.FieldLength, "0"c))
+                                                        End If
+                                                    Case "002"
+                                                        If Trim(grdMain(ifd.FieldID, intRowIndex).Value.ToString) = "" Then
+                                                            outputstring.Append("0".Trim.PadLeft(ifd.FieldLength, "0"c))
                                                         Else
                                                             outputstring.Append(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim.PadLeft(ifd.FieldLength, "0"c))
                                                         End If
@@ -613,7 +627,7 @@ Public Class frmFASImport
                                                     outputstring.Append(FormatTELTANORDateString(CDate(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim), False))
                                                 Else
                                                     If Trim(grdMain(ifd.FieldID, intRowIndex).Value.ToString) = "" Then
-                                                        outputstring.Append(Space(ifd.FieldLength))
+                                                        outputstring.Append(" ".Trim.PadLeft(ifd.FieldLength, " "c))
                                                     Else
                                                         outputstring.Append(grdMain(ifd.FieldID, intRowIndex).Value.ToString.Trim.PadLeft(ifd.FieldLength, "0"c))
                                                     End If
@@ -626,9 +640,9 @@ Public Class frmFASImport
                                         ' date. This keeps later fields at their fixed positions.
                                         Select Case ifd.FieldType.Trim
                                             Case ImportColumnManager.TypeNumeric
-                                                outputstring.Append("0".PadLeft(ifd.FieldLength, "0"c))
+                                                outputstring.Append("0".Trim.PadLeft(ifd.FieldLength, "0"c))
                                             Case ImportColumnManager.TypeAlphabetic, ImportColumnManager.TypeDate
-                                                outputstring.Append(Space(ifd.FieldLength))
+                                                outputstring.Append(" ".Trim.PadLeft(ifd.FieldLength, " "c))
                                         End Select
 
 
@@ -801,6 +815,7 @@ Public Class frmFASImport
     Private Sub BulkImportFormat001()
         If Not IsNothing(ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo) Then
 
+            Dim intIndex As Integer = -1
             Dim enabledFieldDefs(), sortedFieldDefs() As ImportColumnManager.ImportColumnFieldDef
 
             ' Find the index of the format version
@@ -1101,7 +1116,7 @@ Public Class frmFASImport
         EnabledFieldDefinitions = fieldsInfo.EnabledFieldDefs
         UnusedAdditionalFieldDefinitions = fieldsInfo.UnusedAdditionalFieldDefs
 
-        Dim sortedFieldDefs() As ImportColumnManager.ImportColumnFieldDef
+        Dim sortedifdarray(), sortedFieldDefs() As ImportColumnManager.ImportColumnFieldDef
 
         ReDim sortedFieldDefs(EnabledFieldDefinitions.Length - 1)
         Array.Copy(EnabledFieldDefinitions, sortedFieldDefs, EnabledFieldDefinitions.Length)

@@ -21,7 +21,7 @@ Partial Public Module modGlobal
 
     ''' <summary>One character a byte (ISO-8859-1), so that the string's length is the byte count.</summary>
     Public Function ByteArrayToString(ByVal bytes() As Byte) As String
-        Return Text.Encoding.GetEncoding("iso-8859-1").GetString(bytes)
+        Return Text.Encoding.GetEncoding(28591).GetString(bytes)
     End Function
 
     ''' <summary>The size of the saved import column layout (kept in the user's settings).</summary>
