@@ -199,8 +199,8 @@ Partial Public Class frmReport
                                 Dim field As M_FIELD_MASTER = entry.Value
                                 Dim mnemonic As String = field.FieldMnemonic
                                 If mnemonic = sortMnemonic Then
-                                    .UcSorts1.qcbBreak.AddItem(mnemonic.PadRight(2) & " - " & field.FieldName, mnemonic.PadRight(2))
-                                    If savedBreak = mnemonic.PadRight(2) & " - " & field.FieldName Then
+                                    .UcSorts1.qcbBreak.AddItem(mnemonic.PadRight(2, Chr(32)) & " - " & field.FieldName, mnemonic.PadRight(2, Chr(32)))
+                                    If savedBreak = mnemonic.PadRight(2, Chr(32)) & " - " & field.FieldName Then
                                         .UcSorts1.qcbBreak.SelectedIndex = .UcSorts1.qcbBreak.FindStringExact(savedBreak)
                                     End If
                                 End If

@@ -180,18 +180,24 @@ Partial Public Class frmReport
         'Specified length of the title.
         Dim intTitleSpecLength As Integer
 
+        Dim reportTitle As String
         Dim systemName As String
         Dim yearAndDistrict As String
         Dim strBlanks As String
 
         Dim LoopCntr As Long
 
+        'Set reportTitle.
+        reportTitle = strTitle
+
+        'Set systemName.
         systemName = "TELTANOR/OASIS"
 
+        'Set yearAndDistrict.
         yearAndDistrict = "Year: " & TELTANORClass.UserYear & " Dist: " & TELTANORClass.UserDiNo & " - " & RTrim(TELTANORClass.UserDiName)
 
         'Get the length of all three title strings.
-        intTitleLength = Len(strTitle) + Len(systemName) + Len(yearAndDistrict)
+        intTitleLength = Len(reportTitle) + Len(systemName) + Len(yearAndDistrict)
 
         'Determine the number of spaces between each string so that the string is centered.
         'Set the specified length of the title based on a 15 inch screen.
@@ -210,7 +216,7 @@ Partial Public Class frmReport
         Next
 
         'Set the title
-        Me.Text = strTitle & strBlanks & yearAndDistrict & strBlanks & systemName
+        Me.Text = reportTitle & strBlanks & yearAndDistrict & strBlanks & systemName
 
     End Sub
 

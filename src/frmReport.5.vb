@@ -696,13 +696,16 @@ Partial Public Class frmReport
     End Sub
 
     Private Function getJobScriptLine(ByVal piece As String) As String
+        Dim sRet As String = ""
         ' The comparison uses the untrimmed piece, so only a piece that is exactly "PACT" gets the
         ' " !" prefix. That line gets no newline, so the next line follows on the same text line.
         ' Every other piece is trimmed, gets a leading space and ends with a newline.
         If piece = "PACT" Then
-            Return " !" & piece
+            sRet = " !" & piece.Trim
+        Else
+            sRet = " " & piece.Trim & System.Environment.NewLine
         End If
-        Return " " & piece.Trim & System.Environment.NewLine
+        Return sRet
     End Function
 
 End Class
