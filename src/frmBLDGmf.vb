@@ -167,6 +167,13 @@ Public Class frmBLDGmf
                 ' set control state here
                 ToggleDataControlEdit(False)
 
+                ToolStripSeparatorClearBar.Visible = False
+                ToolStripSeparatorClearMenu.Visible = False
+                tsmClear.Visible = False
+                tsmClear.Enabled = False
+                tsbClear.Visible = False
+                tsbClear.Enabled = False
+
             Case Program_Modes.ChangeRecord
                 _MyMode = TELTANOREnumerations.DATA_FORM_MODE.EditMode
                 ' Save items are only ever enabled here, never disabled, when write access is off.

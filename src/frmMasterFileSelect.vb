@@ -604,11 +604,9 @@ Public Class frmMasterFileSelect
             End Select
             ' Substring throws if an item is shorter than the start point, and that stops
             ' Array.Sort.
-            Dim xDescription As String = CStr(x).Substring(startpoint)
-            Dim yDescription As String = CStr(y).Substring(startpoint)
-            If xDescription < yDescription Then
+            If CStr(x).Substring(startpoint, CStr(x).Length - startpoint) < CStr(y).Substring(startpoint, CStr(y).Length - startpoint) Then
                 Return -1
-            ElseIf xDescription > yDescription Then
+            ElseIf CStr(x).Substring(startpoint, CStr(x).Length - startpoint) > CStr(y).Substring(startpoint, CStr(y).Length - startpoint) Then
                 Return 1
             Else
                 Return 0
