@@ -207,7 +207,7 @@ Partial Public Class QuickPeekManager
                 Me.FiscalYear = CoreRoutines.GetFixedLengthString(FY, 2, "0"c, False)
             End If
             If Not pGenericArea Is Nothing Then
-                Me.GenericArea = CoreRoutines.GetFixedLengthString(pGenericArea, 178, CChar(Space(1)), True)
+                Me.GenericArea = CoreRoutines.GetFixedLengthString(pGenericArea, 178, " "c, True)
             End If
 
         End Sub
