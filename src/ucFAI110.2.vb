@@ -1,4 +1,0 @@
-Partial Public Class ucFAI110
-    Inherits System.Windows.Forms.UserControl
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class ucFAS127
-    Inherits System.Windows.Forms.UserControl
-
-End Class
