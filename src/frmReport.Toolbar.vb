@@ -7,8 +7,8 @@ Partial Public Class frmReport
 
     Private Sub tlStrpBttnClear_Click(sender As Object, e As EventArgs) Handles tlStrpBttnClear.Click
 
-        ' The control named in the matching Case must already be assigned. These fields are
-        ' declared without New, so if it is Nothing, ClearField throws.
+        ' The control named in the matching Case must already be assigned: if it is Nothing,
+        ' ClearField throws.
         Select Case _ReportSelection
 
             '        FAI Reports
