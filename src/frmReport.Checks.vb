@@ -695,15 +695,15 @@ Partial Public Class frmReport
 
     End Sub
 
-    Private Function getJobScriptLine(ByVal s1 As String) As String
+    Private Function getJobScriptLine(ByVal piece As String) As String
         Dim sRet As String = ""
         ' The comparison uses the untrimmed piece, so only a piece that is exactly "PACT" gets the
         ' " !" prefix. That line gets no newline, so the next line follows on the same text line.
         ' Every other piece is trimmed, gets a leading space and ends with a newline.
-        If s1 = "PACT" Then
-            sRet = sRet & " !" & s1.Trim
+        If piece = "PACT" Then
+            sRet = " !" & piece.Trim
         Else
-            sRet = sRet & " " & s1.Trim & System.Environment.NewLine
+            sRet = " " & piece.Trim & System.Environment.NewLine
         End If
         Return sRet
     End Function
