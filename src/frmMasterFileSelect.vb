@@ -12,7 +12,6 @@ Public Class frmMasterFileSelect
     Private booSortByDesc As Boolean = False
     Private _CurrentTextBox As Integer = 0
     Private _GotBldgs As Boolean = False
-    Private _TextBoxesLoaded As Boolean = False
     Private _Bldgs As System.Collections.Generic.SortedDictionary(Of String, String) = New System.Collections.Generic.SortedDictionary(Of String, String)
 
     Public Sub New()
@@ -119,9 +118,10 @@ Public Class frmMasterFileSelect
     ''' shown.
     ''' </summary>
     Private Sub frmBldgSel_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        If Not _TextBoxesLoaded Then
-            _TextBoxesLoaded = True
+        Static slotsLoaded As Boolean
+        If Not slotsLoaded Then
             LoadTextBoxesFromArray()
+            slotsLoaded = True
         End If
         qlstBxFrom.Focus()
     End Sub
