@@ -317,11 +317,10 @@ Public NotInheritable Class UserSecurityManager
         Public Shared Function GetValidYears() As String()
             Dim ary() As String
 
-            ' Without change rights the list is just LoYear, which equals the logon year unless
-            ' positions 3-4 held a year.
+            ' Without change rights the list is just the logon year.
             If Not AllowChange Then
                 ReDim ary(0)
-                ary(0) = LoYear.ToString
+                ary(0) = LogonYear.ToString
                 Return ary
             End If
 

@@ -108,4 +108,23 @@ Public Class LibraryTests
         Assert.True(UserSecurityManager.USERSEC_WARAPH.CanChangeDistrict)
     End Sub
 
+    <Fact>
+    Public Sub AUserWithoutFiscalYearRightsMayPickOnlyTheLogonYear()
+        ' The strings are read once a process, so this user signs in in an application domain of its own.
+        Dim usersec As String = Path.Combine(FreshDataFolder(), "usersec.txt")
+        File.WriteAllText(usersec, File.ReadAllText(usersec).Replace("CHGFY   YY2426", "CHGFY   NY2426"))
+        Dim domain As AppDomain = AppDomain.CreateDomain("NoFiscalYearRights", Nothing, AppDomain.CurrentDomain.SetupInformation)
+        Try
+            domain.DoCallBack(AddressOf SignInAndListTheValidYears)
+            Assert.Equal("2026", domain.GetData("years"))
+        Finally
+            AppDomain.Unload(domain)
+        End Try
+    End Sub
+
+    Private Shared Sub SignInAndListTheValidYears()
+        EntryPoint.StartUp()
+        AppDomain.CurrentDomain.SetData("years", String.Join(",", UserSecurityManager.USERSEC_CHGFY.GetValidYears()))
+    End Sub
+
 End Class
