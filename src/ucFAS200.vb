@@ -85,7 +85,7 @@ Partial Public Class ucFAS200
 
                     If Not txt.Text Is Nothing AndAlso Not txt.Text.Length = 0 Then
                         Dim dTemp As Double
-                        dTemp = CDbl(txt.Text)
+                        dTemp = Val(txt.Text)
                         If dTemp < 0 Then
                             sbRequestData.Append(txt.Text.PadLeft(5, "0"c))
                         Else

@@ -165,6 +165,9 @@ Public Class Fas070127200Tests
                      "  " & blankRows(10) &
                      "05" & blankRows(9) & "0009" & "00005" &
                      "  " & blankRows(10) & "  " & blankRows(10), LastBody())
+        ' A pasted percentage gets past the key filter; the request is still built.
+        uc.qtxtPct102.Text = "25%"
+        Assert.Equal({"Launch Job: Job launched: J000000002"}, SubmitReport(form))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
