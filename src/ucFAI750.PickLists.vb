@@ -83,8 +83,8 @@ Partial Public Class ucFAI750
 
         'first we attempt to find an emptiness
         For i As Integer = 1 To 10
-            ' Names are built with an unpadded number, so i = 3 looks up "qtxtSet3".
-            TB = GetControlByName(grpInvSets, "qtxtSet" & i)
+            ' Names carry a two-digit number, so i = 3 looks up "qtxtSet03".
+            TB = GetControlByName(grpInvSets, "qtxtSet" & Format(i, "00"))
             ' Text that is only spaces counts as an open box here.
             If Len(Trim(TB.Text)) = 0 Then
                 intIndex = i
@@ -99,7 +99,7 @@ Partial Public Class ucFAI750
     Private Sub ClearBoxes()
         Dim tb As TELTANORTextBox = Nothing
         For i As Integer = 1 To 10
-            tb = GetControlByName(grpInvSets, "qtxtSet" & i)
+            tb = GetControlByName(grpInvSets, "qtxtSet" & Format(i, "00"))
             tb.Text = ""
             tb.BackColor = Color.FromArgb(255, 250, 205) 'Light Yellow
         Next
@@ -128,7 +128,7 @@ Partial Public Class ucFAI750
         Dim bolAlreadyExists As Boolean, strValue As String, TB As TELTANORTextBox
         strValue = pstrData
         For i As Integer = 1 To 10
-            TB = GetControlByName(grpInvSets, "qtxtSet" & i)
+            TB = GetControlByName(grpInvSets, "qtxtSet" & Format(i, "00"))
             ' Both sides are trimmed, so "A1 " matches "A1". A blank pstrData reports True
             ' whenever any box is blank.
             If Trim(strValue) = Trim(TB.Text) Then
@@ -148,7 +148,7 @@ Partial Public Class ucFAI750
         Dim dataArray As New ArrayList
 
         For intCnt As Integer = 1 To 10
-            TB = GetControlByName(grpInvSets, "qtxtSet" & intCnt)
+            TB = GetControlByName(grpInvSets, "qtxtSet" & Format(intCnt, "00"))
             ' Blank boxes are dropped so that the sorted values close up with no gaps.
             If _
                Len(TB.Text) > 0 Then
@@ -164,7 +164,7 @@ Partial Public Class ucFAI750
         ClearBoxes()
 
         For Each strData As Object In dataArray
-            TB = GetControlByName(grpInvSets, "qtxtSet" & FindFirstOpenTextBox)
+            TB = GetControlByName(grpInvSets, "qtxtSet" & Format(FindFirstOpenTextBox, "00"))
             TB.Text = strData.ToString
         Next
     End Sub
@@ -188,8 +188,8 @@ Partial Public Class ucFAI750
     Private Sub BoxGotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim TB As TELTANORTextBox
         TB = DirectCast(sender, TELTANORTextBox)
-        ' Only the last character of the name is read, so "qtxtSet7" gives 7.
-        _CurrentTextBox = Microsoft.VisualBasic.Right(TB.Name, 1)
+        ' The last two characters of the name are read, so "qtxtSet07" gives 7.
+        _CurrentTextBox = Microsoft.VisualBasic.Right(TB.Name, 2)
         ' The focused box is tinted. ClearBoxes restores the light yellow.
         TB.BackColor = Color.FromArgb(240, 248, 255) 'Alice Blue
     End Sub
