@@ -414,7 +414,7 @@ Public Class ImportColumnManager
         '  MODULE-LEVEL VARIABLES
         ' **************************************************************
         <NonSerialized()> _
-        Private Shared BFormatter As New BinaryFormatter
+        Private Shared BFormatter As New BinaryFormatter With {.Binder = New SavedSettingsBinder()}
         <NonSerialized()> _
         Private Shared SerializationFolder As String = TELTANORGlobal.TELTANORPathDataQCCUser & "\Data\"
         <NonSerialized()> _
@@ -779,6 +779,21 @@ Public Class ImportColumnManager
             End If
             Return Nothing
         End Function
+
+        ''' <summary>
+        ''' Lets Deserialize make only the types that the saved settings hold; any other type in the
+        ''' stream stops it (Deserialize then gives Nothing).
+        ''' </summary>
+        Private Class SavedSettingsBinder
+            Inherits System.Runtime.Serialization.SerializationBinder
+
+            Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+                For Each t As Type In {GetType(ImportColumnFieldsInfo), GetType(ImportColumnFieldDef), GetType(ImportColumnVersionDef), GetType(ImportColumnTextRecord), GetType(ImportColumnVersionMembership), GetType(ImportColumnVersionTextRecord)}
+                    If typeName = t.FullName Then Return t
+                Next
+                Throw New System.Runtime.Serialization.SerializationException("Type not allowed in saved settings: " & typeName)
+            End Function
+        End Class
 
         Private Shared Sub Initialize(ByVal reset As Boolean, Optional ByVal strVersion As String = "001")
             Try
