@@ -603,13 +603,15 @@ Public Class ImportColumnManager
             Get
                 Dim fields As ImportColumnFieldDef() = Nothing
                 Dim i As Integer = 0
-                For Each fdef As ImportColumnFieldDef In GlobalImportColumnFieldsInfo.AdditionalFieldDefs
-                    If fdef.IsEnabled Then
-                        Array.Resize(fields, i + 1)
-                        fields(i) = fdef
-                        i += 1
-                    End If
-                Next
+                If GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then
+                    For Each fdef As ImportColumnFieldDef In GlobalImportColumnFieldsInfo.AdditionalFieldDefs
+                        If fdef.IsEnabled Then
+                            Array.Resize(fields, i + 1)
+                            fields(i) = fdef
+                            i += 1
+                        End If
+                    Next
+                End If
                 Return fields
             End Get
         End Property
@@ -802,8 +804,11 @@ Public Class ImportColumnManager
                 permanentsFieldDefs(0).DisplayIdx = -2
                 Dim iFieldInfo As ImportColumnFieldsInfo = GetImportColumnAdditionalFieldsInfo()
                 With GlobalImportColumnFieldsInfo
-                    .ErrorDesc = iFieldInfo.ErrorDesc
-                    .ErrorOccurred = iFieldInfo.ErrorOccurred
+                    ' Nothing when the request timed out or no records came
+                    If iFieldInfo IsNot Nothing Then
+                        .ErrorDesc = iFieldInfo.ErrorDesc
+                        .ErrorOccurred = iFieldInfo.ErrorOccurred
+                    End If
                     .PermanentFieldDefs = permanentsFieldDefs
                     .AdditionalFieldDefs = GlobalImportColumnFieldsInfo.AdditionalFieldDefs
                     .FieldText = GlobalImportColumnFieldsInfo.FieldText
@@ -828,10 +833,12 @@ Public Class ImportColumnManager
                     Next
 
                     ' Additional Fields
-                    For Each fdef As ImportColumnFieldDef In GlobalImportColumnFieldsInfo.AdditionalFieldDefs
-                        fdef.DisplayIdx = idx
-                        idx += 1
-                    Next
+                    If GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then
+                        For Each fdef As ImportColumnFieldDef In GlobalImportColumnFieldsInfo.AdditionalFieldDefs
+                            fdef.DisplayIdx = idx
+                            idx += 1
+                        Next
+                    End If
                 End If
 
                 ' Reorder once to move these fields to the top
