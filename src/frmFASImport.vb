@@ -323,9 +323,10 @@ Public Class frmFASImport
     End Function
 
     ''' <summary>
-    ''' Produces one flag per field of the current version, in membership order: "Y" when the field
-    ''' is enabled or required, otherwise "N". For three fields that are enabled, unused and
-    ''' required it gives "YNY". It is empty when there are no additional field definitions.
+    ''' Produces one flag per field of version 001, the layout of the records in every mode, in
+    ''' membership order: "Y" when the field is enabled or required, otherwise "N". For three
+    ''' fields that are enabled, unused and required it gives "YNY". It is empty when there are no
+    ''' additional field definitions.
     ''' </summary>
     Private Function GetFieldParms() As String
         Dim strParms As New StringBuilder()
@@ -335,9 +336,9 @@ Public Class frmFASImport
             Case ImportMode.Format001Mode
                 strVersion = "001"
             Case ImportMode.Format002Mode
-                strVersion = "002"
+                strVersion = "001"
             Case ImportMode.Format003Mode
-                strVersion = "003"
+                strVersion = "001"
         End Select
 
         If ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then

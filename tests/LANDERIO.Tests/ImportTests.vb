@@ -123,6 +123,25 @@ Public Class ImportTests
     End Sub
 
     <Fact>
+    Public Sub UpdateWithAVersion002OfFewerFieldsChangesOnlyTheChosenFields()
+        Dim frm = OpenImport()
+        Dim catalogue As String = Path.Combine(_folder, "importcatalogue.txt")
+        IO.File.WriteAllLines(catalogue, IO.File.ReadAllLines(catalogue).Select(Function(l) If(l.StartsWith("FAVM 002"), "FAVM 002 01 002R003O005O", l)))
+        frm.tsmUpdateAssets.PerformClick()
+        Configure(frm, Sub(c)
+                           For Each f In {"DESC", "COST"}
+                               Pick(c.lstUnused, f)
+                               c.btnInclude.PerformClick()
+                           Next
+                       End Sub)
+        ImportFile(frm, "0000001001" & "MICROSCOPE, BINOCULAR".PadRight(30) & "2750".PadLeft(9))
+        frm.tsbSave.PerformClick()
+        Assert.Equal({"Updated"}, Column(frm, 0))
+        Assert.Equal("01T000000100000010010001MICROSCOPE, BINOCULAR         03  00000275020190815MS-44821", Store()(0))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub ConfigureImportExcludesAndMovesFieldsAndKeepsTheLayout()
         Dim frm = OpenImport()
         Configure(frm, Sub(c)
