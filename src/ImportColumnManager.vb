@@ -1192,7 +1192,7 @@ Public Class ImportColumnManager
 
         Public Sub Reset()
             Try
-                Initialize(True, "001")
+                Initialize(True, _VersionNumber)
                 ' Notify listeners of the change
                 RaiseEvent RefreshNeeded(Me, EventArgs.Empty)
                 ' Set the state to dirty
@@ -1205,7 +1205,7 @@ Public Class ImportColumnManager
         Public Sub ResetToLastSaved()
             Try
                 ' Retrieve saved settings
-                Initialize(False, "001")
+                Initialize(False, _VersionNumber)
                 ' Notify listeners of the change
                 RaiseEvent RefreshNeeded(Me, EventArgs.Empty)
                 ' Set the state to clean
