@@ -87,7 +87,7 @@ Public Class ImportColumnManager
             Try
                 RecordTypeCode = str.Substring(0, 4)
                 FieldID = str.Substring(5, 3)
-                FieldText = Trim(str.Substring(9, 101))
+                FieldText = Trim(Mid(str, 10, 101))
             Catch ex As Exception
 
             End Try
