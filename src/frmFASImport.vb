@@ -300,21 +300,23 @@ Public Class frmFASImport
         Me.Enabled = False
         Me.DisplayStatus("Saving data...")
 
-        Select Case _FormMode
-            Case ImportMode.Format001Mode
-                Me.SaveFormat001()
-            Case ImportMode.Format002Mode
-                Me.SaveFormat001()
-            Case ImportMode.Format003Mode
-                Me.SaveFormat001()
-        End Select
-        booSuccessfulSave = Not _BooServerError
+        Try
+            Select Case _FormMode
+                Case ImportMode.Format001Mode
+                    Me.SaveFormat001()
+                Case ImportMode.Format002Mode
+                    Me.SaveFormat001()
+                Case ImportMode.Format003Mode
+                    Me.SaveFormat001()
+            End Select
+            booSuccessfulSave = Not _BooServerError
 
-        _booDataVerified = False
-        _booDataSaved = True
-
-        Me.Enabled = True
-        Me.DisplayStatus("")
+            _booDataVerified = False
+            _booDataSaved = True
+        Finally
+            Me.Enabled = True
+            Me.DisplayStatus("")
+        End Try
 
         EnableDisableMenu()
 
