@@ -1135,7 +1135,9 @@ Public Class frmFASImport
         End Try
         colHeader = Nothing
         Dim intInsertPos As Integer = 0
-        For Each ifd As ImportColumnManager.ImportColumnFieldDef In EnabledFieldDefinitions
+        ' Columns are added in the sorted order, so that each column's index is its display index
+        ' and the file position that BulkImportFormat001 gives it.
+        For Each ifd As ImportColumnManager.ImportColumnFieldDef In sortedFieldDefs
 
             If ifd.IsAdditionalField OrElse ifd.isRequired Then
                 Dim columnkey As String = ifd.FieldID

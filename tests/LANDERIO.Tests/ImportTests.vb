@@ -142,6 +142,28 @@ Public Class ImportTests
     End Sub
 
     <Fact>
+    Public Sub ImportedValuesLandInTheirColumnsAfterMovesLeaveFieldsSharingAPlace()
+        Dim frm = OpenImport()
+        ' Sixteen required fields of three characters each.
+        Dim ids = Enumerable.Range(101, 16).Select(Function(n) n.ToString()).ToList()
+        IO.File.WriteAllLines(Path.Combine(_folder, "importcatalogue.txt"),
+                              {"FADI 001 Import new fixed assets", "FAVM 001 01 " & String.Join("", ids.Select(Function(id) id & "R"))}.Concat(
+                              ids.Select(Function(id) "FAID " & id & " " & ("F" & id).PadRight(6) & " " & ("Field " & id).PadRight(30) & " 0003 A")))
+        frm.tsmImportAssets.PerformClick()
+        Configure(frm, Sub(c)
+                           For Each id In {"109", "113", "110", "103", "104", "108", "102", "106"}
+                               Pick(c.lstImported, "F" & id)
+                               c.btnTop.PerformClick()
+                           Next
+                       End Sub)
+        ' A line in the order of the grid's columns, each field holding its own id.
+        Dim cols = frm.grdMain.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Name <> "AAA").OrderBy(Function(c) c.DisplayIndex).ToList()
+        ImportFile(frm, String.Join("", cols.Select(Function(c) c.Name)))
+        Assert.Equal(cols.Select(Function(c) c.Name), cols.Select(Function(c) CStr(frm.grdMain(c.Index, 0).Value)))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub ConfigureImportExcludesAndMovesFieldsAndKeepsTheLayout()
         Dim frm = OpenImport()
         Configure(frm, Sub(c)
