@@ -6,7 +6,8 @@ Public Class SerializedObjectSaver
     
     ''' <summary>
     ''' These fields are Shared, so every instance uses one proxy and one set of flags. Each new
-    ''' instance replaces the proxy, and only one request can be in flight at a time.
+    ''' instance replaces the proxy, and only one request can be in flight at a time: a new instance
+    ''' waits for the request in flight to end.
     ''' </summary>
     Private Shared _mySocketProxy As TELTANORSocketProxy
 
@@ -17,6 +18,11 @@ Public Class SerializedObjectSaver
     Private _returnStringLength As Integer = 0
 
     Public Sub New(ByRef pSearchSocket As TELTANORSocketProxy)
+        ' A load or save that a user action starts while another one waits for its reply waits here
+        ' until that one has ended.
+        Do While _IsSearching
+            Application.DoEvents()
+        Loop
         _mySocketProxy = pSearchSocket
         _SCB.Caching = MySocketCallBack.CACHING_MODE.NO_CACHING
         _SCB.ResetRecords()
@@ -57,14 +63,14 @@ Public Class SerializedObjectSaver
         ' stay within 4 digits.
         cmdInfo.RecordSize = CoreRoutines.GetFixedLengthString(tmpStr.Length.ToString(), 4, "0"c, False)
         _IsSearching = True
-        ' Handlers are attached before sending so an early reply is not missed. They are detached
-        ' afterwards so later replies cannot append to _returnString.
+        ' Handlers are attached before sending so an early reply is not missed. ProcessRetrieve
+        ' detaches itself at the end of the reply, so later replies cannot append to _returnString.
         AddHandler _SCB.NotifyProcessCommand, AddressOf ProcessRetrieve
         AddHandler _SCB.NotifyServerTimeout, AddressOf HandleTimeout
         _mySocketProxy.SendCommand(cmdInfo)
         ' Pumps Windows messages until ProcessRetrieve sees status "03" or "04" or HandleTimeout
-        ' fires, so the UI stays live while waiting. Other UI code can run inside this loop,
-        ' including another call on this class.
+        ' fires, so the UI stays live while waiting. Other UI code can run inside this loop; another
+        ' call on this class waits in the constructor until this one ends.
         Do While _IsSearching
             Application.DoEvents()
         Loop
@@ -142,10 +148,12 @@ Public Class SerializedObjectSaver
 
                 End Try
                 _IsSearching = False
+                RemoveHandler _SCB.NotifyProcessCommand, AddressOf ProcessRetrieve
             ' Status "04" ends the wait without trimming, so the caller gets whatever was joined
             ' so far.
             Case "04"
                 _IsSearching = False
+                RemoveHandler _SCB.NotifyProcessCommand, AddressOf ProcessRetrieve
             Case Else
         End Select
     End Sub

@@ -188,6 +188,20 @@ Public Class ImportTests
     End Sub
 
     <Fact>
+    Public Sub ASettingLoadStartedWhileAnotherWaitsGetsItsOwnValue()
+        StartProgram()
+        SaveUserPreset("FAI110", {"FIRST"})
+        Dim inner() As String = Nothing
+        Dim poster As New Control()
+        poster.CreateControl()
+        ' A user action that loads a setting, handled while the load below (of none saved) waits.
+        poster.BeginInvoke(New Action(Sub() inner = GetUserPreset("FAI110")))
+        Assert.Null(GetUserPreset("FAI210")(0))
+        Assert.Equal("FIRST", inner(0))
+        poster.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub HelpOutputPrintAndClosingWithUnsavedDataSaves()
         Dim frm = OpenImport()
         frm.tsmHelpFixedAsset.PerformClick()
