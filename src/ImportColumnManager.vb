@@ -87,7 +87,7 @@ Public Class ImportColumnManager
             Try
                 RecordTypeCode = str.Substring(0, 4)
                 FieldID = str.Substring(5, 3)
-                FieldText = Trim(str.Substring(9, 101))
+                FieldText = Trim(Mid(str, 10, 101))
             Catch ex As Exception
 
             End Try
@@ -414,7 +414,7 @@ Public Class ImportColumnManager
         '  MODULE-LEVEL VARIABLES
         ' **************************************************************
         <NonSerialized()> _
-        Private Shared BFormatter As New BinaryFormatter
+        Private Shared BFormatter As New BinaryFormatter With {.Binder = New SavedSettingsBinder()}
         <NonSerialized()> _
         Private Shared SerializationFolder As String = TELTANORGlobal.TELTANORPathDataQCCUser & "\Data\"
         <NonSerialized()> _
@@ -603,13 +603,15 @@ Public Class ImportColumnManager
             Get
                 Dim fields As ImportColumnFieldDef() = Nothing
                 Dim i As Integer = 0
-                For Each fdef As ImportColumnFieldDef In GlobalImportColumnFieldsInfo.AdditionalFieldDefs
-                    If fdef.IsEnabled Then
-                        Array.Resize(fields, i + 1)
-                        fields(i) = fdef
-                        i += 1
-                    End If
-                Next
+                If GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then
+                    For Each fdef As ImportColumnFieldDef In GlobalImportColumnFieldsInfo.AdditionalFieldDefs
+                        If fdef.IsEnabled Then
+                            Array.Resize(fields, i + 1)
+                            fields(i) = fdef
+                            i += 1
+                        End If
+                    Next
+                End If
                 Return fields
             End Get
         End Property
@@ -780,6 +782,21 @@ Public Class ImportColumnManager
             Return Nothing
         End Function
 
+        ''' <summary>
+        ''' Lets Deserialize make only the types that the saved settings hold; any other type in the
+        ''' stream stops it (Deserialize then gives Nothing).
+        ''' </summary>
+        Private Class SavedSettingsBinder
+            Inherits System.Runtime.Serialization.SerializationBinder
+
+            Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+                For Each t As Type In {GetType(ImportColumnFieldsInfo), GetType(ImportColumnFieldDef), GetType(ImportColumnVersionDef), GetType(ImportColumnTextRecord), GetType(ImportColumnVersionMembership), GetType(ImportColumnVersionTextRecord)}
+                    If typeName = t.FullName Then Return t
+                Next
+                Throw New System.Runtime.Serialization.SerializationException("Type not allowed in saved settings: " & typeName)
+            End Function
+        End Class
+
         Private Shared Sub Initialize(ByVal reset As Boolean, Optional ByVal strVersion As String = "001")
             Try
                 ' Add permanent fields definitions
@@ -787,8 +804,11 @@ Public Class ImportColumnManager
                 permanentsFieldDefs(0).DisplayIdx = -2
                 Dim iFieldInfo As ImportColumnFieldsInfo = GetImportColumnAdditionalFieldsInfo()
                 With GlobalImportColumnFieldsInfo
-                    .ErrorDesc = iFieldInfo.ErrorDesc
-                    .ErrorOccurred = iFieldInfo.ErrorOccurred
+                    ' Nothing when the request timed out or no records came
+                    If iFieldInfo IsNot Nothing Then
+                        .ErrorDesc = iFieldInfo.ErrorDesc
+                        .ErrorOccurred = iFieldInfo.ErrorOccurred
+                    End If
                     .PermanentFieldDefs = permanentsFieldDefs
                     .AdditionalFieldDefs = GlobalImportColumnFieldsInfo.AdditionalFieldDefs
                     .FieldText = GlobalImportColumnFieldsInfo.FieldText
@@ -813,10 +833,12 @@ Public Class ImportColumnManager
                     Next
 
                     ' Additional Fields
-                    For Each fdef As ImportColumnFieldDef In GlobalImportColumnFieldsInfo.AdditionalFieldDefs
-                        fdef.DisplayIdx = idx
-                        idx += 1
-                    Next
+                    If GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then
+                        For Each fdef As ImportColumnFieldDef In GlobalImportColumnFieldsInfo.AdditionalFieldDefs
+                            fdef.DisplayIdx = idx
+                            idx += 1
+                        Next
+                    End If
                 End If
 
                 ' Reorder once to move these fields to the top
@@ -1170,7 +1192,7 @@ Public Class ImportColumnManager
 
         Public Sub Reset()
             Try
-                Initialize(True, "001")
+                Initialize(True, _VersionNumber)
                 ' Notify listeners of the change
                 RaiseEvent RefreshNeeded(Me, EventArgs.Empty)
                 ' Set the state to dirty
@@ -1183,7 +1205,7 @@ Public Class ImportColumnManager
         Public Sub ResetToLastSaved()
             Try
                 ' Retrieve saved settings
-                Initialize(False, "001")
+                Initialize(False, _VersionNumber)
                 ' Notify listeners of the change
                 RaiseEvent RefreshNeeded(Me, EventArgs.Empty)
                 ' Set the state to clean

@@ -300,21 +300,23 @@ Public Class frmFASImport
         Me.Enabled = False
         Me.DisplayStatus("Saving data...")
 
-        Select Case _FormMode
-            Case ImportMode.Format001Mode
-                Me.SaveFormat001()
-            Case ImportMode.Format002Mode
-                Me.SaveFormat001()
-            Case ImportMode.Format003Mode
-                Me.SaveFormat001()
-        End Select
-        booSuccessfulSave = Not _BooServerError
+        Try
+            Select Case _FormMode
+                Case ImportMode.Format001Mode
+                    Me.SaveFormat001()
+                Case ImportMode.Format002Mode
+                    Me.SaveFormat001()
+                Case ImportMode.Format003Mode
+                    Me.SaveFormat001()
+            End Select
+            booSuccessfulSave = Not _BooServerError
 
-        _booDataVerified = False
-        _booDataSaved = True
-
-        Me.Enabled = True
-        Me.DisplayStatus("")
+            _booDataVerified = False
+            _booDataSaved = True
+        Finally
+            Me.Enabled = True
+            Me.DisplayStatus("")
+        End Try
 
         EnableDisableMenu()
 
@@ -323,9 +325,10 @@ Public Class frmFASImport
     End Function
 
     ''' <summary>
-    ''' Produces one flag per field of the current version, in membership order: "Y" when the field
-    ''' is enabled or required, otherwise "N". For three fields that are enabled, unused and
-    ''' required it gives "YNY". It is empty when there are no additional field definitions.
+    ''' Produces one flag per field of version 001, the layout of the records in every mode, in
+    ''' membership order: "Y" when the field is enabled or required, otherwise "N". For three
+    ''' fields that are enabled, unused and required it gives "YNY". It is empty when there are no
+    ''' additional field definitions.
     ''' </summary>
     Private Function GetFieldParms() As String
         Dim strParms As New StringBuilder()
@@ -335,9 +338,9 @@ Public Class frmFASImport
             Case ImportMode.Format001Mode
                 strVersion = "001"
             Case ImportMode.Format002Mode
-                strVersion = "002"
+                strVersion = "001"
             Case ImportMode.Format003Mode
-                strVersion = "003"
+                strVersion = "001"
         End Select
 
         If ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then
@@ -1132,7 +1135,9 @@ Public Class frmFASImport
         End Try
         colHeader = Nothing
         Dim intInsertPos As Integer = 0
-        For Each ifd As ImportColumnManager.ImportColumnFieldDef In EnabledFieldDefinitions
+        ' Columns are added in the sorted order, so that each column's index is its display index
+        ' and the file position that BulkImportFormat001 gives it.
+        For Each ifd As ImportColumnManager.ImportColumnFieldDef In sortedFieldDefs
 
             If ifd.IsAdditionalField OrElse ifd.isRequired Then
                 Dim columnkey As String = ifd.FieldID

@@ -123,6 +123,47 @@ Public Class ImportTests
     End Sub
 
     <Fact>
+    Public Sub UpdateWithAVersion002OfFewerFieldsChangesOnlyTheChosenFields()
+        Dim frm = OpenImport()
+        Dim catalogue As String = Path.Combine(_folder, "importcatalogue.txt")
+        IO.File.WriteAllLines(catalogue, IO.File.ReadAllLines(catalogue).Select(Function(l) If(l.StartsWith("FAVM 002"), "FAVM 002 01 002R003O005O", l)))
+        frm.tsmUpdateAssets.PerformClick()
+        Configure(frm, Sub(c)
+                           For Each f In {"DESC", "COST"}
+                               Pick(c.lstUnused, f)
+                               c.btnInclude.PerformClick()
+                           Next
+                       End Sub)
+        ImportFile(frm, "0000001001" & "MICROSCOPE, BINOCULAR".PadRight(30) & "2750".PadLeft(9))
+        frm.tsbSave.PerformClick()
+        Assert.Equal({"Updated"}, Column(frm, 0))
+        Assert.Equal("01T000000100000010010001MICROSCOPE, BINOCULAR         03  00000275020190815MS-44821", Store()(0))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ImportedValuesLandInTheirColumnsAfterMovesLeaveFieldsSharingAPlace()
+        Dim frm = OpenImport()
+        ' Sixteen required fields of three characters each.
+        Dim ids = Enumerable.Range(101, 16).Select(Function(n) n.ToString()).ToList()
+        IO.File.WriteAllLines(Path.Combine(_folder, "importcatalogue.txt"),
+                              {"FADI 001 Import new fixed assets", "FAVM 001 01 " & String.Join("", ids.Select(Function(id) id & "R"))}.Concat(
+                              ids.Select(Function(id) "FAID " & id & " " & ("F" & id).PadRight(6) & " " & ("Field " & id).PadRight(30) & " 0003 A")))
+        frm.tsmImportAssets.PerformClick()
+        Configure(frm, Sub(c)
+                           For Each id In {"109", "113", "110", "103", "104", "108", "102", "106"}
+                               Pick(c.lstImported, "F" & id)
+                               c.btnTop.PerformClick()
+                           Next
+                       End Sub)
+        ' A line in the order of the grid's columns, each field holding its own id.
+        Dim cols = frm.grdMain.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Name <> "AAA").OrderBy(Function(c) c.DisplayIndex).ToList()
+        ImportFile(frm, String.Join("", cols.Select(Function(c) c.Name)))
+        Assert.Equal(cols.Select(Function(c) c.Name), cols.Select(Function(c) CStr(frm.grdMain(c.Index, 0).Value)))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub ConfigureImportExcludesAndMovesFieldsAndKeepsTheLayout()
         Dim frm = OpenImport()
         Configure(frm, Sub(c)
@@ -144,6 +185,20 @@ Public Class ImportTests
             again.Show()
             Assert.Equal(layout, Headers(again))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASettingLoadStartedWhileAnotherWaitsGetsItsOwnValue()
+        StartProgram()
+        SaveUserPreset("FAI110", {"FIRST"})
+        Dim inner() As String = Nothing
+        Dim poster As New Control()
+        poster.CreateControl()
+        ' A user action that loads a setting, handled while the load below (of none saved) waits.
+        poster.BeginInvoke(New Action(Sub() inner = GetUserPreset("FAI110")))
+        Assert.Null(GetUserPreset("FAI210")(0))
+        Assert.Equal("FIRST", inner(0))
+        poster.Dispose()
     End Sub
 
     <Fact>
