@@ -332,16 +332,7 @@ Public Class frmFASImport
     ''' </summary>
     Private Function GetFieldParms() As String
         Dim strParms As New StringBuilder()
-        Dim strVersion As String = ""
-
-        Select Case FormMode
-            Case ImportMode.Format001Mode
-                strVersion = "001"
-            Case ImportMode.Format002Mode
-                strVersion = "001"
-            Case ImportMode.Format003Mode
-                strVersion = "001"
-        End Select
+        Dim strVersion As String = "001"
 
         If ImportColumnManager.ImportColumnFieldsInfo.GlobalImportColumnFieldsInfo.AdditionalFieldDefs IsNot Nothing Then
 
